@@ -1,0 +1,50 @@
+Partial Class fenetre1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Gestion_arrêt_incorrect As System.Windows.Forms.Timer
+    Friend WithEvents PasserEnModeEnLigneToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Vérification_licence_produit As System.Windows.Forms.Timer
+    Friend WithEvents Button_mail1 As System.Windows.Forms.Button
+    Friend WithEvents Button_mail2 As System.Windows.Forms.Button
+    Friend WithEvents Button_mail3 As System.Windows.Forms.Button
+    Friend WithEvents Button_mail5 As System.Windows.Forms.Button
+    Friend WithEvents Button_mail4 As System.Windows.Forms.Button
+    Friend WithEvents Button_mail7 As System.Windows.Forms.Button
+    Friend WithEvents Button_mail6 As System.Windows.Forms.Button
+    Friend WithEvents Button_mail9 As System.Windows.Forms.Button
+    Friend WithEvents Button_mail8 As System.Windows.Forms.Button
+    Friend WithEvents Button_mail13 As System.Windows.Forms.Button
+    Friend WithEvents Button_mail12 As System.Windows.Forms.Button
+    Friend WithEvents RechercherUneCarteRoutièreToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButton_ZENRETIX_maps As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton_alerte As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Timer1_alerte As System.Windows.Forms.Timer
+    Friend WithEvents Timer2_alerte As System.Windows.Forms.Timer
+    Friend WithEvents Timer3_alerte_global As System.Windows.Forms.Timer
+    Friend WithEvents Icônes_pression As System.Windows.Forms.ImageList
+    Friend WithEvents Icônes_vent As System.Windows.Forms.ImageList
+    Friend WithEvents DepuisWordPadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DepuisOfficeWordToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AvecDocumentTypeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AvecDocumentTypeToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MettreÀJourLapplicationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator_update As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents EnvoyerVotreAvisSurLapplicationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EnvoyerUnFeedbackÀProposDeLapplicationBETAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Control_animation1 As System.Windows.Forms.Button
+    Friend WithEvents Control_animation2 As System.Windows.Forms.Button
+    Friend WithEvents ToolTip_explication As System.Windows.Forms.ToolTip
+    Friend WithEvents Aide2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Aide1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Aide4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Aide3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Control_animation3 As System.Windows.Forms.Button
+    Friend WithEvents Button_mail11 As System.Windows.Forms.Button
+    Friend WithEvents Button_mail10 As System.Windows.Forms.Button
+    Friend WithEvents webtexte11 As System.Windows.Forms.Label
+    Friend WithEvents webtexte10 As System.Windows.Forms.Label
+    Friend WithEvents ProgressBar11 As System.Windows.Forms.ProgressBar
+    Friend WithEvents actualisation11 As System.Windows.Forms.Button
+    Friend WithEvents actualisation10 As System.Windows.Forms.Button
+    Friend WithEvents Control_fixe2 As System.Windows.Forms.Button
+End Class
