@@ -10,14 +10,6 @@ Partial Public Class fenetre1
 
 #Region "Déclarations des variables"
 
-#Region "Déclarations de DLL"
-    ''' <summary>
-    ''' Asks Windows whether a connection is known, using local state only, so no request goes out.
-    ''' Only a nonzero return means connected.
-    ''' </summary>
-    Private Declare Function InternetGetConnectedState Lib "wininet.dll" (ByRef lpdwFlags As Long, ByVal dwReserved As Long) As Long
-#End Region
-
 #End Region
 
 #Region "Programmation des Sub et Function"

@@ -13,8 +13,12 @@ Imports System.Net.NetworkCredential
 
 Public Class Form2
 
-    Private Declare Function InternetGetConnectedState Lib "wininet.dll" ( _
+    'Réseau disponible (hors boucle locale) selon System.Net.NetworkInformation
+    Private Function InternetGetConnectedState( _
 ByRef lpdwFlags As Long, ByVal dwReserved As Long) As Boolean
+        lpdwFlags = If(System.Net.NetworkInformation.NetworkInterface.GetIsNetworkAvailable(), 2, 0)
+        Return lpdwFlags <> 0
+    End Function
     Private osInfo As OperatingSystem
     Public writer As StreamWriter
     Function GetAppData() As String

@@ -154,10 +154,9 @@ Partial Public Class ZENRETIX_ReportReader
             ' The count is built from calc1 and calc2, which are set above only for the reports
             ' found modified.
             My.Settings.ZENRETIX_RR_Nombre_de_modification = calc1 + calc2
-            ' Show does not wait for an answer, so autorisation_fermeture is read as the
-            ' confirmation form holds it at this moment. A zero cancels the close, and any other
-            ' value lets the form close.
-            ZENRETIX_ReportReader_confirmation.Show()
+            ' ShowDialog waits for the answer, so autorisation_fermeture is read as the user left
+            ' it. A zero cancels the close, and any other value lets the form close.
+            ZENRETIX_ReportReader_confirmation.ShowDialog()
             If ZENRETIX_ReportReader_confirmation.autorisation_fermeture = 0 Then
                 e.Cancel = True
             Else

@@ -113,4 +113,19 @@ Partial Public Class ZENRETIX_ReportReader
         End Try
     End Sub
 
+    Friend Sub ouverture_document()
+    End Sub
+
+    Friend Sub enregistrement_direct()
+    End Sub
+
+    Friend Sub Enregistrement_chasse()
+    End Sub
+
+    Private Sub Effacement_chasse()
+    End Sub
+
+    Private Sub Affichage_des_icônes_correspondant()
+    End Sub
+
 End Class

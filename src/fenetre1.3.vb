@@ -564,4 +564,7 @@ Partial Public Class fenetre1
         Me.Cursor = Cursors.Arrow
     End Sub 'Retour en ligne
 
+    Private Sub Infobulles_mode_complet()
+    End Sub
+
 End Class

@@ -174,12 +174,15 @@ Partial Public Class fenetre1
 #End Region
 #Region "Importation des API de Windows"
     ''' <summary>
-    ''' InternetGetConnectedState returns nonzero when Windows reports a modem, LAN or proxy
-    ''' connection, and lpdwFlags receives flags describing its kind. A nonzero result does not
-    ''' guarantee that a given host can be reached. dwReserved must be passed as 0. Neither call
-    ''' here takes a string, so the Ansi modifier does not change how they are marshalled.
+    ''' InternetGetConnectedState returns nonzero when a network interface other than loopback is
+    ''' up, as System.Net.NetworkInformation reports it, and lpdwFlags receives 2 (LAN) or 0. A
+    ''' nonzero result does not guarantee that a given host can be reached. dwReserved is not read.
+    ''' It uses local state only, so no request goes out.
     ''' </summary>
-    Private Declare Ansi Function InternetGetConnectedState Lib "wininet.dll" (ByRef lpdwFlags As Long, ByVal dwReserved As Long) As Long
+    Private Function InternetGetConnectedState(ByRef lpdwFlags As Long, ByVal dwReserved As Long) As Long
+        lpdwFlags = If(System.Net.NetworkInformation.NetworkInterface.GetIsNetworkAvailable(), 2, 0)
+        Return If(lpdwFlags <> 0, 1, 0)
+    End Function
     ''' <summary>
     ''' ShowWindow's return value tells whether the window was visible before the call (nonzero) or
     ''' hidden (zero). It is not a success flag. nCmdShow picks hide, show, minimise and the like.

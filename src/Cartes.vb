@@ -1,0 +1,3 @@
+Public Class Cartes
+
+End Class

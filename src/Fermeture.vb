@@ -1,0 +1,3 @@
+Public Class Fermeture
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Introduction_Tour
+
+End Class

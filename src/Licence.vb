@@ -1,0 +1,3 @@
+Public Class Licence
+
+End Class

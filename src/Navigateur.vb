@@ -1,0 +1,3 @@
+Public Class Navigateur
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Orage_mail
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Vidéo_introductive
+
+End Class

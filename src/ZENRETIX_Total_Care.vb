@@ -1,0 +1,3 @@
+Public Class ZENRETIX_Total_Care
+
+End Class

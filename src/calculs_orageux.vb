@@ -1,0 +1,3 @@
+Public Class calculs_orageux
+
+End Class
