@@ -28,7 +28,7 @@ Partial Public Class Bienvenue
     Dim osInfo As System.OperatingSystem
     Function GetAppData() As String
         Dim APPDATA As String = My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData
-        APPDATA = APPDATA.Remove(APPDATA.LastIndexOf("\"))
+        APPDATA = APPDATA.Remove(APPDATA.LastIndexOf(IO.Path.DirectorySeparatorChar))
         Return APPDATA
     End Function
     Function getVersion() As String

@@ -46,9 +46,9 @@ Partial Public Class fenetre1
         MyPath = My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData
 
         ' Drops the last segment of the per-user application data path, e.g. "X\Y\Z" becomes
-        ' "X\Y"; a path without "\" makes LastIndexOf return -1, and Remove then throws
+        ' "X\Y" (the system's separator); a path without one makes LastIndexOf return -1, and Remove then throws
         ' ArgumentOutOfRangeException.
-        GetAppData = MyPath.Remove(MyPath.LastIndexOf("\"))
+        GetAppData = MyPath.Remove(MyPath.LastIndexOf(IO.Path.DirectorySeparatorChar))
     End Function
     Public Function IsConnected() As Boolean
         Dim dwState As Integer 'Intégration de l'essentiel de la déclaration de l'api uniquement

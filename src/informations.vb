@@ -165,7 +165,7 @@ Partial Public Class informations
         Dim strAppDataPath As String
         Dim emplacement_appdata As String
         strAppDataPath = My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData
-        emplacement_appdata = strAppDataPath.Remove(strAppDataPath.LastIndexOf("\"))
+        emplacement_appdata = strAppDataPath.Remove(strAppDataPath.LastIndexOf(IO.Path.DirectorySeparatorChar))
         Return emplacement_appdata
     End Function
 

@@ -17,7 +17,7 @@ Imports System.Reflection
  Assembly: System.Reflection.AssemblyCopyrightAttribute("Copyright © Atelier Météo"),  _
  Assembly: System.Reflection.AssemblyDescriptionAttribute("Surveillance météorologique : météo de votre ville, cartes, alertes et rapports."),  _
  Assembly: System.Reflection.AssemblyFileVersionAttribute("6.2.2.0"),  _
- Assembly: System.Reflection.AssemblyInformationalVersionAttribute("6.2.2+6b4d2f8ade42d9ece1aae8eefb863793756c3c55"),  _
+ Assembly: System.Reflection.AssemblyInformationalVersionAttribute("6.2.2+5013997f3bba7ac11902ba504a2e7e7208d7f1c7"),  _
  Assembly: System.Reflection.AssemblyProductAttribute("RalviLio"),  _
  Assembly: System.Reflection.AssemblyTitleAttribute("RalviLio"),  _
  Assembly: System.Reflection.AssemblyVersionAttribute("6.2.2.0")> 

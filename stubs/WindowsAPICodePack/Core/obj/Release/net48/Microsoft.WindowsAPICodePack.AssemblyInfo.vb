@@ -15,7 +15,7 @@ Imports System.Reflection
 <Assembly: System.Reflection.AssemblyCompanyAttribute("Microsoft.WindowsAPICodePack"),  _
  Assembly: System.Reflection.AssemblyConfigurationAttribute("Release"),  _
  Assembly: System.Reflection.AssemblyFileVersionAttribute("1.0.0.0"),  _
- Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+6b4d2f8ade42d9ece1aae8eefb863793756c3c55"),  _
+ Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+5013997f3bba7ac11902ba504a2e7e7208d7f1c7"),  _
  Assembly: System.Reflection.AssemblyProductAttribute("Microsoft.WindowsAPICodePack"),  _
  Assembly: System.Reflection.AssemblyTitleAttribute("Microsoft.WindowsAPICodePack"),  _
  Assembly: System.Reflection.AssemblyVersionAttribute("1.0.0.0")> 
