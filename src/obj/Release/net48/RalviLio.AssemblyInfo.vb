@@ -17,7 +17,7 @@ Imports System.Reflection
  Assembly: System.Reflection.AssemblyCopyrightAttribute("Copyright © Atelier Météo"),  _
  Assembly: System.Reflection.AssemblyDescriptionAttribute("Surveillance météorologique : météo de votre ville, cartes, alertes et rapports."),  _
  Assembly: System.Reflection.AssemblyFileVersionAttribute("6.2.2.0"),  _
- Assembly: System.Reflection.AssemblyInformationalVersionAttribute("6.2.2+616bd29669e564cfbafd19c6e3bd1391ebc047cb"),  _
+ Assembly: System.Reflection.AssemblyInformationalVersionAttribute("6.2.2+00e9e127fe8f756f87f56b964cc8e2d14137fd47"),  _
  Assembly: System.Reflection.AssemblyProductAttribute("RalviLio"),  _
  Assembly: System.Reflection.AssemblyTitleAttribute("RalviLio"),  _
  Assembly: System.Reflection.AssemblyVersionAttribute("6.2.2.0"),  _

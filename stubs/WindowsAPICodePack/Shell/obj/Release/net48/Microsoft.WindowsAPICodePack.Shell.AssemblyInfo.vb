@@ -15,7 +15,7 @@ Imports System.Reflection
 <Assembly: System.Reflection.AssemblyCompanyAttribute("Microsoft.WindowsAPICodePack.Shell"),  _
  Assembly: System.Reflection.AssemblyConfigurationAttribute("Release"),  _
  Assembly: System.Reflection.AssemblyFileVersionAttribute("1.0.0.0"),  _
- Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+616bd29669e564cfbafd19c6e3bd1391ebc047cb"),  _
+ Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+00e9e127fe8f756f87f56b964cc8e2d14137fd47"),  _
  Assembly: System.Reflection.AssemblyProductAttribute("Microsoft.WindowsAPICodePack.Shell"),  _
  Assembly: System.Reflection.AssemblyTitleAttribute("Microsoft.WindowsAPICodePack.Shell"),  _
  Assembly: System.Reflection.AssemblyVersionAttribute("1.0.0.0")> 
