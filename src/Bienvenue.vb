@@ -94,7 +94,7 @@ Partial Public Class Bienvenue
             Return client.DownloadString(address)
         End Using
     End Function
-    Private Sub Bienvenue_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Bienvenue_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' If the intro video cannot be shown, the welcome sound plays instead in the
             ' background, and the setting records that music is playing.
@@ -143,10 +143,11 @@ Partial Public Class Bienvenue
         ToolTip1.SetToolTip(Informations_image, "Votre version de Windows est: " + getVersion())
     End Sub
 
-    Dim verif As String
-    Private Sub Bienvenue_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
-        ' The confirmation is asked only when verif is exactly "0"; any other value, including
-        ' Nothing, lets the form close without asking.
+    ' "0" tant que le paramétrage n'est pas terminé ; la page finale le passe à "1".
+    Dim verif As String = "0"
+    Private Sub Bienvenue_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' The confirmation is asked only when verif is exactly "0", that is until the last page
+        ' has been reached; "1" (set on the last page) lets the form close without asking.
         If verif = "0" Then
             Dim Tienda As Microsoft.VisualBasic.MsgBoxResult = MsgBox("Êtes-vous sûr de vouloir quitter l'assistant de paramétrage de ZENRETIX Surveillance météorologique?" + vbNewLine + vbNewLine + "Si vous décidez de quitter l'assistant maintenant, l'application se fermera et l'assistant redémarrera au prochain démarrage.", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Fermeture de l'assistant de paramétrage")
             If Tienda = MsgBoxResult.Yes Then
