@@ -504,5 +504,226 @@ Partial Public Class fenetre1
 
 #End Region
 
+#Region "Menu principal, barre d'outils, liens et icônes d'aide"
+
+    'Fichier
+    Private Sub AccueilZENRETIXToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AccueilZENRETIXToolStripMenuItem.Click
+        Switch_home_Click(sender, e)
+    End Sub
+
+    Private Sub ImprimerToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ImprimerToolStripMenuItem.Click
+        PrintDialog1.ShowDialog()
+    End Sub
+
+    'Alerter > Envoyer un mail / un message: l'objet et le texte du dernier avis d'alerte vont dans
+    'un lien mailto, que chaque messagerie reçoit à sa façon.
+    Private Function Mail_alerte() As String
+        Return "mailto:?subject=" & Uri.EscapeDataString("Alerte météorologique") & "&body=" & Uri.EscapeDataString(dernier_avis_alerte.Text)
+    End Function
+
+    Private Sub Lancement_programme(ByVal programme As String, ByVal arguments As String)
+        Dim myProcess2 As New Process
+        myProcess2.StartInfo.FileName = programme
+        myProcess2.StartInfo.Arguments = arguments
+        myProcess2.StartInfo.Verb = "Open"
+        myProcess2.StartInfo.CreateNoWindow = True
+        myProcess2.Start()
+    End Sub
+
+    Private Sub DepuisLaMessagerieParDéfautToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles DepuisLaMessagerieParDéfautToolStripMenuItem1.Click
+        Lancement_programme(Mail_alerte(), "")
+    End Sub
+
+    Private Sub DepuisHotmailInternetToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DepuisHotmailInternetToolStripMenuItem.Click
+        Dim lien As String = "http://mail.live.com/default.aspx?rru=compose&" & Mail_alerte().Substring(8)
+        If My.Settings.ZENRETIX_SM_Utilisation_de_SmartNavigator = True Then
+            Navigateur.Show()
+            Navigateur.WebBrowser1.Navigate(lien)
+        Else
+            Lancement_programme(lien, "")
+        End If
+    End Sub
+
+    Private Sub DepuisOfficeOutlookToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DepuisOfficeOutlookToolStripMenuItem.Click
+        Lancement_programme("outlook.exe", "/c ipm.note /m """ & Mail_alerte() & """")
+    End Sub
+
+    Private Sub DepuisWindowsLiveMailToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles DepuisWindowsLiveMailToolStripMenuItem1.Click
+        Lancement_programme("wlmail.exe", "/mailurl:""" & Mail_alerte() & """")
+    End Sub
+
+    Private Sub DepuisWindowsLiveMessengerToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DepuisWindowsLiveMessengerToolStripMenuItem.Click
+        Lancement_programme("msnmsgr.exe", "")
+    End Sub
+
+    Private Sub DepuisSkypeToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DepuisSkypeToolStripMenuItem.Click
+        Lancement_programme("skype.exe", "")
+    End Sub
+
+    'Alerter > Editer un rapport
+    Private Sub LireUnRapportMétéorologiqueToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles LireUnRapportMétéorologiqueToolStripMenuItem.Click, ZENRETIXReportReaderToolStripMenuItem.Click, ToolStripButton8.Click, EditeurDeRapportALPHAToolStripMenuItem.Click
+        ZENRETIX_ReportReader.Show()
+        ZENRETIX_ReportReader.TabControl2.SelectedIndex = 0
+    End Sub
+
+    Private Sub CréerUnRapportDeChasseToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CréerUnRapportDeChasseToolStripMenuItem.Click
+        ZENRETIX_ReportReader.Show()
+        ZENRETIX_ReportReader.TabControl2.SelectedIndex = 1
+    End Sub
+
+    'Le document type livré dans Outils s'ouvre avec le traitement de texte nommé par le menu.
+    Private Sub DepuisOfficeWordToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DepuisOfficeWordToolStripMenuItem.Click, AvecDocumentTypeToolStripMenuItem1.Click
+        Lancement_programme("winword.exe", """" & Application.StartupPath & "\Outils\Rapport_type.docx""")
+    End Sub
+
+    Private Sub DepuisWordPadToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DepuisWordPadToolStripMenuItem.Click, AvecDocumentTypeToolStripMenuItem.Click
+        Lancement_programme("wordpad.exe", """" & Application.StartupPath & "\Outils\Rapport_type.docx""")
+    End Sub
+
+    Private Sub DepuisOpenOfficeorgWriterToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DepuisOpenOfficeorgWriterToolStripMenuItem.Click, AvecDocumentTypeToolStripMenuItem2.Click
+        Lancement_programme("swriter.exe", """" & Application.StartupPath & "\Outils\Rapport_type.docx""")
+    End Sub
+
+    Private Sub DepuisOfficeWebAppsToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DepuisOfficeWebAppsToolStripMenuItem.Click
+        If My.Settings.ZENRETIX_SM_Utilisation_de_SmartNavigator = True Then
+            Navigateur.Show()
+            Navigateur.WebBrowser1.Navigate("https://skydrive.live.com/")
+        Else
+            Lancement_programme("https://skydrive.live.com/", "")
+        End If
+    End Sub
+
+    Private Sub NousInformerDeLaFormationDunPhénomèneDangereuxToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles NousInformerDeLaFormationDunPhénomèneDangereuxToolStripMenuItem.Click
+        NousInformerDeLaFormationDunOrageToolStripMenuItem_Click(sender, e)
+    End Sub
+
+    'Affichage
+    Private Sub BarreDoutilsToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles BarreDoutilsToolStripMenuItem1.Click
+        ToolStrip1.Visible = BarreDoutilsToolStripMenuItem1.Checked
+    End Sub
+
+    Private Sub PersonnalisationToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles PersonnalisationToolStripMenuItem.Click
+        ' L'onglet est choisi avant Show: Options_Load ne garde alors que la page Personnalisation.
+        Options.TabControl1.SelectedIndex = 2
+        Options.Show()
+    End Sub
+
+    'Outils
+    Private Sub RechercherUneCarteRoutièreToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles RechercherUneCarteRoutièreToolStripMenuItem.Click, ToolStripButton_ZENRETIX_maps.Click
+        Cartes.Show()
+    End Sub
+
+    Private Sub ZENRETIXSmartNavigatorToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ZENRETIXSmartNavigatorToolStripMenuItem.Click
+        Navigateur.Show()
+    End Sub
+
+    Private Sub ZENRETIXStormCalcToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ZENRETIXStormCalcToolStripMenuItem.Click
+        calculs_orageux.Show()
+    End Sub
+
+    Private Sub GuideConséquencesEtConseilsToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles GuideConséquencesEtConseilsToolStripMenuItem.Click
+        Guide.Show()
+    End Sub
+
+    Private Sub RechercherDesMisesÀJourToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles RechercherDesMisesÀJourToolStripMenuItem.Click, LinkLabel4.LinkClicked
+        MettreÀJourLapplicationToolStripMenuItem_Click(sender, e)
+    End Sub
+
+    Private Sub ReporterUnBugToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ReporterUnBugToolStripMenuItem.Click
+        ' Le report de bug demande l'inscription à ZENRETIX Total Care; seul Oui ouvre l'inscription.
+        If My.Settings.ZENRETIX_Total_Care_Inscription = False Then
+            If MsgBox("Pour pouvoir reporter un bug, vous devez au préalable vous inscrire au programme client ZENRETIX Total Care." & vbCrLf & "L'inscription ne prendra pas plus d'une minute!" & vbCrLf & vbCrLf & "Après votre inscription, ce message n'apparaitrera plus.", MsgBoxStyle.Information + MsgBoxStyle.YesNoCancel, "Inscription à ZENRETIX Total Care nécessaire") = MsgBoxResult.Yes Then
+                My.Settings.ZENRETIX_Total_Care_Ouverture_depuis = "ZENRETIX Surveillance météorologique - Report de bug"
+                ZENRETIX_Total_Care.Show()
+            End If
+        Else
+            Dialog1.Show()
+        End If
+    End Sub
+
+    'Options
+    Private Sub OptionsAvancéesToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles OptionsAvancéesToolStripMenuItem1.Click
+        Options.Show()
+    End Sub
+
+    Private Sub InscriptionAuProgrammeZENRETIXTotalCareToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles InscriptionAuProgrammeZENRETIXTotalCareToolStripMenuItem1.Click, LinkLabel2.LinkClicked
+        ToolStripMenuItem1_Click(sender, e)
+    End Sub
+
+    Private Sub DésinscriptionAuProgrammeZENRETIXTotalCareToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DésinscriptionAuProgrammeZENRETIXTotalCareToolStripMenuItem.Click
+        ' L'inverse de l'inscription du premier paramétrage (Bienvenue): les données enregistrées
+        ' sont effacées et le lien propose de nouveau l'inscription.
+        My.Settings.ZENRETIX_Total_Care_Inscription = False
+        My.Settings.ZENRETIX_SM_Assistant_Inscription_TotalCare_Executee = False
+        My.Settings.ZENRETIX_Total_Care_Enregistrement_mail = ""
+        My.Settings.ZENRETIX_Total_Care_Enregistrement_nom = ""
+        My.Settings.ZENRETIX_Total_Care_Enregistrement_prénom = ""
+        My.Settings.ZENRETIX_Total_Care_Version_windows = ""
+        My.Settings.ZENRETIX_Total_Care_Connu_de = ""
+        My.Settings.ZENRETIX_Total_Care_Connu_de_précisément = ""
+        My.Settings.ZENRETIX_Total_Care_Autorisation_e_mailling = ""
+        My.Settings.ZENRETIX_Total_Care_Optique_utilisation = ""
+        DésinscriptionAuProgrammeZENRETIXTotalCareToolStripMenuItem.Enabled = False
+        LinkLabel2.Text = "S'inscrire à ZENRETIX Total Care..."
+        My.Settings.Save()
+    End Sub
+
+    '?
+    Private Sub AideToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles AideToolStripMenuItem1.Click, Aide_Show.Click, Aide1.MouseHover, Aide2.MouseHover, Aide3.MouseHover, Aide4.MouseHover, Aide5.MouseHover, Aide6.MouseHover, Aide7.MouseHover
+        Aide.Show()
+    End Sub
+
+    Private Sub EnvoyerVotreAvisSurLapplicationToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles EnvoyerVotreAvisSurLapplicationToolStripMenuItem.Click, EnvoyerUnFeedbackÀProposDeLapplicationBETAToolStripMenuItem.Click, ToolStripMenuItem3.Click
+        Commentaires_client.Show()
+    End Sub
+
+    Private Sub LinkLabel3_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
+        ' Le texte du lien suit ZENRETIX_SM_Commentaire_effectué: après un avis envoyé, il mène à l'aide.
+        If LinkLabel3.Text = "Consulter l'aide..." Then
+            Aide.Show()
+        Else
+            Commentaires_client.Show()
+        End If
+    End Sub
+
+    Private Sub ImprimerLesLégendesToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ImprimerLesLégendesToolStripMenuItem.Click
+        Dim myProcess2 As New Process
+        myProcess2.StartInfo.FileName = Application.StartupPath & "\Outils\Legendes.doc"
+        myProcess2.StartInfo.Verb = "Print"
+        myProcess2.StartInfo.CreateNoWindow = True
+        myProcess2.Start()
+    End Sub
+
+    Private Sub ParlerDeNousSurFacebookToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ParlerDeNousSurFacebookToolStripMenuItem.Click
+        If My.Settings.ZENRETIX_SM_Utilisation_de_SmartNavigator = True Then
+            Navigateur.Show()
+            Navigateur.WebBrowser1.Navigate("http://www.facebook.com/home.php?#!/pages/ZENRETIX-Surveillance-m%C3%A9t%C3%A9orologique/100000000000000?sk=wall")
+        Else
+            Lancement_programme("http://www.facebook.com/home.php?#!/pages/ZENRETIX-Surveillance-m%C3%A9t%C3%A9orologique/100000000000000?sk=wall", "")
+        End If
+    End Sub
+
+    Private Sub ÀProposDeCeLogicielToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ÀProposDeCeLogicielToolStripMenuItem.Click
+        AboutBox_zenretix_sm.Show()
+    End Sub
+
+    Private Sub VisiterNotreSiteWebToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles VisiterNotreSiteWebToolStripMenuItem.Click, LinkLabel1.LinkClicked
+        PictureBox5_Click(sender, e)
+    End Sub
+
+    Private Sub ToolStripMenuItem4_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem4.Click
+        informations.Show()
+    End Sub
+
+    Private Sub IntroductionTourToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles IntroductionTourToolStripMenuItem.Click
+        Introduction_Tour.Show()
+    End Sub
+
+    Private Sub LicenceProduitToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles LicenceProduitToolStripMenuItem.Click
+        Licence.Show()
+    End Sub
+
+#End Region
+
 
 End Class
