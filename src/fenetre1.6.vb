@@ -561,7 +561,7 @@ Partial Public Class fenetre1
     End Sub
 
     'Alerter > Editer un rapport
-    Private Sub LireUnRapportMétéorologiqueToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles LireUnRapportMétéorologiqueToolStripMenuItem.Click, ZENRETIXReportReaderToolStripMenuItem.Click, ToolStripButton8.Click, EditeurDeRapportALPHAToolStripMenuItem.Click
+    Private Sub LireUnRapportMétéorologiqueToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles LireUnRapportMétéorologiqueToolStripMenuItem.Click, ToolStripButton8.Click, EditeurDeRapportALPHAToolStripMenuItem.Click
         ZENRETIX_ReportReader.Show()
         ZENRETIX_ReportReader.TabControl2.SelectedIndex = 0
     End Sub
@@ -615,6 +615,10 @@ Partial Public Class fenetre1
 
     Private Sub ZENRETIXSmartNavigatorToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ZENRETIXSmartNavigatorToolStripMenuItem.Click
         Navigateur.Show()
+    End Sub
+
+    Private Sub ZENRETIXReportReaderToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ZENRETIXReportReaderToolStripMenuItem.Click
+        ZENRETIX_ReportReader.Show()
     End Sub
 
     Private Sub ZENRETIXStormCalcToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ZENRETIXStormCalcToolStripMenuItem.Click
