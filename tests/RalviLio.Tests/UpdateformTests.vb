@@ -101,7 +101,7 @@ Public Class UpdateformTests
             Pump(300)
             f.Cancel_Button.PerformClick()
             Assert.True(PumpUntil(Function() f.Label3.Text = "Téléchargement annulé!", 10000))
-            Assert.Equal("Téléchargement de la mise à jour en cours...", f.Titre_maj.Text)
+            Assert.Equal("Une mise à jour est disponible!", f.Titre_maj.Text)
             Assert.Empty(MessageBoxes.Seen)
             f.Cancel_Button.PerformClick()
             Assert.True(f.IsDisposed)
