@@ -172,6 +172,296 @@ Partial Public Class fenetre1
         End If
     End Sub
 
+    'Même modèle qu'actualisation191 pour les autres cartes: chaque bouton actualise la ou les cartes
+    'à côté de lui. Les images se rechargent depuis leur ImageLocation, chacune dans son Try: une image
+    'manquante n'empêche pas les suivantes.
+    Private Sub actualisation1_Click(sender As System.Object, e As System.EventArgs) Handles actualisation1.Click
+        Dim Mystat As Long = 0
+        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
+            WebBrowser1.Refresh()
+
+        Else
+            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
+            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
+            Mode_HL()
+
+        End If
+    End Sub
+
+    Private Sub actualisation2_Click(sender As System.Object, e As System.EventArgs) Handles actualisation2.Click
+        Dim Mystat As Long = 0
+        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
+            WebBrowser2.Refresh()
+
+        Else
+            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
+            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
+            Mode_HL()
+
+        End If
+    End Sub
+
+    Private Sub actualisation3_Click(sender As System.Object, e As System.EventArgs) Handles actualisation3.Click
+        Dim Mystat As Long = 0
+        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
+            Try
+                Webbrowser_image_1.Load()
+            Catch ex As Exception
+            End Try
+            Try
+                Webbrowser_image_2.Load()
+            Catch ex As Exception
+            End Try
+            Try
+                Webbrowser_image_3.Load()
+            Catch ex As Exception
+            End Try
+
+        Else
+            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
+            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
+            Mode_HL()
+
+        End If
+    End Sub
+
+    Private Sub actualisation4_Click(sender As System.Object, e As System.EventArgs) Handles actualisation4.Click
+        Dim Mystat As Long = 0
+        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
+            WebBrowser4.Refresh()
+
+        Else
+            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
+            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
+            Mode_HL()
+
+        End If
+    End Sub
+
+    Private Sub actualisation5_Click(sender As System.Object, e As System.EventArgs) Handles actualisation5.Click
+        Dim Mystat As Long = 0
+        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
+            WebBrowser5.Refresh()
+
+        Else
+            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
+            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
+            Mode_HL()
+
+        End If
+    End Sub
+
+    Private Sub actualisation6_Click(sender As System.Object, e As System.EventArgs) Handles actualisation6.Click
+        Dim Mystat As Long = 0
+        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
+            WebBrowser6.Refresh()
+            WebBrowser61.Refresh()
+            WebBrowser62.Refresh()
+            WebBrowser63.Refresh()
+
+        Else
+            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
+            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
+            Mode_HL()
+
+        End If
+    End Sub
+
+    Private Sub actualisation7_Click(sender As System.Object, e As System.EventArgs) Handles actualisation7.Click
+        Dim Mystat As Long = 0
+        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
+            WebBrowser7.Refresh()
+            WebBrowser71.Refresh()
+            WebBrowser72.Refresh()
+
+        Else
+            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
+            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
+            Mode_HL()
+
+        End If
+    End Sub
+
+    Private Sub actualisation8_Click(sender As System.Object, e As System.EventArgs) Handles actualisation8.Click
+        Dim Mystat As Long = 0
+        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
+            WebBrowser8.Refresh()
+            WebBrowser81.Refresh()
+
+        Else
+            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
+            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
+            Mode_HL()
+
+        End If
+    End Sub
+
+    Private Sub actualisation9_Click(sender As System.Object, e As System.EventArgs) Handles actualisation9.Click
+        Dim Mystat As Long = 0
+        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
+            WebBrowser9.Refresh()
+            WebBrowser91.Refresh()
+
+        Else
+            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
+            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
+            Mode_HL()
+
+        End If
+    End Sub
+
+    Private Sub actualisation10_Click(sender As System.Object, e As System.EventArgs) Handles actualisation10.Click
+        Dim Mystat As Long = 0
+        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
+            WebBrowser10.Refresh()
+            WebBrowser101.Refresh()
+            WebBrowser102.Refresh()
+            WebBrowser103.Refresh()
+
+        Else
+            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
+            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
+            Mode_HL()
+
+        End If
+    End Sub
+
+    Private Sub actualisation11_Click(sender As System.Object, e As System.EventArgs) Handles actualisation11.Click
+        Dim Mystat As Long = 0
+        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
+            WebBrowser11.Refresh()
+            WebBrowser111.Refresh()
+            WebBrowser112.Refresh()
+            WebBrowser113.Refresh()
+            WebBrowser114.Refresh()
+            WebBrowser115.Refresh()
+            WebBrowser116.Refresh()
+            WebBrowser118.Refresh()
+
+        Else
+            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
+            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
+            Mode_HL()
+
+        End If
+    End Sub
+
+    Private Sub actualisation12_Click(sender As System.Object, e As System.EventArgs) Handles actualisation12.Click
+        Dim Mystat As Long = 0
+        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
+            WebBrowser12.Refresh()
+            WebBrowser121.Refresh()
+
+        Else
+            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
+            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
+            Mode_HL()
+
+        End If
+    End Sub
+
+    Private Sub actualisation13_Click(sender As System.Object, e As System.EventArgs) Handles actualisation13.Click
+        Dim Mystat As Long = 0
+        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
+            WebBrowser13.Refresh()
+            WebBrowser131.Refresh()
+
+        Else
+            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
+            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
+            Mode_HL()
+
+        End If
+    End Sub
+
+    Private Sub actualisation15_Click(sender As System.Object, e As System.EventArgs) Handles actualisation15.Click
+        Dim Mystat As Long = 0
+        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
+            WebBrowser15.Refresh()
+
+        Else
+            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
+            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
+            Mode_HL()
+
+        End If
+    End Sub
+
+    Private Sub actualisation16_Click(sender As System.Object, e As System.EventArgs) Handles actualisation16.Click
+        Dim Mystat As Long = 0
+        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
+            WebBrowser16.Refresh()
+
+        Else
+            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
+            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
+            Mode_HL()
+
+        End If
+    End Sub
+
+    Private Sub actualisation18_Click(sender As System.Object, e As System.EventArgs) Handles actualisation18.Click
+        Dim Mystat As Long = 0
+        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
+            WebBrowser18.Refresh()
+
+        Else
+            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
+            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
+            Mode_HL()
+
+        End If
+    End Sub
+
+    Private Sub actualisation19_Click(sender As System.Object, e As System.EventArgs) Handles actualisation19.Click
+        Dim Mystat As Long = 0
+        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
+            WebBrowser19.Refresh()
+
+        Else
+            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
+            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
+            Mode_HL()
+
+        End If
+    End Sub
+
+    Private Sub actualisation32_Click(sender As System.Object, e As System.EventArgs) Handles actualisation32.Click
+        Dim Mystat As Long = 0
+        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
+            Try
+                Webbrowser_image_1.Load()
+            Catch ex As Exception
+            End Try
+
+        Else
+            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
+            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
+            Mode_HL()
+
+        End If
+    End Sub
+
+    Private Sub actualisation33_Click(sender As System.Object, e As System.EventArgs) Handles actualisation33.Click
+        Dim Mystat As Long = 0
+        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
+            Try
+                Webbrowser_image_2.Load()
+            Catch ex As Exception
+            End Try
+            Try
+                Webbrowser_image_3.Load()
+            Catch ex As Exception
+            End Try
+
+        Else
+            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
+            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
+            Mode_HL()
+
+        End If
+    End Sub
+
 
 #End Region
 
@@ -488,6 +778,52 @@ Partial Public Class fenetre1
 
             End If
         End If
+    End Sub
+
+    'Raccourcis de l'accueil: chaque icône ouvre les cartes sur l'onglet que nomme son info-bulle.
+    Private Sub cartes0_Click(sender As System.Object, e As System.EventArgs) Handles cartes0.Click
+        Switch_cartes_Click(sender, e)
+        TabControl1.SelectedIndex = 0 'Bulletin de vigilance
+    End Sub
+
+    Private Sub cartes1_Click(sender As System.Object, e As System.EventArgs) Handles cartes1.Click
+        Switch_cartes_Click(sender, e)
+        TabControl1.SelectedIndex = 1 'Prévisions de phénomènes dangereux
+    End Sub
+
+    Private Sub cartes2_Click(sender As System.Object, e As System.EventArgs) Handles cartes2.Click
+        Switch_cartes_Click(sender, e)
+        TabControl1.SelectedIndex = 3 'Détection de cellules orageuses
+    End Sub
+
+    Private Sub cartes3_Click(sender As System.Object, e As System.EventArgs) Handles cartes3.Click
+        Switch_cartes_Click(sender, e)
+        TabControl1.SelectedIndex = 4 'Radar impacts de foudre
+    End Sub
+
+    Private Sub cartes4_Click(sender As System.Object, e As System.EventArgs) Handles cartes4.Click
+        Switch_cartes_Click(sender, e)
+        TabControl1.SelectedIndex = 5 'Animations radar impacts de foudre
+    End Sub
+
+    Private Sub cartes5_Click(sender As System.Object, e As System.EventArgs) Handles cartes5.Click
+        Switch_cartes_Click(sender, e)
+        TabControl1.SelectedIndex = 6 'Images satellites fixes
+    End Sub
+
+    Private Sub cartes6_Click(sender As System.Object, e As System.EventArgs) Handles cartes6.Click
+        Switch_cartes_Click(sender, e)
+        TabControl1.SelectedIndex = 7 'Images satellites animées
+    End Sub
+
+    Private Sub cartes7_Click(sender As System.Object, e As System.EventArgs) Handles cartes7.Click
+        Switch_cartes_Click(sender, e)
+        TabControl1.SelectedIndex = 8 'Cartes avancées
+    End Sub
+
+    Private Sub cartes8_Click(sender As System.Object, e As System.EventArgs) Handles cartes8.Click
+        Switch_cartes_Click(sender, e)
+        TabControl1.SelectedIndex = 2 'Modéles météorologiques
     End Sub
 
     Private Sub image_facebookshare_Click(sender As System.Object, e As System.EventArgs) Handles image_facebookshare.Click

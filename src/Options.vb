@@ -26,14 +26,14 @@ Partial Public Class Options
         If choix_accueil.Text = "Sélectionner une page..." Then choix_accueil.Text = My.Settings.TabControl1_SelectedIndex
         If choix_accueil.Text = "Bulletin de vigilance" Then choix_accueil.Text = "0"
         If choix_accueil.Text = "Prévisions de phénomènes dangereux" Then choix_accueil.Text = "1"
-        ' Both labels map to 2. The load step writes "Détection de cellules orageuses", so that
-        ' text round-trips to the same index.
-        If choix_accueil.Text = "Détection des foyers orageux" Or choix_accueil.Text = "Détection de cellules orageuses" Then choix_accueil.Text = "2"
-        If choix_accueil.Text = "Radar impacts de foudre" Then choix_accueil.Text = "3"
-        If choix_accueil.Text = "Animations radar impacts de foudre" Then choix_accueil.Text = "4"
-        If choix_accueil.Text = "Images satellites fixes FRANCE/EUROPE" Then choix_accueil.Text = "5"
-        If choix_accueil.Text = "Images satellites animées FRANCE/EUROPE" Then choix_accueil.Text = "6"
-        If choix_accueil.Text = "Cartes avancées" Then choix_accueil.Text = "7"
+        ' The indexes are those of fenetre1's tabs (index 2 is Modèles). The list's label and the
+        ' one the load step writes both map to 3, so that text round-trips to the same index.
+        If choix_accueil.Text = "Détection de foyers orageux" Or choix_accueil.Text = "Détection de cellules orageuses" Then choix_accueil.Text = "3"
+        If choix_accueil.Text = "Radar impacts de foudre" Then choix_accueil.Text = "4"
+        If choix_accueil.Text = "Animations radar impacts de foudre" Then choix_accueil.Text = "5"
+        If choix_accueil.Text = "Images satellites fixes FRANCE/EUROPE" Then choix_accueil.Text = "6"
+        If choix_accueil.Text = "Images satellites animées FRANCE/EUROPE" Then choix_accueil.Text = "7"
+        If choix_accueil.Text = "Cartes avancées" Then choix_accueil.Text = "8"
         ' Any text not matched above is stored unchanged as the home tab value.
         My.Settings.TabControl1_SelectedIndex = choix_accueil.Text
         My.Settings.Save()
@@ -207,16 +207,16 @@ Partial Public Class Options
             RadioButton2.Checked = False
             RadioButton1.Checked = True
         End If
-        ' Index to label, the reverse of the mapping in Enregistrement. Values outside 0 to 7 stay
-        ' as digits.
+        ' Index to label, the reverse of the mapping in Enregistrement. The tabs with no label (2
+        ' Modèles, 9 Comparaison) stay as digits.
         If choix_accueil.Text = "0" Then choix_accueil.Text = "Bulletin de vigilance"
         If choix_accueil.Text = "1" Then choix_accueil.Text = "Prévisions de phénomènes dangereux"
-        If choix_accueil.Text = "2" Then choix_accueil.Text = "Détection de cellules orageuses"
-        If choix_accueil.Text = "3" Then choix_accueil.Text = "Radar impacts de foudre"
-        If choix_accueil.Text = "4" Then choix_accueil.Text = "Animations radar impacts de foudre"
-        If choix_accueil.Text = "5" Then choix_accueil.Text = "Images satellites fixes FRANCE/EUROPE"
-        If choix_accueil.Text = "6" Then choix_accueil.Text = "Images satellites animées FRANCE/EUROPE"
-        If choix_accueil.Text = "7" Then choix_accueil.Text = "Cartes avancées"
+        If choix_accueil.Text = "3" Then choix_accueil.Text = "Détection de cellules orageuses"
+        If choix_accueil.Text = "4" Then choix_accueil.Text = "Radar impacts de foudre"
+        If choix_accueil.Text = "5" Then choix_accueil.Text = "Animations radar impacts de foudre"
+        If choix_accueil.Text = "6" Then choix_accueil.Text = "Images satellites fixes FRANCE/EUROPE"
+        If choix_accueil.Text = "7" Then choix_accueil.Text = "Images satellites animées FRANCE/EUROPE"
+        If choix_accueil.Text = "8" Then choix_accueil.Text = "Cartes avancées"
         ' Themes are matched by exact name. A name that matches none leaves the designer colors in
         ' place. Several themes share the colour 226, 236, 236.
         If My.Settings.ZENRETIX_SM_choix_theme = "Thème pluvieux (Version 4)" Then 'catégorie: classiques

@@ -171,19 +171,41 @@ Partial Public Class fenetre1
             ProgressBar18.Value = Math.Min(ProgressBar18.Maximum, Convert.ToInt32(Math.Floor(ProgressBar18.Maximum * (pos / max))))
         End If
     End Sub
+    Private Sub WebBrowser1_ProgressChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserProgressChangedEventArgs) Handles WebBrowser1.ProgressChanged
+        ProgressBar1.Visible = True
+        Dim pos As Integer = CInt(e.CurrentProgress)
+        Dim max As Integer = CInt(e.MaximumProgress)
+        If pos <= 0 Then
+            ProgressBar1.Value = 0
+            ProgressBar1.Visible = False
+        Else
+            ProgressBar1.Value = Math.Min(ProgressBar1.Maximum, Convert.ToInt32(Math.Floor(ProgressBar1.Maximum * (pos / max))))
+        End If
+    End Sub
+    Private Sub WebBrowser2_ProgressChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserProgressChangedEventArgs) Handles WebBrowser2.ProgressChanged
+        ProgressBar2.Visible = True
+        Dim pos As Integer = CInt(e.CurrentProgress)
+        Dim max As Integer = CInt(e.MaximumProgress)
+        If pos <= 0 Then
+            ProgressBar2.Value = 0
+            ProgressBar2.Visible = False
+        Else
+            ProgressBar2.Value = Math.Min(ProgressBar2.Maximum, Convert.ToInt32(Math.Floor(ProgressBar2.Maximum * (pos / max))))
+        End If
+    End Sub
 
     ''' <summary>
-    ''' Only tabs 1 to 8 record a name. Tab 0 or any higher index leaves the menu text and the
-    ''' stored history unchanged, yet the settings are saved on every click.
+    ''' The indexes are those of the designer's tabs (Fenetre1.Designer.vb). The Modèles, Cartes
+    ''' avancées and Comparaison tabs record no name, yet the settings are saved on every click.
     ''' </summary>
     Private Sub TabControl1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.Click
-        If TabControl1.SelectedIndex = 1 Then
+        If TabControl1.SelectedIndex = 0 Then
             AucuneCarteConsultéeToolStripMenuItem1.Text = "Bulletin de vigilance"
             ' The menu text and the stored last-map history are always set together, so they stay
             ' identical.
             My.Settings.ZENRETIX_SM_historique_carte = AucuneCarteConsultéeToolStripMenuItem1.Text
         End If
-        If TabControl1.SelectedIndex = 2 Then
+        If TabControl1.SelectedIndex = 1 Then
             AucuneCarteConsultéeToolStripMenuItem1.Text = "Prévisions de phénomènes météorologiques dangereux"
             My.Settings.ZENRETIX_SM_historique_carte = AucuneCarteConsultéeToolStripMenuItem1.Text
         End If
@@ -200,18 +222,201 @@ Partial Public Class fenetre1
             My.Settings.ZENRETIX_SM_historique_carte = AucuneCarteConsultéeToolStripMenuItem1.Text
         End If
         If TabControl1.SelectedIndex = 6 Then
-            AucuneCarteConsultéeToolStripMenuItem1.Text = "Image satellite fixe EUROPE"
+            AucuneCarteConsultéeToolStripMenuItem1.Text = "Images satellites fixes FR/EU"
             My.Settings.ZENRETIX_SM_historique_carte = AucuneCarteConsultéeToolStripMenuItem1.Text
         End If
         If TabControl1.SelectedIndex = 7 Then
-            AucuneCarteConsultéeToolStripMenuItem1.Text = "Image satellite fixe FRANCE"
-            My.Settings.ZENRETIX_SM_historique_carte = AucuneCarteConsultéeToolStripMenuItem1.Text
-        End If
-        If TabControl1.SelectedIndex = 8 Then
             AucuneCarteConsultéeToolStripMenuItem1.Text = "Images satellites animées FR/EU"
             My.Settings.ZENRETIX_SM_historique_carte = AucuneCarteConsultéeToolStripMenuItem1.Text
         End If
         My.Settings.Save()
+    End Sub
+    'Dernière carte consultée: le menu déroulant montre le nom enregistré par TabControl1_Click et
+    'rouvre l'onglet qui porte ce nom.
+    Private Sub ToolStripButton_Dernièrecarteconsultée_DropDownOpening(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_Dernièrecarteconsultée.DropDownOpening
+        AucuneCarteConsultéeToolStripMenuItem1.Text = My.Settings.ZENRETIX_SM_historique_carte
+    End Sub
+    Private Sub AucuneCarteConsultéeToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AucuneCarteConsultéeToolStripMenuItem1.Click
+        Switch_cartes_Click(sender, e)
+        Select Case My.Settings.ZENRETIX_SM_historique_carte
+            Case "Bulletin de vigilance" : TabControl1.SelectedIndex = 0
+            Case "Prévisions de phénomènes météorologiques dangereux" : TabControl1.SelectedIndex = 1
+            Case "Détection de cellules orageuses" : TabControl1.SelectedIndex = 3
+            Case "Radar impacts de foudre" : TabControl1.SelectedIndex = 4
+            Case "Animations radar impacts de foudre" : TabControl1.SelectedIndex = 5
+            Case "Images satellites fixes FR/EU" : TabControl1.SelectedIndex = 6
+            Case "Images satellites animées FR/EU" : TabControl1.SelectedIndex = 7
+        End Select
+    End Sub
+
+    Private Sub Revenir_carte_vigilance_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Revenir_carte_vigilance.Click
+        WebBrowser1.Navigate("http://france.meteofrance.com/vigilance/Accueil")
+    End Sub
+
+    'Radiosondages: le nom de la ville choisie va dans radiosondage_nom_ville et son radiosondage dans
+    'WebBrowser16. Les numéros sont les indicatifs OMM des stations (07761 Ajaccio, celui du concepteur).
+    Private Sub Radiosondage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radiosondage_ajaccio.Click, Radiosondage_bordeaux.Click, Radiosondage_brest.Click, Radiosondage_nancy.Click, Radiosondage_nimes.Click, Radiosondage_trappes.Click
+        radiosondage_nom_ville.Text = sender.Text
+        WebBrowser16.Navigate(Adresse_radiosondage())
+    End Sub
+    Private Function Adresse_radiosondage() As String
+        Select Case radiosondage_nom_ville.Text
+            Case "Bordeaux" : Return "http://meteocentre.com/upper/07510.gif"
+            Case "Brest" : Return "http://meteocentre.com/upper/07110.gif"
+            Case "Nancy" : Return "http://meteocentre.com/upper/07180.gif"
+            Case "Nimes" : Return "http://meteocentre.com/upper/07645.gif"
+            Case "Trappes" : Return "http://meteocentre.com/upper/07145.gif"
+            Case Else : Return "http://meteocentre.com/upper/07761.gif"
+        End Select
+    End Function
+
+    Private Sub Analyse_850_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Analyse_850_1.Click
+        WebBrowser18.Navigate("http://meteocentre.com/analyse/local/eur_850_tpw.gif?1216044936")
+        analyse_type.Text = Analyse_850_1.Text
+    End Sub
+
+    'Les boutons Control_* passent d'une vue à l'autre de leurs onglets (animation automatique ou
+    'controlée, visible ou infrarouge) et prennent le nom de la vue qu'ils ouvriront ensuite.
+    Private Sub Control_animation1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Control_animation1.Click
+        Changement_vue(TabControl4, Control_animation1)
+    End Sub
+    Private Sub Control_animation2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Control_animation2.Click
+        Changement_vue(TabControl5, Control_animation2)
+    End Sub
+    Private Sub Control_animation3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Control_animation3.Click
+        Changement_vue(TabControl8, Control_animation3)
+    End Sub
+    Private Sub Control_fixe1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Control_fixe1.Click
+        Changement_vue(TabControl6, Control_fixe1)
+    End Sub
+    Private Sub Changement_vue(ByVal onglets As TabControl, ByVal bouton As Button)
+        If onglets.SelectedIndex = 1 Then onglets.SelectedIndex = 0 Else onglets.SelectedIndex = 1
+        bouton.Text = onglets.TabPages(1 - onglets.SelectedIndex).Text
+    End Sub
+
+    'Comparaison de cartes: chaque choix affiche sa carte; le menu du bulletin de vigilance l'ajoute à
+    'la 1ère ou à la 2nd carte, et "et voir" ouvre l'onglet Comparaison.
+    Private Sub Choix_carte1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Choix_carte1.SelectedIndexChanged
+        Comparaison_cartes_NAVIG1()
+    End Sub
+    Private Sub Choix_carte2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Choix_carte2.SelectedIndexChanged
+        Comparaison_cartes_NAVIG2()
+    End Sub
+    Private Sub ToolStripMenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem8.Click
+        Choix_carte1.Text = "Bulletin de vigilance"
+    End Sub
+    Private Sub ToolStripMenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem9.Click
+        Choix_carte2.Text = "Bulletin de vigilance"
+    End Sub
+    Private Sub ToolStripMenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem10.Click
+        Choix_carte1.Text = "Bulletin de vigilance"
+        TabControl1.SelectedIndex = 9
+    End Sub
+    Private Sub ToolStripMenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem11.Click
+        Choix_carte2.Text = "Bulletin de vigilance"
+        TabControl1.SelectedIndex = 9
+    End Sub
+
+    'Envoi d'une carte par mail: comme Alerter> Envoyer un mail> Depuis la messagerie par défaut, un
+    'lien mailto porte l'adresse de la carte à côté du bouton (celle de l'onglet affiché quand le
+    'bouton sert plusieurs cartes) vers la messagerie par défaut. Sans messagerie, un message le dit.
+    Private Sub Envoi_carte_mail(ByVal adresse As String)
+        Dim myProcess2 As New Process
+        myProcess2.StartInfo.FileName = "mailto:?subject=" & Uri.EscapeDataString("Carte météorologique") & "&body=" & Uri.EscapeDataString(adresse)
+        myProcess2.StartInfo.Verb = "Open"
+        myProcess2.StartInfo.CreateNoWindow = True
+        Try
+            myProcess2.Start()
+        Catch ex As Exception
+            MsgBox("Aucune messagerie par défaut n'a pu être ouverte pour envoyer cette carte." & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "Impossible d'envoyer la carte par mail")
+        End Try
+    End Sub
+    Private Sub Button_mail1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_mail1.Click
+        Envoi_carte_mail("http://france.meteofrance.com/vigilance/Accueil")
+    End Sub
+    Private Sub Button_mail2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_mail2.Click
+        Envoi_carte_mail("http://meteoalerte.com/france/france.gif?1243239615")
+    End Sub
+    Private Sub Button_mail3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_mail3.Click
+        If TabControl3.SelectedIndex = 0 Then Button_mail32_Click(sender, e) Else Button_mail33_Click(sender, e)
+    End Sub
+    Private Sub Button_mail4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_mail4.Click
+        Envoi_carte_mail("http://www.meteorologic.net/map/radar/10orage_petit.gif")
+    End Sub
+    Private Sub Button_mail5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_mail5.Click
+        Envoi_carte_mail("http://www.meteorage.fr/euclid/euclid_last_lightnings.gif")
+    End Sub
+    Private Sub Button_mail6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_mail6.Click
+        Envoi_carte_mail({"http://meteocentre.com/lightning/foudrefr_zeus.gif", "http://www.cartes-meteo.example/commons_allversions/cartes/fixes/foudre/fixe_impacts_eu.html", "http://www.cartes-meteo.example//commons_allversions/cartes/fixes/foudre/fixe_impacts_eu_blitz.html", "http://cirrus.meteo.noa.gr/forecast/lightning.gif"}(TabControl12.SelectedIndex))
+    End Sub
+    Private Sub Button_mail7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_mail7.Click
+        Envoi_carte_mail({"http://meteocentre.com/lightning/eurfr_freq_zeus.gif", "http://www.cartes-meteo.example/commons_allversions/cartes/fixes/foudre/tableau_impacts_fr.html", "http://www.cartes-meteo.example/commons_allversions/cartes/fixes/foudre/spectrumscope_impacts_fr.html"}(TabControl13.SelectedIndex))
+    End Sub
+    Private Sub Button_mail8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_mail8.Click
+        Envoi_carte_mail({"http://meteocentre.com/lightning/eurfr_zeus_anim.gif", "http://meteocentre.com/animate.php?lang=fr&zero=1&satdir=/lightning/fr_anim/&satname=foudrefr_zeus&satext=gif&num=48&src=48&title="}(TabControl4.SelectedIndex))
+    End Sub
+    Private Sub Button_mail9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_mail9.Click
+        Envoi_carte_mail({"http://meteocentre.com/lightning/eur_zeus_anim.gif", "http://meteocentre.com/animate.php?lang=fr&zero=1&satdir=/lightning/eur_anim/&satname=eur_zeus&satext=gif&num=48&src=48&title="}(TabControl5.SelectedIndex))
+    End Sub
+    Private Sub Button_mail10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_mail10.Click
+        Envoi_carte_mail({"http://www.sat24.com/image.ashx?country=fr&type=last&time=&sat=vis", "http://www.sat24.com/image.ashx?country=fr&type=last&time=&sat=ir", "http://www.dfd.dlr.de/ftp/put/wetterbilder/France/image1.jpg", "http://oiswww.eumetsat.org/IPPS/html/latestImages/EUMETSAT_MSG_RGB-12-12-9i-segment6.jpg"}(TabControl6.SelectedIndex))
+    End Sub
+    Private Sub Button_mail11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_mail11.Click
+        Envoi_carte_mail({"http://www.sat24.com/image.ashx?country=eu&type=last&time=&sat=vis", "http://www.sat24.com/image.ashx?country=eu&type=last&time=&sat=ir", "http://www.sat24.com/images.php?country=eu&sat=ir&type=large&rnd=", "http://oiswww.eumetsat.org/IPPS/html/latestImages/EUMETSAT_MSG_RGB-naturalcolor-westernEurope.jpg", "http://oiswww.eumetsat.org/IPPS/html/latestImages/EUMETSAT_MSG_RGB-airmass-westernEurope.jpg", "http://oiswww.eumetsat.org/IPPS/html/latestImages/EUMETSAT_MSG_RGB-Microphysics-westernEurope.jpg", "http://oiswww.eumetsat.org/IPPS/html/latestImages/EUMETSAT_MSG_RGB-fog-n-westernEurope.jpg", "http://oiswww.eumetsat.org/IPPS/html/latestImages/EUMETSAT_MSG_MPE-westernEurope.jpg"}(TabControl7.SelectedIndex))
+    End Sub
+    Private Sub Button_mail12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_mail12.Click
+        Envoi_carte_mail({"http://www.cartes-satellite.example/commons_allversions/cartes/animations_satellites/anim_sat_fr_vis.html", "http://www.cartes-satellite.example/commons_allversions/cartes/animations_satellites/anim_sat_fr_ir.html"}(TabControl10.SelectedIndex))
+    End Sub
+    Private Sub Button_mail13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_mail13.Click
+        Envoi_carte_mail({"http://www.cartes-satellite.example/commons_allversions/cartes/animations_satellites/anim_sat_eu_vis.html", "http://www.cartes-satellite.example/commons_allversions/cartes/animations_satellites/anim_sat_eu_ir.html"}(TabControl8.SelectedIndex))
+    End Sub
+    Private Sub Button_mail14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_mail14.Click
+        Envoi_carte_mail("http://meteocentre.com/analyse/local/fr.gif?1235423366")
+    End Sub
+    Private Sub Button_mail15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_mail15.Click
+        Envoi_carte_mail(Adresse_radiosondage())
+    End Sub
+    Private Sub Button_mail16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_mail16.Click
+        Envoi_carte_mail("http://meteocentre.com/analyse/local/eur_850_tpw.gif?1216044936")
+    End Sub
+    Private Sub Button_mail18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_mail18.Click
+        Envoi_carte_mail("http://www.meteorologic.net/map/radar/10_petit.gif")
+    End Sub
+    Private Sub Button_mail32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_mail32.Click
+        Envoi_carte_mail(Webbrowser_image_1.ImageLocation)
+    End Sub
+    Private Sub Button_mail33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_mail33.Click
+        Envoi_carte_mail(Webbrowser_image_2.ImageLocation & vbCrLf & Webbrowser_image_3.ImageLocation)
+    End Sub
+    Private Sub Button_mail181_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_mail181.Click
+        Envoi_carte_mail("http://www.meteox.fr/images.aspx?jaar=-3&voor=&soort=loop1uur")
+    End Sub
+    Private Sub Button_mail301_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_mail301.Click
+        Envoi_carte_mail("http://www.keraunos.org/animation-wrf-24-km-thompson-index.htm")
+    End Sub
+    Private Sub Button_mail401_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_mail401.Click
+        Envoi_carte_mail("http://www.keraunos.org/animation-wrf-24-km-mucape-muli.htm")
+    End Sub
+    Private Sub Button_mail501_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_mail501.Click
+        Envoi_carte_mail("http://www.keraunos.org/animation-wrf-24-km-precipitations-3h.htm")
+    End Sub
+    Private Sub Button_mail601_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_mail601.Click
+        Envoi_carte_mail("http://www.keraunos.org/animation-wrf-24-km-cisaillements-0-6-km.htm")
+    End Sub
+    Private Sub Button_mail701_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_mail701.Click
+        Envoi_carte_mail("http://www.keraunos.org/animation-wrf-24-km-rafales.htm")
+    End Sub
+    Private Sub Button_mail801_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_mail801.Click
+        Envoi_carte_mail("http://www.keraunos.org/animation-wrf-24-km-vent-10-m.htm")
+    End Sub
+    Private Sub Button_mail901_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_mail901.Click
+        Envoi_carte_mail("http://www.keraunos.org/animation-wrf-24-km-pression-mer.htm")
+    End Sub
+    Private Sub Button_mail1001_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_mail1001.Click
+        Envoi_carte_mail("http://www.keraunos.org/animation-wrf-24-km-temperature-2-m.htm")
+    End Sub
+    Private Sub ToolStripButton_Alerterparmail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_Alerterparmail.Click
+        DepuisLaMessagerieParDéfautToolStripMenuItem1.PerformClick()
     End Sub
     Private Sub Voir_grand_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Voir_grand.Click
         ' Values 1 and 2 both restore the normal size and reset taille to 0; any other value
