@@ -321,12 +321,8 @@ Partial Public Class fenetre1
     'lien mailto porte l'adresse de la carte à côté du bouton (celle de l'onglet affiché quand le
     'bouton sert plusieurs cartes) vers la messagerie par défaut. Sans messagerie, un message le dit.
     Private Sub Envoi_carte_mail(ByVal adresse As String)
-        Dim myProcess2 As New Process
-        myProcess2.StartInfo.FileName = "mailto:?subject=" & Uri.EscapeDataString("Carte météorologique") & "&body=" & Uri.EscapeDataString(adresse)
-        myProcess2.StartInfo.Verb = "Open"
-        myProcess2.StartInfo.CreateNoWindow = True
         Try
-            myProcess2.Start()
+            Lancement_programme("mailto:?subject=" & Uri.EscapeDataString("Carte météorologique") & "&body=" & Uri.EscapeDataString(adresse), "")
         Catch ex As Exception
             MsgBox("Aucune messagerie par défaut n'a pu être ouverte pour envoyer cette carte." & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "Impossible d'envoyer la carte par mail")
         End Try
