@@ -8,7 +8,7 @@ Imports System.Net.Sockets
 Imports System.Text
 Imports System.Threading
 
-Public Class Server
+Partial Public Class Server
     Private ReadOnly _root As String
     Private _listener As TcpListener
 
@@ -17,6 +17,7 @@ Public Class Server
 
     Public Sub New(root As String)
         _root = root
+        AjouterServices(root)
     End Sub
 
     Public ReadOnly Property Port As Integer
