@@ -1717,7 +1717,7 @@ ignorer:
             'Obtenir Température_Basse
             bassStart = weather_data.IndexOf(BALISE_TEMP_BASSE_START)
             bassEnd = weather_data.IndexOf(BALISE_TEMP_BASSE_STOP)
-            bas = weather_data.Substring(bassStart + 37, bassEnd - bassStart - 37).Trim()
+            bas = weather_data.Substring(bassStart + 36, bassEnd - bassStart - 36).Trim()
             fenetre1.température_basse.Text = bas
 
         Catch ex As Exception
