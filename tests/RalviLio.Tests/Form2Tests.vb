@@ -19,4 +19,102 @@ Public Class Form2Tests
         End Try
     End Sub
 
+    ''' <summary>Form2 as the program starts it, in a city of the stand-in's station table.</summary>
+    Private Function Loader(filesBesideProgram As Boolean) As RalviLio.Form2
+        Settings.ZENRETIX_SM_Nom_Ville = "Châlons en Champagne"
+        Settings.ZENRETIX_SM_Lien_Ville = Settings.ZENRETIX_SM_Lien_module_météo_HTML & "6466"
+        Settings.ZENRETIX_SM_Lien_Ville_Xml = Settings.ZENRETIX_SM_Lien_module_météo_XML & "6466"
+        Dim f = Forms.Form2
+        ' The test host is not the program's folder: the two WindowsAPICodePack files that stand
+        ' beside the program are not beside it, so Form1_Load is told what it would find there.
+        If filesBesideProgram Then f.fichiers_système_verif1 = "1" : f.fichiers_système_verif2 = "1"
+        Return f
+    End Function
+
+    ''' <summary>Runs the chain from Form2's start on a stand-in of its own until the form asked shows.</summary>
+    Private Function Routes_to(target As Func(Of Form), filesBesideProgram As Boolean) As Boolean
+        Dim web = StartWeb()
+        Try
+            MessageBoxes.Start()
+            Loader(filesBesideProgram).Show()
+            Return PumpUntil(Function() target().Visible, 15000)
+        Finally
+            web.Stop()
+        End Try
+    End Function
+
+    <Fact>
+    Public Sub Chain_opens_Bienvenue_on_a_first_start_fenetre1_without_a_key_and_Licence_for_a_refused_key()
+        FreshProfile()
+        Assert.True(Routes_to(Function() Forms.Bienvenue, False))
+        Assert.False(Forms.fenetre1.Visible)
+
+        ' A finished first start with no key: the main window, with the station's weather.
+        FreshProfile()
+        Settings.ZENRETIX_SM_1er_demarrage = False
+        Assert.True(Routes_to(Function() Forms.fenetre1, True))
+        Assert.Equal({"14°C", "Ensoleillé"}, {Forms.fenetre1.Temperature_texte.Text, Forms.fenetre1.Conditions_actuelles.Text})
+        Assert.False(Settings.ZENRETIX_SM_Clé_activation)
+
+        ' A key activated before (licence.smla as the activation writes it) that the key list no
+        ' longer holds: locked behind Licence.
+        FreshProfile()
+        Settings.ZENRETIX_SM_1er_demarrage = False
+        Settings.ZENRETIX_SM_Clé_activation = True
+        File.WriteAllLines(Path.Combine(AppDataBase(), "licence.smla"), {"True", "ABCD-EFGH-1234", "", "", "", "", ""})
+        Assert.True(Routes_to(Function() Forms.Licence, True))
+        Assert.Contains("clé produit qui est utilisée est invalide", Forms.Licence.explications.Text)
+        Assert.False(Forms.fenetre1.Visible)
+        Assert.True(Settings.ZENRETIX_SM_Clé_produit_fausse)
+        Assert.False(Settings.ZENRETIX_SM_Clé_activation)
+    End Sub
+
+    <Fact>
+    Public Sub Weather_of_the_station_asked_fills_fenetre1_and_an_unknown_station_shows_unavailable()
+        FreshProfile()
+        Dim web = StartWeb()
+        Dim f = Loader(True)
+        f.Lancement_infos.Enabled = False
+        f.Show()
+        Try
+            Raise(f, "Lancement_musique_Tick")
+            f.Chargement_application.Enabled = False
+            Dim w = Forms.fenetre1
+            Assert.Equal({"14°C", "12°C", "58%", "Ensoleillé"}, {w.Temperature_texte.Text, w.température_resentie_résultat.Text, w.humidité_resultat.Text, w.Conditions_actuelles.Text})
+            Assert.Equal({"Averses", "9°C / 14°C", "7 mm"}, {w.texte_f1.Text, w.temp_f1.Text, w.precip_f1.Text})
+            Assert.Equal({"1021 hPa", "20 km/h", "S", "07:39", "17°C", "7°C"}, {w.pression_resultat.Text, w.vent_vitesse_resultat.Text, w.vent_direction_resultat.Text, w.levée_texte.Text, w.température_haute.Text, w.température_basse.Text})
+
+            Settings.ZENRETIX_SM_Lien_Ville = Settings.ZENRETIX_SM_Lien_module_météo_HTML & "FRXX9999"
+            Settings.ZENRETIX_SM_Lien_Ville_Xml = Settings.ZENRETIX_SM_Lien_module_météo_XML & "FRXX9999"
+            Raise(f, "Lancement_musique_Tick")
+            f.Chargement_application.Enabled = False
+            Assert.Equal({"Indisponible", "ND", "ND"}, {w.Conditions_actuelles.Text, w.Temperature_texte.Text, w.température_basse.Text})
+        Finally
+            f.Close()
+            web.Stop()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Licence_activation_asks_the_key_list_and_refuses_any_key_it_does_not_list()
+        FreshProfile()
+        Dim web = StartWeb()
+        MessageBoxes.Start()
+        Dim f = Forms.Licence
+        f.Show()
+        Try
+            For Each key In {"", "ABCD-EFGH-1234"}
+                f.clé_produit.Text = key
+                f.Button_activation.PerformClick()
+                Assert.Contains("La clé produit saisie est invalide", MessageBoxes.Seen.Last())
+            Next
+            Assert.False(Settings.ZENRETIX_SM_Clé_activation)
+            Assert.False(File.Exists(Path.Combine(AppDataBase(), "licence.smla")))
+            Assert.True(f.Visible)
+        Finally
+            f.Close()
+            web.Stop()
+        End Try
+    End Sub
+
 End Class
