@@ -73,7 +73,7 @@ Public Class Form2Tests
     Public Sub Weather_of_the_station_asked_fills_fenetre1_and_an_unknown_station_shows_unavailable()
         FreshProfile()
         Dim web = StartWeb()
-        Dim f = Loader(True)
+        Dim f = Loader(False)
         f.Lancement_infos.Enabled = False
         f.Show()
         Try
@@ -89,6 +89,30 @@ Public Class Form2Tests
             Raise(f, "Lancement_musique_Tick")
             f.Chargement_application.Enabled = False
             Assert.Equal({"Indisponible", "ND", "ND"}, {w.Conditions_actuelles.Text, w.Temperature_texte.Text, w.température_basse.Text})
+        Finally
+            f.Close()
+            web.Stop()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub First_start_after_an_update_reads_the_preferences_of_settings_sms()
+        FreshProfile()
+        Dim web = StartWeb()
+        MessageBoxes.Start()
+        ' The user's settings.sms as the program's template (what Bienvenue and Updateform copy), in another city.
+        Dim sms = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Ressources", "Sauvegarde", "settings.sms"))
+        File.WriteAllText(Path.Combine(AppDataBase(), "settings.sms"), sms.Replace("FRXX0016", "FRXX0052").Replace("Bordeaux", "Lille"))
+        Dim f = Forms.Form2
+        f.Lancement_infos.Enabled = False
+        f.Show()
+        Try
+            Raise(f, "Chargement_paramètres_utilisateur_Tick")
+            f.Lancement_musique.Enabled = False
+            Assert.Equal("Oui", Settings.ZENRETIX_SM_Présence_fichier_settings)
+            Assert.Equal("Lille", Settings.ZENRETIX_SM_Nom_Ville)
+            Assert.EndsWith("wc:FRXX0052", Settings.ZENRETIX_SM_Lien_Ville_Xml)
+            Assert.Empty(MessageBoxes.Seen)
         Finally
             f.Close()
             web.Stop()
