@@ -181,7 +181,7 @@ Partial Public Class fenetre1
     ''' The menu entry and the tray double-click both go through infobulles_clic, so the two stay in
     ''' step.
     ''' </summary>
-    Private Sub AfficherLesDerniéresInformationsDisponiblesToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AfficherLesDerniéresInformationsDisponiblesToolStripMenuItem.Click
+    Private Sub AfficherLesDerniéresInformationsDisponiblesToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AfficherLesDerniéresInformationsDisponiblesToolStripMenuItem.Click, ToolStripMenuItem_messages.Click
         infobulles_clic()
     End Sub
 
@@ -302,7 +302,7 @@ Partial Public Class fenetre1
         Return Uri.TryCreate(adresse.Trim(), UriKind.Absolute, lien) AndAlso (lien.Scheme = Uri.UriSchemeHttp OrElse lien.Scheme = Uri.UriSchemeHttps)
     End Function
 
-    Private Sub PictureBox5_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub PictureBox5_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox5.Click
         If My.Settings.ZENRETIX_SM_Utilisation_de_SmartNavigator = True Then
             Navigateur.Show()
         Else
@@ -352,7 +352,7 @@ Partial Public Class fenetre1
     End Sub
 
 
-    Private Sub Actualites_Click(sender As System.Object, e As System.EventArgs) Handles Actualites.Click
+    Private Sub Actualites_Click(sender As System.Object, e As System.EventArgs) Handles Actualites.Click, actu_enligne.Click
         Dim lien As Uri = Nothing
         ' Same validation as PictureBox24_Click. An unusable address from the news page means the
         ' click is ignored.
@@ -490,7 +490,7 @@ Partial Public Class fenetre1
         End If
     End Sub
 
-    Private Sub image_facebookshare_Click(sender As System.Object, e As System.EventArgs) Handles image_facebookshare.Click
+    Private Sub image_facebookshare_Click(sender As System.Object, e As System.EventArgs) Handles image_facebookshare.Click, PartagerLaMétéoDeVotreVilleSurFacebookToolStripMenuItem.Click
         If My.Settings.ZENRETIX_SM_Utilisation_de_SmartNavigator = True Then
             Navigateur.Show()
             Navigateur.WebBrowser1.Navigate("http://www.facebook.com/sharer.php?u=" & My.Settings.ZENRETIX_SM_Lien_Ville)
