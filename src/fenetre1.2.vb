@@ -356,17 +356,8 @@ Partial Public Class fenetre1
             Navigateur.Show()
             Navigateur.WebBrowser1.Navigate(lien)
         Else
-            Dim myProcess2 As New Process
-            myProcess2.StartInfo.FileName = lien
-            myProcess2.StartInfo.Verb = "Open"
-            myProcess2.StartInfo.CreateNoWindow = True
-            myProcess2.Start()
+            Lancement_programme(lien, "")
         End If
-    End Sub
-
-    'Ouvre un nouveau message de la messagerie par défaut
-    Private Sub Envoi_par_mail(ByVal sujet As String, ByVal texte As String)
-        Process.Start("mailto:?subject=" & Uri.EscapeDataString(sujet) & "&body=" & Uri.EscapeDataString(texte))
     End Sub
 
     Private Sub VoirLaMétéoDeVotreVilleEnLigneMSNToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles VoirLaMétéoDeVotreVilleEnLigneMSNToolStripMenuItem.Click
@@ -386,7 +377,7 @@ Partial Public Class fenetre1
     Private Sub EnvoyerLarticleParMailToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles EnvoyerLarticleParMailToolStripMenuItem.Click
         Dim lien As Uri = Nothing
         If Not LienWebValide(GetHTMLPage("http://www.meteo-editions.example/commons_allversions/actualites/liens_actualites_meteo.htm"), lien) Then Return
-        Envoi_par_mail("Actualité météorologique", Actualites.Text & vbCrLf & vbCrLf & lien.AbsoluteUri)
+        Lancement_programme("mailto:?subject=" & Uri.EscapeDataString("Actualité météorologique") & "&body=" & Uri.EscapeDataString(Actualites.Text & vbCrLf & vbCrLf & lien.AbsoluteUri), "")
     End Sub
 
     Private Sub PartagerCetteAlerteSurFacebookToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles PartagerCetteAlerteSurFacebookToolStripMenuItem.Click
@@ -394,7 +385,7 @@ Partial Public Class fenetre1
     End Sub
 
     Private Sub EnvoyerCetteAlerteParMailToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles EnvoyerCetteAlerteParMailToolStripMenuItem.Click
-        Envoi_par_mail("Alerte météorologique", dernier_avis_alerte.Text)
+        Lancement_programme(Mail_alerte(), "")
     End Sub
 
     Private Sub ToolStripMenuItem12_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem12.Click
@@ -402,7 +393,7 @@ Partial Public Class fenetre1
     End Sub
 
     Private Sub ToolStripMenuItem13_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem13.Click
-        Envoi_par_mail("Alerte météorologique en cours", text_alerte_en_cours.Text)
+        Lancement_programme("mailto:?subject=" & Uri.EscapeDataString("Alerte météorologique en cours") & "&body=" & Uri.EscapeDataString(text_alerte_en_cours.Text), "")
     End Sub
 
     'Détails de l'alerte en cours
