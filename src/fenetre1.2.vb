@@ -38,6 +38,8 @@ Partial Public Class fenetre1
 
         'Préférences de l'utilisateur (celles qu'Options applique en direct)
         TabControl1.SelectedIndex = My.Settings.TabControl1_SelectedIndex
+        temps_début_actualisation.Interval = My.Settings.Interval_Timer
+        temps_début_actualisation.Enabled = My.Settings.Timer2_Enabled
         If My.Settings.ZENRETIX_SM_Comparaison_cartes = True Then
             Choix_carte1.Text = My.Settings.ZENRETIX_SM_Comparaison_choix_cartes1
             Choix_carte2.Text = My.Settings.ZENRETIX_SM_Comparaison_choix_cartes2
@@ -68,17 +70,11 @@ Partial Public Class fenetre1
         'Zone de notification
         NotifyIcon1.ContextMenuStrip = ContextMenu1
 
-        'Ce que le chargement (Form2) laisse à la fenêtre: la direction du vent, l'icône des cartes,
-        'les actualités, le "saviez-vous" et le dernier avis d'alerte (Retour_en_ligne), ou le mode hors-ligne
+        'Ce que le chargement (Form2) laisse à la fenêtre: la direction du vent, l'icône des cartes et,
+        'sans connexion, le mode hors-ligne
         Exécuter_module_météo_direction_vent()
         Icônes_météo_cartes()
-        If My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True Then
-            Mode_HL()
-        Else
-            Retour_en_ligne()
-        End If
-        temps_début_actualisation.Interval = My.Settings.Interval_Timer
-        temps_début_actualisation.Enabled = My.Settings.Timer2_Enabled And My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = False
+        If My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True Then Mode_HL()
 
         Vérification_licence_produit.Start()
         Ramasse_miettes.Start()
