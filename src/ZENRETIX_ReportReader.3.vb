@@ -218,12 +218,12 @@ Partial Public Class ZENRETIX_ReportReader
     'Outils rapides
 
     'Enregistrement (Toolbar) du rapport meteo
-    Private Sub EnregistrerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnregistrerToolStripMenuItem.Click
+    Private Sub EnregistrerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnregistrerToolStripMenuItem.Click, EnregistrerToolStripButton1.Click
         enregistrement_direct()
     End Sub
     'Fin de l'enregistrement (Toolbar) du rapport météo
     'Insertion de la date et l'heure du système (Rapport météo)
-    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
+    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click, InsérerDateEtHeureToolStripMenuItem1.Click
         Dim d As Date = Date.Today
         Dim h As Date = TimeOfDay
         ' "D" and "t" follow the current culture, so the inserted text changes with regional
@@ -232,12 +232,12 @@ Partial Public Class ZENRETIX_ReportReader
     End Sub
     'Fin de l'insertion de la date et l'heure du système
     'Aperçu avant impression (Toolbar)
-    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
+    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click, AperçuAvantImpressionToolStripMenuItem.Click
         PrintPreviewDialog1.ShowDialog()
     End Sub
     'Fin de l'aperçu avant impression
     'Impression du document
-    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
+    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click, ImprimerLeRapportÉcritToolStripMenuItem.Click
         ' Ouvre la fenêtre de dialogue imprimer
         If PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             PrintDocument1.Print()
@@ -554,7 +554,7 @@ Partial Public Class ZENRETIX_ReportReader
         Aide.choix_problème.Text = "Problèmes avec ZENRETIX ReportReader"
     End Sub
 
-    Private Sub ToolStripButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton11.Click
+    Private Sub ToolStripButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton11.Click, CollerToolStripButton1.Click, CollerToolStripMenuItem.Click
         ' The action goes to whichever report box has focus. When neither has focus, nothing
         ' happens.
         If RichTextBox1.Focused = True Then
@@ -563,7 +563,7 @@ Partial Public Class ZENRETIX_ReportReader
             RichTextBox_chasse.Paste()
         End If
     End Sub
-    Private Sub ToolStripButton12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton12.Click
+    Private Sub ToolStripButton12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton12.Click, CouperToolStripButton1.Click, CouperToolStripMenuItem1.Click
         If RichTextBox1.Focused = True Then
             RichTextBox1.Cut()
         ElseIf RichTextBox_chasse.Focused = True Then
@@ -571,7 +571,7 @@ Partial Public Class ZENRETIX_ReportReader
         End If
     End Sub
 
-    Private Sub ToolStripButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton10.Click
+    Private Sub ToolStripButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton10.Click, CopierToolStripButton1.Click, CopierToolStripMenuItem1.Click
         If RichTextBox1.Focused = True Then
             RichTextBox1.Copy()
         ElseIf RichTextBox_chasse.Focused = True Then

@@ -88,7 +88,7 @@ Partial Public Class ZENRETIX_ReportReader
         End If
     End Sub
 
-    Private Sub ToolStripButton16_Click(sender As Object, e As EventArgs) Handles ToolStripButton16.Click
+    Private Sub ToolStripButton16_Click(sender As Object, e As EventArgs) Handles ToolStripButton16.Click, PoliceToolStripMenuItem.Click
         ' Tab 0 edits RichTextBox1 and tab 1 edits RichTextBox_chasse; any other index does
         ' nothing.
         If TabControl2.SelectedIndex = 0 Then
@@ -263,7 +263,7 @@ Partial Public Class ZENRETIX_ReportReader
         Commentaires_client.nomprog.Text = "ZENRETIX ReportReader"
     End Sub
 
-    Private Sub ToolStripButton31_Click(sender As Object, e As EventArgs) Handles ToolStripButton31.Click
+    Private Sub ToolStripButton31_Click(sender As Object, e As EventArgs) Handles ToolStripButton31.Click, OuvrirToolStripButton1.Click, OuvrirToolStripMenuItem1.Click
         ouverture_document()
     End Sub
 
@@ -276,7 +276,7 @@ Partial Public Class ZENRETIX_ReportReader
         End If
     End Sub
 
-    Private Sub ToolStripButton33_Click(sender As Object, e As EventArgs) Handles ToolStripButton33.Click
+    Private Sub ToolStripButton33_Click(sender As Object, e As EventArgs) Handles ToolStripButton33.Click, EnregistrerSousToolStripMenuItem1.Click
         ' The autosave timer is stopped so it cannot run while the file is being written, and it
         ' is started again at the end.
         Sauvegarde_automatique.Stop()
