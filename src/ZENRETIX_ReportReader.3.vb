@@ -153,7 +153,7 @@ Partial Public Class ZENRETIX_ReportReader
         Else
             ' The count is built from calc1 and calc2, which are set above only for the reports
             ' found modified.
-            My.Settings.ZENRETIX_RR_Nombre_de_modification = calc1 + calc2
+            My.Settings.ZENRETIX_RR_Nombre_de_modification = CInt(calc1) + CInt(calc2)
             ' ShowDialog waits for the answer, so autorisation_fermeture is read as the user left
             ' it. A zero cancels the close, and any other value lets the form close.
             ZENRETIX_ReportReader_confirmation.ShowDialog()

@@ -81,7 +81,7 @@ Public Class ReportReaderTests
         Dialogues.Réponses.Enqueue(Sub(f) CType(f, RalviLio.ZENRETIX_ReportReader_confirmation).Cancel_Button.PerformClick())
         rr.Close()
         Assert.False(rr.IsDisposed)
-        Assert.Contains("(Châlons.smmr)", Forms.ZENRETIX_ReportReader_confirmation.question.Text)
+        Assert.Contains(" 1 rapport(s) (Châlons.smmr)", Forms.ZENRETIX_ReportReader_confirmation.question.Text)
 
         Dialogues.Réponses.Enqueue(Sub(f) CType(f, RalviLio.ZENRETIX_ReportReader_confirmation).Enregistrer_Button.PerformClick())
         rr.Close()
