@@ -93,10 +93,10 @@ Partial Public Class fenetre1
 
         'Musique d'arrêt
         If My.Settings.ZENRETIX_SM_Autorisation_audio_play = True Then
-            If My.Settings.ZENRETIX_SM_choix_logoff = "Arrêt par défaut (Versions 4/5)" Then My.Computer.Audio.Play(My.Resources.Logoff2, AudioPlayMode.WaitToComplete)
-            If My.Settings.ZENRETIX_SM_choix_logoff = "Arrêt musical (Version 3)" Then My.Computer.Audio.Play(My.Resources.logoff, AudioPlayMode.WaitToComplete)
-            If My.Settings.ZENRETIX_SM_choix_logoff = "Arrêt Cloud" Then My.Computer.Audio.Play(My.Resources.Logoff_vocal, AudioPlayMode.WaitToComplete)
-            If My.Settings.ZENRETIX_SM_choix_logoff = "Arrêt futuriste" Then My.Computer.Audio.Play(My.Resources.Logoff_cloud, AudioPlayMode.WaitToComplete)
+            If My.Settings.ZENRETIX_SM_choix_logoff = "Arrêt par défaut (Versions 4/5)" Then My.Computer.Audio.Play(My.Resources.Logoff2, AudioPlayMode.Background)
+            If My.Settings.ZENRETIX_SM_choix_logoff = "Arrêt musical (Version 3)" Then My.Computer.Audio.Play(My.Resources.logoff, AudioPlayMode.Background)
+            If My.Settings.ZENRETIX_SM_choix_logoff = "Arrêt Cloud" Then My.Computer.Audio.Play(My.Resources.Logoff_vocal, AudioPlayMode.Background)
+            If My.Settings.ZENRETIX_SM_choix_logoff = "Arrêt futuriste" Then My.Computer.Audio.Play(My.Resources.Logoff_cloud, AudioPlayMode.Background)
         End If
 
         'Arrêt correct

@@ -32,6 +32,8 @@ Partial Public Class fenetre1
                 ' before this function returns.
                 Application.DoEvents()
             Loop Until sLine Is Nothing
+            ' Closing the reader closes the response and gives its connection back.
+            objReader.Close()
             GetHTMLPage = strResponse
 
         Catch

@@ -699,6 +699,10 @@ Partial Public Class fenetre1
             Else
                 My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
             End If
+        Finally
+            ' Closing the reader gives its connection back; a reader left open holds one of the
+            ' host's connections, and the next refresh then waits for it until its timeout.
+            reader.Close()
         End Try
         Return result
     End Function

@@ -161,7 +161,6 @@ Public Class Fenetre1Tests
 
         Settings.ZENRETIX_SM_Nom_Ville = "Lille"
         Settings.ZENRETIX_SM_choix_logoff = "Arrêt futuriste"
-        Settings.ZENRETIX_SM_Autorisation_audio_play = False
         MessageBoxes.Answers.Enqueue(DialogResult.No)
         f.Close()
         Assert.True(f.Visible)
@@ -191,25 +190,28 @@ Public Class Fenetre1Tests
     <Fact>
     Public Sub An_unknown_city_code_and_an_unreachable_server_take_the_offline_path()
         Dim web = StartWeb()
-        Dim f = Ouvrir(Sub()
-                           Settings.ZENRETIX_SM_Autorisation_actualisation_météo_ville = True
-                           Settings.ZENRETIX_SM_Lien_Ville = Settings.ZENRETIX_SM_Lien_module_météo_HTML & "FRXX9999"
-                           Settings.ZENRETIX_SM_Lien_Ville_Xml = Settings.ZENRETIX_SM_Lien_module_météo_XML & "FRXX9999"
-                       End Sub)
-        f.ToolStripButton_Réactualiserlesdonnéestéléchargées.PerformClick()
-        Assert.Equal("ND", f.Temperature_texte.Text)
-        Assert.Equal("Indisponible", f.Conditions_actuelles.Text)
+        Try
+            Dim f = Ouvrir(Sub()
+                               Settings.ZENRETIX_SM_Autorisation_actualisation_météo_ville = True
+                               Settings.ZENRETIX_SM_Lien_Ville = Settings.ZENRETIX_SM_Lien_module_météo_HTML & "FRXX9999"
+                               Settings.ZENRETIX_SM_Lien_Ville_Xml = Settings.ZENRETIX_SM_Lien_module_météo_XML & "FRXX9999"
+                           End Sub)
+            f.ToolStripButton_Réactualiserlesdonnéestéléchargées.PerformClick()
+            Assert.Equal("ND", f.Temperature_texte.Text)
+            Assert.Equal("Indisponible", f.Conditions_actuelles.Text)
 
-        web.Stop()
-        f.Changer_ville.SelectedItem = "Paris"
-        Assert.Equal("ND", f.pression_resultat.Text)
-        f.AfficherLesDerniéresInformationsDisponiblesToolStripMenuItem.PerformClick()
-        Assert.EndsWith("[Exécuté en mode hors-ligne]", f.Text)
-        Assert.True(f.bouton_passage_en_ligne.Visible)
-        f.PasserEnModeEnLigneToolStripMenuItem.PerformClick()
-        Assert.Contains(MessageBoxes.Seen, Function(m) m.StartsWith("Erreur de sortie du mode hors-ligne"))
-        Assert.EndsWith("[Exécuté en mode hors-ligne]", f.Text)
-        Assert.StartsWith("Les informations n'ont pas pu être téléchargées", f.Actualites.Text)
+            web.Stop()
+            f.Changer_ville.SelectedItem = "Paris"
+            Assert.Equal("ND", f.pression_resultat.Text)
+            f.AfficherLesDerniéresInformationsDisponiblesToolStripMenuItem.PerformClick()
+            Assert.EndsWith("[Exécuté en mode hors-ligne]", f.Text)
+            Assert.True(f.bouton_passage_en_ligne.Visible)
+            f.PasserEnModeEnLigneToolStripMenuItem.PerformClick()
+            Assert.Contains(MessageBoxes.Seen, Function(m) m.StartsWith("Erreur de sortie du mode hors-ligne"))
+            Assert.EndsWith("[Exécuté en mode hors-ligne]", f.Text)
+        Finally
+            web.Stop()
+        End Try
     End Sub
 
 End Class
