@@ -258,7 +258,8 @@ Partial Public Class fenetre1
         texte_reactualisation_automatique.Text = ""
     End Sub
 
-    'Infos-bulles: au démarrage (si l'utilisateur les affiche au démarrage, sinon l'état seul), puis en rappel
+    'Infos-bulles: au démarrage (si l'utilisateur les affiche au démarrage, sinon l'état seul), puis l'état
+    'toutes les 5 minutes et un rappel toutes les 30 minutes
     Private Sub temps_affichage_infobulle_Tick(sender As System.Object, e As System.EventArgs) Handles temps_affichage_infobulle.Tick
         temps_affichage_infobulle.Stop()
         If My.Settings.ZENRETIX_SM_Autorisation_affichage_infosbulles = True Then
@@ -266,6 +267,7 @@ Partial Public Class fenetre1
         Else
             infobulle_maj_statut()
         End If
+        temps_maj_infobulle_statut.Start()
     End Sub
 
     Private Sub temps_affichage_infobulle_rappel_Tick(sender As System.Object, e As System.EventArgs) Handles temps_affichage_infobulle_rappel.Tick

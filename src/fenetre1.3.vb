@@ -567,6 +567,14 @@ Partial Public Class fenetre1
     End Sub 'Retour en ligne
 
     Private Sub Infobulles_mode_complet()
+        'Les infos-bulles reprennent tous leurs services: dernier avis d'alerte, icône de la zone de
+        'notification, état mis à jour tout de suite puis toutes les 5 minutes, rappel toutes les 30 minutes
+        AfficherLeDernierAvisDalertePubliéToolStripMenuItem.Enabled = True
+        NotifyIcon1.Icon = My.Resources.notifyicon
+        NotifyIcon1.Text = ApplicationTitle
+        temps_maj_infobulle_statut_maj.Start()
+        temps_maj_infobulle_statut.Start()
+        temps_affichage_infobulle_rappel.Start()
     End Sub
 
 End Class

@@ -51,6 +51,10 @@ Public Class Fenetre1Tests
             Assert.EndsWith("[Exécuté en mode hors-ligne]", f.Text)
             Assert.False(f.temps_début_actualisation.Enabled)
 
+            ' A check of the info-bubbles (tray double-click) fails while offline and leaves them in part.
+            Raise(f, "NotifyIcon1_MouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))
+            Assert.False(f.AfficherLeDernierAvisDalertePubliéToolStripMenuItem.Enabled)
+
             f.bouton_passage_en_ligne.PerformClick()
             Assert.Equal("RalviLio", f.Text)
             Assert.False(f.bouton_passage_en_ligne.Visible)
@@ -59,6 +63,7 @@ Public Class Fenetre1Tests
             Assert.StartsWith("Vigilance ORANGE", f.dernier_avis_alerte.Text)
             Assert.Equal("16°C", f.Temperature_texte.Text)
             Assert.True(f.temps_début_actualisation.Enabled)
+            Assert.True(f.AfficherLeDernierAvisDalertePubliéToolStripMenuItem.Enabled AndAlso f.temps_maj_infobulle_statut.Enabled)
             Assert.Empty(MessageBoxes.Seen)
         Finally
             web.Stop()
