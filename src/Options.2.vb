@@ -281,4 +281,36 @@ Partial Public Class Options
         changement_icones = 1
     End Sub
 
+    ''' <summary>
+    ''' Essai du compte e-mail de ZENRETIX ReportReader: un message d'essai est envoyé à l'adresse
+    ''' elle-même, par le serveur et les identifiants qu'Envoi_mail utilise pour les rapports.
+    ''' </summary>
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Cursor = Cursors.WaitCursor
+        TextBox1.BackColor = Color.FromArgb(255, 255, 255)
+        TextBox2.BackColor = Color.FromArgb(255, 255, 255)
+        If TextBox1.Text = "" Then
+            MsgBox("Impossible d'essayer la connexion. Tous les champs n'ont pas été remplis!" & vbNewLine & vbNewLine & _
+                   "Veuillez entrer votre adresse e-mail.", MsgBoxStyle.Critical, "Erreur lors de l'essai de connexion")
+            TextBox1.BackColor = Color.FromArgb(255, 102, 102)
+        ElseIf TextBox2.Text = "" Then
+            MsgBox("Impossible d'essayer la connexion. Tous les champs n'ont pas été remplis!" & vbNewLine & vbNewLine & _
+                   "Veuillez entrer votre mot de passe de messagerie.", MsgBoxStyle.Critical, "Erreur lors de l'essai de connexion")
+            TextBox2.BackColor = Color.FromArgb(255, 102, 102)
+        Else
+            Try
+                Dim client As New System.Net.Mail.SmtpClient("smtp.live.com", 587)
+                client.EnableSsl = True
+                client.Credentials = New System.Net.NetworkCredential(TextBox1.Text, TextBox2.Text)
+                client.Send(TextBox1.Text, TextBox1.Text, "Essai de connexion", "Message d'essai envoyé depuis les options de ZENRETIX ReportReader.")
+                MsgBox("La connexion au compte " & TextBox1.Text & " a réussi.", MsgBoxStyle.Information, "Essai de connexion")
+            Catch ex As Exception
+                MsgBox("Impossible de se connecter au compte " & TextBox1.Text & "." & vbNewLine & vbNewLine & _
+                       "- Vérifiez l'exactitude de l'adresse e-mail et du mot de passe." & vbNewLine & _
+                       "- Vérifiez que votre anti-virus ou votre pare-feu ne bloque pas l'application.", MsgBoxStyle.Critical, "Erreur lors de l'essai de connexion")
+            End Try
+        End If
+        Me.Cursor = Cursors.Arrow
+    End Sub
+
 End Class

@@ -136,7 +136,7 @@ Partial Public Class Options
         Me.Close()
     End Sub
     Private verif_load As Integer = 0
-    Private Sub Options_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Options_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The index picks a single page to show: 2 keeps TabPage2, 3 keeps TabPage3, 4 keeps
         ' TabPage7. Once the other pages are removed, only one page is left, so SelectedIndex can
         ' no longer match a later check.

@@ -113,6 +113,10 @@ Public Class Pocket_pc
         DialogResult = System.Windows.Forms.DialogResult.Cancel 'Bouton "annuler" considéré comme "terminée" en cas de fermeture par mégarde
         Me.Close()
     End Sub
+    Private Sub Terminer_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Terminer_Button.Click, Button3.Click
+        DialogResult = System.Windows.Forms.DialogResult.OK 'Bouton "terminer": la boîte de dialogue est fermée une fois le téléchargement fini
+        Me.Close()
+    End Sub
     Private Sub Pocket_pc_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Corrige un bug d'affichage de la couleur de fond de la fenêtre
         If My.Settings.ZENRETIX_SM_choix_theme = "Thème orageux (Version 4)" Then

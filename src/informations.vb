@@ -147,6 +147,15 @@ Partial Public Class informations
         End If
     End Sub
 
+    ''' <summary>
+    ''' Same deferral as Button3: the indicator shows before the tick asks for confirmation.
+    ''' </summary>
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        initialisation2.Visible = True
+        résultat_restauration.Visible = True
+        Restauration_paramètres.Enabled = True
+    End Sub
+
     Private Sub key_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles key.Click
         Licence.Show()
     End Sub
@@ -155,7 +164,7 @@ Partial Public Class informations
     ''' Only shows the indicator and starts the timer. The work runs on a later tick, after this
     ''' handler returns, so the indicator can paint before the modal prompt appears.
     ''' </summary>
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         initialisation3.Visible = True
         résultat_suppression.Visible = True
         ZENRETIX_FilesCleaner_timer.Enabled = True
@@ -169,7 +178,7 @@ Partial Public Class informations
         Return emplacement_appdata
     End Function
 
-    Private Sub ZENRETIX_FilesCleaner_timer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ZENRETIX_FilesCleaner_timer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZENRETIX_FilesCleaner_timer.Tick
         ' Disabled first for the same reason as the settings restore: the modal prompt would
         ' let the timer tick again.
         ZENRETIX_FilesCleaner_timer.Enabled = False
@@ -247,13 +256,13 @@ Partial Public Class informations
     ''' <summary>
     ''' Same deferral as Button3: the indicator shows before the tick starts the work.
     ''' </summary>
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         initialisation4.Visible = True
         résultat_restor.Visible = True
         ZENRETIX_FilesRestor_timer.Enabled = True
     End Sub
 
-    Private Sub ZENRETIX_FilesRestor_timer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ZENRETIX_FilesRestor_timer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZENRETIX_FilesRestor_timer.Tick
         ' Stops the timer before any prompt so the tool runs once per click.
         ZENRETIX_FilesRestor_timer.Enabled = False
         ' Each flag is "1" when its template is present. Their concatenation equals "11" only
@@ -335,7 +344,7 @@ Partial Public Class informations
         End If
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Dialog1.Show()
     End Sub
 End Class
