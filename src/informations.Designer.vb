@@ -70,7 +70,7 @@ Partial Class informations
         Me.TabControl1.Location = New System.Drawing.Point(0, 0)
         Me.TabControl1.Name = "TabControl1"
         Me.TabControl1.SelectedIndex = 0
-        Me.TabControl1.Size = New System.Drawing.Size(534, 161)
+        Me.TabControl1.Size = New System.Drawing.Size(680, 161)
         Me.TabControl1.TabIndex = 0
         '
         'TabPage1
@@ -78,7 +78,7 @@ Partial Class informations
         Me.TabPage1.Controls.Add(Me.key)
         Me.TabPage1.Location = New System.Drawing.Point(4, 22)
         Me.TabPage1.Name = "TabPage1"
-        Me.TabPage1.Size = New System.Drawing.Size(526, 135)
+        Me.TabPage1.Size = New System.Drawing.Size(672, 135)
         Me.TabPage1.TabIndex = 0
         Me.TabPage1.Text = "Licence du produit"
         Me.TabPage1.UseVisualStyleBackColor = True
@@ -101,7 +101,7 @@ Partial Class informations
         Me.TabPage2.Controls.Add(Me.résultat_restauration)
         Me.TabPage2.Location = New System.Drawing.Point(4, 22)
         Me.TabPage2.Name = "TabPage2"
-        Me.TabPage2.Size = New System.Drawing.Size(526, 135)
+        Me.TabPage2.Size = New System.Drawing.Size(672, 135)
         Me.TabPage2.TabIndex = 1
         Me.TabPage2.Text = "Paramètres d'origine"
         Me.TabPage2.UseVisualStyleBackColor = True
@@ -143,7 +143,7 @@ Partial Class informations
         Me.TabPage3.Controls.Add(Me.résultat_suppression)
         Me.TabPage3.Location = New System.Drawing.Point(4, 22)
         Me.TabPage3.Name = "TabPage3"
-        Me.TabPage3.Size = New System.Drawing.Size(526, 135)
+        Me.TabPage3.Size = New System.Drawing.Size(672, 135)
         Me.TabPage3.TabIndex = 2
         Me.TabPage3.Text = "ZENRETIX FilesCleaner"
         Me.TabPage3.UseVisualStyleBackColor = True
@@ -185,7 +185,7 @@ Partial Class informations
         Me.TabPage4.Controls.Add(Me.résultat_restor)
         Me.TabPage4.Location = New System.Drawing.Point(4, 22)
         Me.TabPage4.Name = "TabPage4"
-        Me.TabPage4.Size = New System.Drawing.Size(526, 135)
+        Me.TabPage4.Size = New System.Drawing.Size(672, 135)
         Me.TabPage4.TabIndex = 3
         Me.TabPage4.Text = "ZENRETIX FilesRestore"
         Me.TabPage4.UseVisualStyleBackColor = True
@@ -225,7 +225,7 @@ Partial Class informations
         Me.TabPage5.Controls.Add(Me.Button5)
         Me.TabPage5.Location = New System.Drawing.Point(4, 22)
         Me.TabPage5.Name = "TabPage5"
-        Me.TabPage5.Size = New System.Drawing.Size(526, 135)
+        Me.TabPage5.Size = New System.Drawing.Size(672, 135)
         Me.TabPage5.TabIndex = 4
         Me.TabPage5.Text = "Support"
         Me.TabPage5.UseVisualStyleBackColor = True
@@ -244,7 +244,7 @@ Partial Class informations
         Me.TabPage6.Controls.Add(Me.Label1)
         Me.TabPage6.Location = New System.Drawing.Point(4, 22)
         Me.TabPage6.Name = "TabPage6"
-        Me.TabPage6.Size = New System.Drawing.Size(526, 135)
+        Me.TabPage6.Size = New System.Drawing.Size(672, 135)
         Me.TabPage6.TabIndex = 5
         Me.TabPage6.Text = "Copyrights"
         Me.TabPage6.UseVisualStyleBackColor = True
@@ -263,7 +263,7 @@ Partial Class informations
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.SystemColors.GradientInactiveCaption
-        Me.ClientSize = New System.Drawing.Size(534, 161)
+        Me.ClientSize = New System.Drawing.Size(680, 161)
         Me.Controls.Add(Me.TabControl1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False

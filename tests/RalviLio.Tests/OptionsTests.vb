@@ -24,6 +24,26 @@ Public Class OptionsTests
     End Sub
 
     <Fact>
+    Public Sub OK_keeps_the_window_open_until_both_comparison_maps_are_chosen()
+        FreshProfile()
+        MessageBoxes.Start()
+        Dim o = Forms.Options
+        o.Show()
+        o.ToolStripButton3.PerformClick()
+        o.CheckBox3.Checked = True
+        o.ComboBox_cartes1.SelectedIndex = 1
+        o.OK_Button.PerformClick()
+        Assert.Contains("Veuillez choisir une seconde carte", MessageBoxes.Seen.Last())
+        Assert.False(o.IsDisposed)
+        Assert.False(Settings.ZENRETIX_SM_Comparaison_cartes)
+        o.ComboBox_cartes2.SelectedIndex = 2
+        o.OK_Button.PerformClick()
+        Assert.True(o.IsDisposed)
+        Assert.True(Settings.ZENRETIX_SM_Comparaison_cartes)
+        Assert.Equal(CStr(o.ComboBox_cartes2.Items(2)), Forms.fenetre1.Choix_carte2.Text)
+    End Sub
+
+    <Fact>
     Public Sub Defaults_are_restored_from_Options_and_from_informations()
         FreshProfile()
         MessageBoxes.Start()
