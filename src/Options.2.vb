@@ -282,8 +282,8 @@ Partial Public Class Options
     End Sub
 
     ''' <summary>
-    ''' Essai du compte e-mail de ZENRETIX ReportReader: un message d'essai est envoyé à l'adresse
-    ''' elle-même, par le serveur et les identifiants qu'Envoi_mail utilise pour les rapports.
+    ''' Tests ReportReader's mail account: a test message goes to the address itself, through the
+    ''' server and credentials that Envoi_mail uses for reports.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Me.Cursor = Cursors.WaitCursor
