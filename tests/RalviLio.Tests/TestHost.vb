@@ -52,6 +52,8 @@ Friend Module TestHost
         Dim server As New WebStandIn.Server(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "www"))
         server.Start(0)
         Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & server.Port)
+        ' As the program's App.config: the proxy's connections are shared by every site.
+        Net.ServicePointManager.DefaultConnectionLimit = 24
         Return server
     End Function
 
