@@ -805,7 +805,7 @@ Partial Public Class fenetre1
             Dim Temp_basse_Start As Integer = weather_data.IndexOf(BALISE_TEMP_BASSE_START)
             Dim Temp_basse_Stop As Integer = weather_data.IndexOf(BALISE_TEMP_BASSE_STOP)
             Dim Temperature_basse_Xml As String
-            Temperature_basse_Xml = weather_data.Substring(Temp_basse_Start + 37, Temp_basse_Stop - Temp_basse_Start - 37).Trim
+            Temperature_basse_Xml = weather_data.Substring(Temp_basse_Start + 36, Temp_basse_Stop - Temp_basse_Start - 36).Trim
             température_basse.Text = Temperature_basse_Xml
         Catch ex As Exception
 
