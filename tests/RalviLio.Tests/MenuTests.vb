@@ -166,4 +166,18 @@ Public Class MenuTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Report_items_open_ReportReader_on_their_tab()
+        Dim f = Fenetre()
+        Try
+            For Each item In {f.LireUnRapportMétéorologiqueToolStripMenuItem, f.ToolStripButton8, f.EditeurDeRapportALPHAToolStripMenuItem, f.CréerUnRapportDeChasseToolStripMenuItem}
+                item.PerformClick()
+                Assert.True(Ouverte("ZENRETIX_ReportReader"), item.Name)
+                Assert.Equal(If(item Is f.CréerUnRapportDeChasseToolStripMenuItem, 1, 0), Forms.ZENRETIX_ReportReader.TabControl2.SelectedIndex)
+            Next
+        Finally
+            FreshProfile()
+        End Try
+    End Sub
+
 End Class
