@@ -175,291 +175,96 @@ Partial Public Class fenetre1
     'Même modèle qu'actualisation191 pour les autres cartes: chaque bouton actualise la ou les cartes
     'à côté de lui. Les images se rechargent depuis leur ImageLocation, chacune dans son Try: une image
     'manquante n'empêche pas les suivantes.
-    Private Sub actualisation1_Click(sender As System.Object, e As System.EventArgs) Handles actualisation1.Click
+    Private Sub Actualisation_cartes(ByVal ParamArray cartes() As Control)
         Dim Mystat As Long = 0
         If Not InternetGetConnectedState(Mystat, 0) = 0 Then
-            WebBrowser1.Refresh()
-
+            For Each carte As Control In cartes
+                Try
+                    If TypeOf carte Is PictureBox Then CType(carte, PictureBox).Load() Else CType(carte, WebBrowser).Refresh()
+                Catch ex As Exception
+                End Try
+            Next
         Else
             My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
             MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
             Mode_HL()
-
         End If
+    End Sub
+
+    Private Sub actualisation1_Click(sender As System.Object, e As System.EventArgs) Handles actualisation1.Click
+        Actualisation_cartes(WebBrowser1)
     End Sub
 
     Private Sub actualisation2_Click(sender As System.Object, e As System.EventArgs) Handles actualisation2.Click
-        Dim Mystat As Long = 0
-        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
-            WebBrowser2.Refresh()
-
-        Else
-            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
-            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
-            Mode_HL()
-
-        End If
+        Actualisation_cartes(WebBrowser2)
     End Sub
 
     Private Sub actualisation3_Click(sender As System.Object, e As System.EventArgs) Handles actualisation3.Click
-        Dim Mystat As Long = 0
-        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
-            Try
-                Webbrowser_image_1.Load()
-            Catch ex As Exception
-            End Try
-            Try
-                Webbrowser_image_2.Load()
-            Catch ex As Exception
-            End Try
-            Try
-                Webbrowser_image_3.Load()
-            Catch ex As Exception
-            End Try
-
-        Else
-            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
-            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
-            Mode_HL()
-
-        End If
+        Actualisation_cartes(Webbrowser_image_1, Webbrowser_image_2, Webbrowser_image_3)
     End Sub
 
     Private Sub actualisation4_Click(sender As System.Object, e As System.EventArgs) Handles actualisation4.Click
-        Dim Mystat As Long = 0
-        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
-            WebBrowser4.Refresh()
-
-        Else
-            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
-            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
-            Mode_HL()
-
-        End If
+        Actualisation_cartes(WebBrowser4)
     End Sub
 
     Private Sub actualisation5_Click(sender As System.Object, e As System.EventArgs) Handles actualisation5.Click
-        Dim Mystat As Long = 0
-        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
-            WebBrowser5.Refresh()
-
-        Else
-            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
-            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
-            Mode_HL()
-
-        End If
+        Actualisation_cartes(WebBrowser5)
     End Sub
 
     Private Sub actualisation6_Click(sender As System.Object, e As System.EventArgs) Handles actualisation6.Click
-        Dim Mystat As Long = 0
-        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
-            WebBrowser6.Refresh()
-            WebBrowser61.Refresh()
-            WebBrowser62.Refresh()
-            WebBrowser63.Refresh()
-
-        Else
-            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
-            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
-            Mode_HL()
-
-        End If
+        Actualisation_cartes(WebBrowser6, WebBrowser61, WebBrowser62, WebBrowser63)
     End Sub
 
     Private Sub actualisation7_Click(sender As System.Object, e As System.EventArgs) Handles actualisation7.Click
-        Dim Mystat As Long = 0
-        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
-            WebBrowser7.Refresh()
-            WebBrowser71.Refresh()
-            WebBrowser72.Refresh()
-
-        Else
-            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
-            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
-            Mode_HL()
-
-        End If
+        Actualisation_cartes(WebBrowser7, WebBrowser71, WebBrowser72)
     End Sub
 
     Private Sub actualisation8_Click(sender As System.Object, e As System.EventArgs) Handles actualisation8.Click
-        Dim Mystat As Long = 0
-        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
-            WebBrowser8.Refresh()
-            WebBrowser81.Refresh()
-
-        Else
-            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
-            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
-            Mode_HL()
-
-        End If
+        Actualisation_cartes(WebBrowser8, WebBrowser81)
     End Sub
 
     Private Sub actualisation9_Click(sender As System.Object, e As System.EventArgs) Handles actualisation9.Click
-        Dim Mystat As Long = 0
-        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
-            WebBrowser9.Refresh()
-            WebBrowser91.Refresh()
-
-        Else
-            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
-            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
-            Mode_HL()
-
-        End If
+        Actualisation_cartes(WebBrowser9, WebBrowser91)
     End Sub
 
     Private Sub actualisation10_Click(sender As System.Object, e As System.EventArgs) Handles actualisation10.Click
-        Dim Mystat As Long = 0
-        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
-            WebBrowser10.Refresh()
-            WebBrowser101.Refresh()
-            WebBrowser102.Refresh()
-            WebBrowser103.Refresh()
-
-        Else
-            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
-            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
-            Mode_HL()
-
-        End If
+        Actualisation_cartes(WebBrowser10, WebBrowser101, WebBrowser102, WebBrowser103)
     End Sub
 
     Private Sub actualisation11_Click(sender As System.Object, e As System.EventArgs) Handles actualisation11.Click
-        Dim Mystat As Long = 0
-        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
-            WebBrowser11.Refresh()
-            WebBrowser111.Refresh()
-            WebBrowser112.Refresh()
-            WebBrowser113.Refresh()
-            WebBrowser114.Refresh()
-            WebBrowser115.Refresh()
-            WebBrowser116.Refresh()
-            WebBrowser118.Refresh()
-
-        Else
-            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
-            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
-            Mode_HL()
-
-        End If
+        Actualisation_cartes(WebBrowser11, WebBrowser111, WebBrowser112, WebBrowser113, WebBrowser114, WebBrowser115, WebBrowser116, WebBrowser118)
     End Sub
 
     Private Sub actualisation12_Click(sender As System.Object, e As System.EventArgs) Handles actualisation12.Click
-        Dim Mystat As Long = 0
-        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
-            WebBrowser12.Refresh()
-            WebBrowser121.Refresh()
-
-        Else
-            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
-            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
-            Mode_HL()
-
-        End If
+        Actualisation_cartes(WebBrowser12, WebBrowser121)
     End Sub
 
     Private Sub actualisation13_Click(sender As System.Object, e As System.EventArgs) Handles actualisation13.Click
-        Dim Mystat As Long = 0
-        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
-            WebBrowser13.Refresh()
-            WebBrowser131.Refresh()
-
-        Else
-            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
-            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
-            Mode_HL()
-
-        End If
+        Actualisation_cartes(WebBrowser13, WebBrowser131)
     End Sub
 
     Private Sub actualisation15_Click(sender As System.Object, e As System.EventArgs) Handles actualisation15.Click
-        Dim Mystat As Long = 0
-        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
-            WebBrowser15.Refresh()
-
-        Else
-            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
-            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
-            Mode_HL()
-
-        End If
+        Actualisation_cartes(WebBrowser15)
     End Sub
 
     Private Sub actualisation16_Click(sender As System.Object, e As System.EventArgs) Handles actualisation16.Click
-        Dim Mystat As Long = 0
-        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
-            WebBrowser16.Refresh()
-
-        Else
-            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
-            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
-            Mode_HL()
-
-        End If
+        Actualisation_cartes(WebBrowser16)
     End Sub
 
     Private Sub actualisation18_Click(sender As System.Object, e As System.EventArgs) Handles actualisation18.Click
-        Dim Mystat As Long = 0
-        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
-            WebBrowser18.Refresh()
-
-        Else
-            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
-            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
-            Mode_HL()
-
-        End If
+        Actualisation_cartes(WebBrowser18)
     End Sub
 
     Private Sub actualisation19_Click(sender As System.Object, e As System.EventArgs) Handles actualisation19.Click
-        Dim Mystat As Long = 0
-        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
-            WebBrowser19.Refresh()
-
-        Else
-            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
-            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
-            Mode_HL()
-
-        End If
+        Actualisation_cartes(WebBrowser19)
     End Sub
 
     Private Sub actualisation32_Click(sender As System.Object, e As System.EventArgs) Handles actualisation32.Click
-        Dim Mystat As Long = 0
-        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
-            Try
-                Webbrowser_image_1.Load()
-            Catch ex As Exception
-            End Try
-
-        Else
-            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
-            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
-            Mode_HL()
-
-        End If
+        Actualisation_cartes(Webbrowser_image_1)
     End Sub
 
     Private Sub actualisation33_Click(sender As System.Object, e As System.EventArgs) Handles actualisation33.Click
-        Dim Mystat As Long = 0
-        If Not InternetGetConnectedState(Mystat, 0) = 0 Then
-            Try
-                Webbrowser_image_2.Load()
-            Catch ex As Exception
-            End Try
-            Try
-                Webbrowser_image_3.Load()
-            Catch ex As Exception
-            End Try
-
-        Else
-            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
-            MsgBox("Vous ne pouvez pas actualiser les données téléchargées lorsque vous n'êtes pas connecté à internet." & vbCrLf & vbCrLf & "Pour actualiser les données téléchargées, connectez-vous à internet et passez en mode ""en ligne""." & vbCrLf & "Pour plus d'informations, consulter l'aide rubrique Problèmes d'utilisation> Impossible d'actualiser les données téléchargées.", MsgBoxStyle.Exclamation, "Impossible d'actualiser les données téléchargées")
-            Mode_HL()
-
-        End If
+        Actualisation_cartes(Webbrowser_image_2, Webbrowser_image_3)
     End Sub
 
 
