@@ -699,6 +699,10 @@ Partial Public Class fenetre1
             Else
                 My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
             End If
+        Finally
+            ' Closing the reader gives its connection back; a reader left open holds one of the
+            ' host's connections, and the next refresh then waits for it until its timeout.
+            reader.Close()
         End Try
         Return result
     End Function
@@ -805,7 +809,7 @@ Partial Public Class fenetre1
             Dim Temp_basse_Start As Integer = weather_data.IndexOf(BALISE_TEMP_BASSE_START)
             Dim Temp_basse_Stop As Integer = weather_data.IndexOf(BALISE_TEMP_BASSE_STOP)
             Dim Temperature_basse_Xml As String
-            Temperature_basse_Xml = weather_data.Substring(Temp_basse_Start + 37, Temp_basse_Stop - Temp_basse_Start - 37).Trim
+            Temperature_basse_Xml = weather_data.Substring(Temp_basse_Start + 36, Temp_basse_Stop - Temp_basse_Start - 36).Trim
             température_basse.Text = Temperature_basse_Xml
         Catch ex As Exception
 
