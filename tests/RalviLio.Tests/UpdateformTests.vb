@@ -127,6 +127,8 @@ Public Class UpdateformTests
             Assert.Contains(MessageBoxes.Seen, Function(s) s.StartsWith("Inscription à ZENRETIX Total Care nécessaire"))
             f.VisitezNotreSiteInternetToolStripMenuItem.PerformClick()
             Assert.True(Forms.Navigateur.Visible)
+            f.EnvoyerUnCommentaireÀProposDeZENRETIXUpdateToolStripMenuItem.PerformClick()
+            Assert.Equal("ZENRETIX Update", Forms.Commentaires_client.nomprog.Text)
         Finally
             f.Close()
         End Try
