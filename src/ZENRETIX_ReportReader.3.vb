@@ -501,6 +501,12 @@ Partial Public Class ZENRETIX_ReportReader
         End If
         Sauvegarde_automatique.Start()
     End Sub
+    Private Sub QuitterToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuitterToolStripMenuItem1.Click
+        Me.Close()
+    End Sub
+    Private Sub ÀProposDeCeLogicielToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÀProposDeCeLogicielToolStripMenuItem1.Click
+        AboutBox_zenretix_sm.Show()
+    End Sub
     Private Sub AideToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AideToolStripMenuItem.Click
         Aide.Show()
         Aide.choix_problème.Text = "Problèmes avec ZENRETIX ReportReader"

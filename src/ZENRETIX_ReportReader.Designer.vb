@@ -350,6 +350,7 @@ Partial Class ZENRETIX_ReportReader
         Me.NouveauToolStripMenuItem1.Name = "NouveauToolStripMenuItem1"
         Me.NouveauToolStripMenuItem1.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.N), System.Windows.Forms.Keys)
         Me.NouveauToolStripMenuItem1.Text = "&Nouveau"
+        Me.NouveauToolStripMenuItem1.Visible = False
         '
         'OuvrirToolStripMenuItem1
         '
@@ -478,6 +479,7 @@ Partial Class ZENRETIX_ReportReader
         '
         Me.SupprimerToolStripMenuItem1.Name = "SupprimerToolStripMenuItem1"
         Me.SupprimerToolStripMenuItem1.Text = "&Supprimer"
+        Me.SupprimerToolStripMenuItem1.Visible = False
         '
         'ToolStripSeparator18
         '
