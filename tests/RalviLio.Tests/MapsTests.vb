@@ -18,8 +18,13 @@ Public Class MapsTests
     Private Shared Function OpenOptions() As RalviLio.Options
         Dim o = Forms.Options
         o.Show()
-        Raise(o, "Options_Load")
         Return o
+    End Function
+
+    ''' <summary>A picture still downloading its ImageLocation (Mono's PictureBox keeps a WebClient for it).</summary>
+    Private Shared Function Chargement(image As PictureBox) As Boolean
+        Dim client = CType(GetType(PictureBox).GetField("image_download", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(image), Net.WebClient)
+        Return client IsNot Nothing AndAlso client.IsBusy
     End Function
 
     <Fact>
@@ -46,7 +51,8 @@ Public Class MapsTests
             Dim f = MainWindow()
             Raise(f, "cartes1_Click")
             f.TabControl3.SelectedIndex = 1
-            Pump(500)
+            ' The pictures' first download is over before their refresh button is pressed.
+            Assert.True(PumpUntil(Function() Not Chargement(f.Webbrowser_image_2) AndAlso Not Chargement(f.Webbrowser_image_3), 10000))
             While asked.TryDequeue(Nothing) : End While
             f.actualisation33.PerformClick()
             Assert.Equal({"http://www.keraunos.org/prevision-tornade-risque-france-keraunos.png", "http://www.keraunos.org/prevision-grele-risque-france-keraunos.png"}, asked.ToArray())

@@ -230,11 +230,14 @@ End Class
 Friend Module Dialogues
     Friend ReadOnly Réponses As New Queue(Of Action(Of Form))
     Private WithEvents Veille As System.Windows.Forms.Timer
+    Private Fil As Threading.Thread
 
     Friend Sub Start()
         Réponses.Clear()
-        If Veille Is Nothing Then
+        If Veille Is Nothing OrElse Fil IsNot Threading.Thread.CurrentThread Then
+            If Veille IsNot Nothing Then Veille.Dispose()
             Veille = New System.Windows.Forms.Timer With {.Interval = 100}
+            Fil = Threading.Thread.CurrentThread
         End If
         Veille.Start()
     End Sub

@@ -34,6 +34,11 @@ Friend Module TestHost
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
             f.Dispose()
         Next
+        ' The default instances, shown or not (one that was only touched, e.g. disabled by another
+        ' window, would come back as it was left).
+        For Each p In GetType(RalviLio.My.MyProject.MyForms).GetProperties()
+            If p.CanWrite AndAlso GetType(Form).IsAssignableFrom(p.PropertyType) Then p.SetValue(Forms, Nothing)
+        Next
         Settings.Reset()
         Dim dir = AppDataBase()
         Directory.CreateDirectory(dir)
@@ -97,10 +102,14 @@ Friend Module MessageBoxes
     Friend ReadOnly Seen As New List(Of String)
     Friend ReadOnly Answers As New Queue(Of DialogResult)
     Private WithEvents Watcher As System.Windows.Forms.Timer
+    Private WatcherThread As Thread
 
+    ''' <summary>A timer ticks in its own thread's message loop: each test thread gets its own.</summary>
     Friend Sub Start()
-        If Watcher Is Nothing Then
+        If Watcher Is Nothing OrElse WatcherThread IsNot Thread.CurrentThread Then
+            If Watcher IsNot Nothing Then Watcher.Dispose()
             Watcher = New System.Windows.Forms.Timer With {.Interval = 50}
+            WatcherThread = Thread.CurrentThread
         End If
         Watcher.Start()
     End Sub
