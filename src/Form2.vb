@@ -818,11 +818,13 @@ ByRef lpdwFlags As Long, ByVal dwReserved As Long) As Boolean
                 Updateform.Lancement_recherche_direct()
                 My.Settings.ZENRETIX_SM_UpdateObligatoire = True
                 Me.Close()
+                Exit Sub
 
             ElseIf Blocageform = MsgBoxResult.No Then
                 My.Settings.ZENRETIX_SM_Arrêt_incorrect = False
                 My.Settings.Save()
                 Application.Exit()
+                Exit Sub
             End If
 
         End If
@@ -838,6 +840,7 @@ ByRef lpdwFlags As Long, ByVal dwReserved As Long) As Boolean
                     My.Settings.ZENRETIX_SM_Arrêt_incorrect = False
                     My.Settings.Save()
                     Application.Exit()
+                    Exit Sub
                 End If
             End If
         End If
@@ -909,6 +912,7 @@ ByRef lpdwFlags As Long, ByVal dwReserved As Long) As Boolean
                         My.Settings.ZENRETIX_SM_Arrêt_incorrect = False
                         My.Settings.Save()
                         Me.Close()
+                        Exit Sub
                     End Try
 
 
@@ -921,6 +925,7 @@ ByRef lpdwFlags As Long, ByVal dwReserved As Long) As Boolean
                     My.Settings.ZENRETIX_SM_Arrêt_incorrect = False
                     My.Settings.Save()
                     Me.Close()
+                    Exit Sub
                 End If
             Else
                 'Donc le dossier de sauvegarde des fichiers systèmes n'existe pas
@@ -929,6 +934,7 @@ ByRef lpdwFlags As Long, ByVal dwReserved As Long) As Boolean
                 My.Settings.ZENRETIX_SM_Arrêt_incorrect = False
                 My.Settings.Save()
                 Me.Close()
+                Exit Sub
 
 
             End If
