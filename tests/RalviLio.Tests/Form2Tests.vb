@@ -70,6 +70,69 @@ Public Class Form2Tests
     End Sub
 
     <Fact>
+    Public Sub Remote_block_answered_Oui_leaves_only_Updateform()
+        FreshProfile()
+        Dim web = StartWeb()
+        web.Routes.Add(Function(u, ip) If(u.AbsolutePath = "/activations/6.x.txt", Text.Encoding.ASCII.GetBytes("0"), Nothing))
+        MessageBoxes.Start()
+        Dim f = Forms.Form2
+        f.Lancement_infos.Enabled = False
+        f.Show()
+        Try
+            Raise(f, "Lancement_infos_Tick")
+            Assert.StartsWith("Application bloquée", MessageBoxes.Seen.Single())
+            Assert.True(f.IsDisposed)
+            Assert.False(f.Chargement_paramètres_utilisateur.Enabled)
+            Assert.True(Forms.Updateform.Visible)
+        Finally
+            Forms.Updateform.Close()
+            web.Stop()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' FilesRestore copies a missing WindowsAPICodePack file from Ressources\Sauvegarde\ beside the
+    ''' program. In the tests that folder is the test host's: the build's backup is laid there and taken away after.
+    ''' </summary>
+    <Fact>
+    Public Sub FilesRestore_restores_a_missing_file_from_the_backup_and_Non_stops_the_start()
+        FreshProfile()
+        MessageBoxes.Start()
+        Settings.ZENRETIX_SM_1er_demarrage = False
+        Dim sauvegarde = Path.Combine(Application.StartupPath, "Ressources", "Sauvegarde")
+        Dim shell = Path.Combine(Application.StartupPath, "Microsoft.WindowsAPICodePack.Shell.dll")
+        Directory.CreateDirectory(sauvegarde)
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Ressources", "Sauvegarde", "Microsoft.WindowsAPICodePack.Shell.dll"), Path.Combine(sauvegarde, "Microsoft.WindowsAPICodePack.Shell.dll"), True)
+        ' Only the Shell file is missing beside the program.
+        Dim chargeur = Function()
+                           Dim f = Forms.Form2
+                           f.fichiers_système_verif1 = "1"
+                           f.Lancement_infos.Enabled = False
+                           f.Show()
+                           Return f
+                       End Function
+        Try
+            Dim refusé = chargeur()
+            MessageBoxes.Answers.Enqueue(DialogResult.No)
+            Raise(refusé, "Lancement_infos_Tick")
+            Assert.True(refusé.IsDisposed)
+            Assert.False(refusé.Chargement_paramètres_utilisateur.Enabled)
+
+            Dim restauré = chargeur()
+            Raise(restauré, "Lancement_infos_Tick")
+            Assert.Equal(File.ReadAllBytes(Path.Combine(sauvegarde, "Microsoft.WindowsAPICodePack.Shell.dll")), File.ReadAllBytes(shell))
+            Assert.True(restauré.Chargement_paramètres_utilisateur.Enabled)
+            restauré.Close()
+        Finally
+            File.Delete(shell)
+            File.Delete(Path.Combine(sauvegarde, "Microsoft.WindowsAPICodePack.Shell.dll"))
+            For Each d In {sauvegarde, Path.GetDirectoryName(sauvegarde)}
+                If Not Directory.EnumerateFileSystemEntries(d).Any() Then Directory.Delete(d)
+            Next
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Weather_of_the_station_asked_fills_fenetre1_and_an_unknown_station_shows_unavailable()
         FreshProfile()
         Dim web = StartWeb()
