@@ -166,6 +166,8 @@ Partial Public Class Bienvenue
             End If
         Else
         End If
+        'La vidéo introductive se ferme avec l'assistant
+        Vidéo_introductive.Close()
     End Sub
 
 End Class

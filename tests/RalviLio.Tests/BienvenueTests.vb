@@ -202,6 +202,7 @@ Public Class BienvenueTests
             fermeture.Start()
             w.Close()
             Assert.True(w.IsDisposed)
+            Assert.False(Forms.Vidéo_introductive.Visible)
             Assert.Equal(2, MessageBoxes.Seen.Count)
             Assert.Equal(DialogResult.OK, Forms.Fermeture.DialogResult)
             Assert.False(Settings.ZENRETIX_SM_Arrêt_incorrect)
