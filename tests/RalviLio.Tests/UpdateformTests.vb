@@ -32,6 +32,8 @@ Public Class UpdateformTests
             web.Routes.Clear()
             Assert.True(Rechercher(f))
             Assert.Equal("Aucune mise à jour disponible.", f.Résultat.Text)
+            Assert.False(f.Téléchargement.Enabled)
+            Assert.Equal("", f.Liste_maj.Text)
         Finally
             f.Close()
             web.Stop()
@@ -93,6 +95,8 @@ Public Class UpdateformTests
                        End Function)
         Dim f = Forms.Updateform
         Dim fichier = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".exe")
+        ' An update downloaded before, whose install is postponed to the close.
+        Settings.ZENRETIX_Update_Location_mise_à_jour = "ancienne_mise_a_jour.exe"
         f.Show()
         Try
             Assert.True(Rechercher(f))
@@ -103,6 +107,8 @@ Public Class UpdateformTests
             Assert.True(PumpUntil(Function() f.Label3.Text = "Téléchargement annulé!", 10000))
             Assert.Equal("Une mise à jour est disponible!", f.Titre_maj.Text)
             Assert.Empty(MessageBoxes.Seen)
+            Assert.False(File.Exists(fichier))
+            Assert.Equal("ancienne_mise_a_jour.exe", Settings.ZENRETIX_Update_Location_mise_à_jour)
             f.Cancel_Button.PerformClick()
             Assert.True(f.IsDisposed)
         Finally
