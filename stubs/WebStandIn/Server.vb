@@ -70,8 +70,12 @@ Partial Public Class Server
             Dim status = If(body Is Nothing, "404 Not Found", "200 OK")
             If body Is Nothing Then body = Encoding.UTF8.GetBytes("Not found")
             Dim head = Encoding.ASCII.GetBytes("HTTP/1.1 " & status & vbCrLf & "Content-Length: " & body.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf)
-            stream.Write(head, 0, head.Length)
-            stream.Write(body, 0, body.Length)
+            Try
+                stream.Write(head, 0, head.Length)
+                stream.Write(body, 0, body.Length)
+            Catch ex As IOException
+                ' The client dropped the connection: only this answer ends.
+            End Try
         End Using
     End Sub
 
