@@ -71,10 +71,15 @@ Partial Public Class fenetre1
         NotifyIcon1.ContextMenuStrip = ContextMenu1
 
         'Ce que le chargement (Form2) laisse à la fenêtre: la direction du vent, l'icône des cartes et,
-        'sans connexion, le mode hors-ligne
+        'sans connexion, le mode hors-ligne; en ligne, les actualités, le "saviez-vous" et le dernier
+        'avis d'alerte de l'accueil sont téléchargés comme au retour en ligne
         Exécuter_module_météo_direction_vent()
         Icônes_météo_cartes()
-        If My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True Then Mode_HL()
+        If My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True Then
+            Mode_HL()
+        Else
+            Téléchargement_textes_accueil()
+        End If
 
         Vérification_licence_produit.Start()
         Ramasse_miettes.Start()

@@ -339,8 +339,6 @@ Partial Public Class fenetre1
         GC.Collect()
         Me.Cursor = Cursors.WaitCursor
         Dim GetOffLine As Long
-        Dim Reponse_in As HttpWebResponse = Nothing
-        Dim Flux_in As StreamReader = Nothing
 
 
         Dim dwState As Long
@@ -467,80 +465,7 @@ Partial Public Class fenetre1
                 ToolStripMenuItem_messages.Enabled = True
                 Infobulles_mode_complet()
                 temps_début_actualisation.Enabled = True
-                ' Restores the regular style and dark grey, because an earlier failed download may
-                ' have left these labels bold and dark red.
-                saviez_vous.Font = New Font(saviez_vous.Font, FontStyle.Regular)
-                saviez_vous.ForeColor = Color.FromArgb(31, 31, 31)
-                Actualites.Font = New Font(Actualites.Font, FontStyle.Regular)
-                Actualites.ForeColor = Color.FromArgb(31, 31, 31)
-                dernier_avis_alerte.Font = New Font(Actualites.Font, FontStyle.Regular)
-                dernier_avis_alerte.ForeColor = Color.FromArgb(31, 31, 31)
-
-                ' Each download has its own Try, so a failed news, tips or alerts request shows an
-                ' error text in its own label and the others still run; the outer Catch only sees
-                ' errors from the Refresh, Load and Module_météo calls.
-                Try
-                    Dim request As HttpWebRequest
-                    request = HttpWebRequest.Create("http://www.meteo-editeur.example/commons_allversions/actualites/actualites_meteo.htm")
-                    Reponse_in = CType(request.GetResponse(), HttpWebResponse)
-                    Flux_in = New StreamReader(Reponse_in.GetResponseStream)
-                    Actualites.Text = Flux_in.ReadToEnd()
-                Catch ex As Exception
-                    Actualites.Text = "Les informations n'ont pas pu être téléchargées. Vérifiez votre connexion internet."
-                    Actualites.Font = New Font(Actualites.Font, FontStyle.Bold)
-                    Actualites.ForeColor = Color.DarkRed
-                Finally
-                    ' The response and reader are closed in Finally, so they are released whether
-                    ' or not the read succeeded.
-                    If Not Reponse_in Is Nothing Then Reponse_in.Close()
-                    If Not Flux_in Is Nothing Then Flux_in.Close()
-                End Try
-
-                Dim Reponse_in1 As HttpWebResponse = Nothing
-                Dim Flux_in1 As StreamReader = Nothing
-
-                Try
-
-                    Dim request1 As HttpWebRequest
-                    ' Only the tips address depends on ZENRETIX_SM_Nom_Lien_Synchronisation; the
-                    ' news and alerts addresses are fixed.
-                    request1 = HttpWebRequest.Create("http://www.meteo-editeur.example/" & My.Settings.ZENRETIX_SM_Nom_Lien_Synchronisation & "/saviezvous.htm")
-
-                    Reponse_in1 = CType(request1.GetResponse(), HttpWebResponse)
-                    Flux_in1 = New StreamReader(Reponse_in1.GetResponseStream)
-                    saviez_vous.Text = Flux_in1.ReadToEnd()
-                Catch ex As Exception
-                    saviez_vous.Text = "Les informations n'ont pas pu être téléchargées. Vérifiez votre connexion internet."
-                    saviez_vous.Font = New Font(saviez_vous.Font, FontStyle.Bold)
-                    saviez_vous.ForeColor = Color.DarkRed
-                Finally
-                    If Not Reponse_in1 Is Nothing Then Reponse_in1.Close()
-                    If Not Flux_in1 Is Nothing Then Flux_in1.Close()
-                End Try
-
-                Dim Reponse_in_2 As HttpWebResponse = Nothing
-                Dim Flux_in_2 As StreamReader = Nothing
-
-                Try
-                    Dim request_2 As HttpWebRequest
-                    request_2 = HttpWebRequest.Create("http://www.meteo-editeur.example/commons_allversions/infos_bulles/historique_alertes_meteo.htm")
-                    Reponse_in_2 = CType(request_2.GetResponse(), HttpWebResponse)
-                    Flux_in_2 = New StreamReader(Reponse_in_2.GetResponseStream)
-
-                    dernier_avis_alerte.Text = Flux_in_2.ReadToEnd()
-
-                Catch ex As Exception
-                    dernier_avis_alerte.Text = "Les informations n'ont pas pu être téléchargées. Vérifiez votre connexion internet."
-                    ' Only a failed alerts download sets the offline flag back to True, and the
-                    ' controls stay enabled; the next city refresh then stops at the offline-flag
-                    ' message until Retour_en_ligne runs again.
-                    My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
-                    dernier_avis_alerte.Font = New Font(saviez_vous.Font, FontStyle.Bold)
-                    dernier_avis_alerte.ForeColor = Color.DarkRed
-                Finally
-                    If Not Reponse_in_2 Is Nothing Then Reponse_in_2.Close()
-                    If Not Flux_in_2 Is Nothing Then Flux_in_2.Close()
-                End Try
+                Téléchargement_textes_accueil()
 
                 Module_météo()
                 ' The timers start only after Module_météo has run, and not when the outer Catch
@@ -565,6 +490,90 @@ Partial Public Class fenetre1
         ' reset.
         Me.Cursor = Cursors.Arrow
     End Sub 'Retour en ligne
+
+    ''' <summary>
+    ''' The home page's news, "Le saviez-vous" tip and last alert notice, downloaded by Retour_en_ligne
+    ''' and, when the program starts online, by Load.
+    ''' </summary>
+    Private Sub Téléchargement_textes_accueil()
+        Dim Reponse_in As HttpWebResponse = Nothing
+        Dim Flux_in As StreamReader = Nothing
+
+        ' Restores the regular style and dark grey, because an earlier failed download may
+        ' have left these labels bold and dark red.
+        saviez_vous.Font = New Font(saviez_vous.Font, FontStyle.Regular)
+        saviez_vous.ForeColor = Color.FromArgb(31, 31, 31)
+        Actualites.Font = New Font(Actualites.Font, FontStyle.Regular)
+        Actualites.ForeColor = Color.FromArgb(31, 31, 31)
+        dernier_avis_alerte.Font = New Font(Actualites.Font, FontStyle.Regular)
+        dernier_avis_alerte.ForeColor = Color.FromArgb(31, 31, 31)
+
+        ' Each download has its own Try, so a failed news, tips or alerts request shows an
+        ' error text in its own label and the others still run; the outer Catch only sees
+        ' errors from the Refresh, Load and Module_météo calls of Retour_en_ligne.
+        Try
+            Dim request As HttpWebRequest
+            request = HttpWebRequest.Create("http://www.meteo-editeur.example/commons_allversions/actualites/actualites_meteo.htm")
+            Reponse_in = CType(request.GetResponse(), HttpWebResponse)
+            Flux_in = New StreamReader(Reponse_in.GetResponseStream)
+            Actualites.Text = Flux_in.ReadToEnd()
+        Catch ex As Exception
+            Actualites.Text = "Les informations n'ont pas pu être téléchargées. Vérifiez votre connexion internet."
+            Actualites.Font = New Font(Actualites.Font, FontStyle.Bold)
+            Actualites.ForeColor = Color.DarkRed
+        Finally
+            ' The response and reader are closed in Finally, so they are released whether
+            ' or not the read succeeded.
+            If Not Reponse_in Is Nothing Then Reponse_in.Close()
+            If Not Flux_in Is Nothing Then Flux_in.Close()
+        End Try
+
+        Dim Reponse_in1 As HttpWebResponse = Nothing
+        Dim Flux_in1 As StreamReader = Nothing
+
+        Try
+
+            Dim request1 As HttpWebRequest
+            ' Only the tips address depends on ZENRETIX_SM_Nom_Lien_Synchronisation; the
+            ' news and alerts addresses are fixed.
+            request1 = HttpWebRequest.Create("http://www.meteo-editeur.example/" & My.Settings.ZENRETIX_SM_Nom_Lien_Synchronisation & "/saviezvous.htm")
+
+            Reponse_in1 = CType(request1.GetResponse(), HttpWebResponse)
+            Flux_in1 = New StreamReader(Reponse_in1.GetResponseStream)
+            saviez_vous.Text = Flux_in1.ReadToEnd()
+        Catch ex As Exception
+            saviez_vous.Text = "Les informations n'ont pas pu être téléchargées. Vérifiez votre connexion internet."
+            saviez_vous.Font = New Font(saviez_vous.Font, FontStyle.Bold)
+            saviez_vous.ForeColor = Color.DarkRed
+        Finally
+            If Not Reponse_in1 Is Nothing Then Reponse_in1.Close()
+            If Not Flux_in1 Is Nothing Then Flux_in1.Close()
+        End Try
+
+        Dim Reponse_in_2 As HttpWebResponse = Nothing
+        Dim Flux_in_2 As StreamReader = Nothing
+
+        Try
+            Dim request_2 As HttpWebRequest
+            request_2 = HttpWebRequest.Create("http://www.meteo-editeur.example/commons_allversions/infos_bulles/historique_alertes_meteo.htm")
+            Reponse_in_2 = CType(request_2.GetResponse(), HttpWebResponse)
+            Flux_in_2 = New StreamReader(Reponse_in_2.GetResponseStream)
+
+            dernier_avis_alerte.Text = Flux_in_2.ReadToEnd()
+
+        Catch ex As Exception
+            dernier_avis_alerte.Text = "Les informations n'ont pas pu être téléchargées. Vérifiez votre connexion internet."
+            ' Only a failed alerts download sets the offline flag back to True, and the
+            ' controls stay enabled; the next city refresh then stops at the offline-flag
+            ' message until Retour_en_ligne runs again.
+            My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
+            dernier_avis_alerte.Font = New Font(saviez_vous.Font, FontStyle.Bold)
+            dernier_avis_alerte.ForeColor = Color.DarkRed
+        Finally
+            If Not Reponse_in_2 Is Nothing Then Reponse_in_2.Close()
+            If Not Flux_in_2 Is Nothing Then Flux_in_2.Close()
+        End Try
+    End Sub
 
     Private Sub Infobulles_mode_complet()
         'Les infos-bulles reprennent tous leurs services: dernier avis d'alerte, icône de la zone de

@@ -71,6 +71,30 @@ Public Class Fenetre1Tests
     End Sub
 
     <Fact>
+    Public Sub An_online_start_shows_the_servers_home_texts_and_the_tip_opens_what_it_names()
+        Dim web = StartWeb()
+        Try
+            Dim f = Ouvrir()
+            Assert.StartsWith("Un épisode orageux", f.Actualites.Text)
+            Assert.StartsWith("Vigilance ORANGE", f.dernier_avis_alerte.Text)
+            Assert.StartsWith("Le saviez-vous? ZENRETIX Maps", f.saviez_vous.Text)
+            Raise(f, "saviez_vous_Click")
+            Assert.True(Forms.Cartes.Visible)
+
+            ' A server that does not answer: each text tells it, and the alerts one marks the connection failed.
+            web.Stop()
+            f.Dispose()
+            f = Forms.fenetre1
+            f.Show()
+            Assert.StartsWith("Les informations n'ont pas pu être téléchargées", f.Actualites.Text)
+            Assert.StartsWith("Les informations n'ont pas pu être téléchargées", f.dernier_avis_alerte.Text)
+            Assert.True(Settings.ZENRETIX_SM_Connexion_internet_défaillante)
+        Finally
+            web.Stop()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub A_city_change_computes_that_citys_weather_and_the_icons_follow_the_2D_or_3D_choice()
         Dim web = StartWeb()
         Try
