@@ -57,6 +57,9 @@ Partial Public Class fenetre1
         heure.Visible = My.Settings.ZENRETIX_SM_heure_Visible
         heure_picture.Visible = My.Settings.ZENRETIX_SM_heure_picture_Visible
         HorlogeToolStripMenuItem1.Checked = heure.Visible
+        ToolStrip1.Visible = My.Settings.ToolStrip1_Visible
+        BarreDoutilsToolStripMenuItem1.Checked = My.Settings.ToolStrip1_Visible
+        InformationsDaffichageTemporaireToolStripMenuItem.Checked = My.Settings.ZENRETIX_SM_Autorisation_affichage_infosbulles
         If My.Settings.ZENRETIX_Total_Care_Inscription = True Then LinkLabel2.Text = "Modifier inscription à ZENRETIX Total Care..."
         DésinscriptionAuProgrammeZENRETIXTotalCareToolStripMenuItem.Enabled = My.Settings.ZENRETIX_Total_Care_Inscription
         If My.Settings.ZENRETIX_SM_Commentaire_effectué = True Then LinkLabel3.Text = "Consulter l'aide..."

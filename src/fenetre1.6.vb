@@ -600,6 +600,14 @@ Partial Public Class fenetre1
     'Affichage
     Private Sub BarreDoutilsToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles BarreDoutilsToolStripMenuItem1.Click
         ToolStrip1.Visible = BarreDoutilsToolStripMenuItem1.Checked
+        My.Settings.ToolStrip1_Visible = BarreDoutilsToolStripMenuItem1.Checked
+        My.Settings.Save()
+    End Sub
+
+    'Les infos-bulles affichées ou non, comme la case d'Options
+    Private Sub InformationsDaffichageTemporaireToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles InformationsDaffichageTemporaireToolStripMenuItem.Click
+        My.Settings.ZENRETIX_SM_Autorisation_affichage_infosbulles = InformationsDaffichageTemporaireToolStripMenuItem.Checked
+        My.Settings.Save()
     End Sub
 
     Private Sub PersonnalisationToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles PersonnalisationToolStripMenuItem.Click

@@ -148,7 +148,7 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub Toolbar_item_hides_and_shows_the_toolbar_and_home_item_goes_home()
+    Public Sub Toolbar_and_info_bubble_items_are_kept_for_the_next_start_and_home_item_goes_home()
         Dim f = Fenetre()
         Dim web = StartWeb()
         Try
@@ -157,6 +157,14 @@ Public Class MenuTests
             Assert.False(f.ToolStrip1.Visible)
             f.BarreDoutilsToolStripMenuItem1.PerformClick()
             Assert.True(f.ToolStrip1.Visible)
+            ' Hidden toolbar and info-bubbles turned off are kept for the next start.
+            f.BarreDoutilsToolStripMenuItem1.PerformClick()
+            f.InformationsDaffichageTemporaireToolStripMenuItem.PerformClick()
+            Assert.False(Settings.ZENRETIX_SM_Autorisation_affichage_infosbulles)
+            f.Dispose()
+            f = Forms.fenetre1
+            f.Show()
+            Assert.False(f.ToolStrip1.Visible OrElse f.BarreDoutilsToolStripMenuItem1.Checked OrElse f.InformationsDaffichageTemporaireToolStripMenuItem.Checked)
             f.TC_Home.SelectedIndex = 1
             f.AccueilZENRETIXToolStripMenuItem.PerformClick()
             Assert.Equal(0, f.TC_Home.SelectedIndex)
