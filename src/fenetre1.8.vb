@@ -270,10 +270,20 @@ Partial Public Class fenetre1
         End Select
     End Function
 
-    Private Sub Analyse_850_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Analyse_850_1.Click
-        WebBrowser18.Navigate("http://meteocentre.com/analyse/local/eur_850_tpw.gif?1216044936")
-        analyse_type.Text = Analyse_850_1.Text
+    'Analyses d'altitude: le type choisi va dans analyse_type et sa carte dans WebBrowser18, sur la
+    'même source que celle du thêta'w 850 hPa.
+    Private Sub Analyse_850_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Analyse_850_1.Click, Analyse_850_2.Click, Analyse_500.Click, Analyse_250.Click
+        analyse_type.Text = sender.Text
+        WebBrowser18.Navigate(Adresse_analyse())
     End Sub
+    Private Function Adresse_analyse() As String
+        Select Case analyse_type.Text
+            Case "T°C 850 hPa" : Return "http://meteocentre.com/analyse/local/eur_850_t.gif?1216044936"
+            Case "T°C 500 hPa" : Return "http://meteocentre.com/analyse/local/eur_500_t.gif?1216044936"
+            Case "Vent 250 hPa" : Return "http://meteocentre.com/analyse/local/eur_250_vent.gif?1216044936"
+            Case Else : Return "http://meteocentre.com/analyse/local/eur_850_tpw.gif?1216044936"
+        End Select
+    End Function
 
     'Les boutons Control_* passent d'une vue à l'autre de leurs onglets (animation automatique ou
     'controlée, visible ou infrarouge) et prennent le nom de la vue qu'ils ouvriront ensuite.
@@ -373,7 +383,7 @@ Partial Public Class fenetre1
         Envoi_carte_mail(Adresse_radiosondage())
     End Sub
     Private Sub Button_mail16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_mail16.Click
-        Envoi_carte_mail("http://meteocentre.com/analyse/local/eur_850_tpw.gif?1216044936")
+        Envoi_carte_mail(Adresse_analyse())
     End Sub
     Private Sub Button_mail18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_mail18.Click
         Envoi_carte_mail("http://www.meteorologic.net/map/radar/10_petit.gif")

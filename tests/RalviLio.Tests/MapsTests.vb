@@ -71,6 +71,26 @@ Public Class MapsTests
     End Sub
 
     <Fact>
+    Public Sub An_analysis_button_shows_its_map_and_the_mail_button_sends_that_address()
+        Dim f = MainWindow()
+        Raise(f, "cartes7_Click")
+        f.TabControl9.SelectedIndex = 3
+        f.Analyse_500.PerformClick()
+        Assert.Equal("T°C 500 hPa", f.analyse_type.Text)
+        ' Under Mono the browser keeps no address: the mail button gives the one it was sent to.
+        Dim adresse = "http://meteocentre.com/analyse/local/eur_500_t.gif?1216044936"
+        Dim journal = Path.GetTempFileName()
+        Dim mail = "mailto:?subject=Carte%20m%C3%A9t%C3%A9orologique&body=" & Uri.EscapeDataString(adresse)
+        Dim avant = MenuTests.Programmes(journal, mail)
+        Try
+            f.Button_mail16.PerformClick()
+            Assert.True(PumpUntil(Function() File.ReadAllText(journal).Trim() = mail, 5000))
+        Finally
+            Environment.SetEnvironmentVariable("PATH", avant)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub The_comparison_shows_the_two_maps_chosen_and_needs_both()
         Dim f = MainWindow()
         Raise(f, "cartes0_Click")

@@ -26,7 +26,7 @@ Public Class MenuTests
     ''' Stands in for the programs that the menu names (found through PATH, as Mono looks for them):
     ''' each writes its name and arguments to the journal.
     ''' </summary>
-    Private Shared Function Programmes(journal As String, ParamArray noms As String()) As String
+    Friend Shared Function Programmes(journal As String, ParamArray noms As String()) As String
         Dim dossier = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
         For Each nom In noms
             File.WriteAllText(Path.Combine(dossier, nom), "#!/bin/sh" & vbLf & "echo ""${0##*/} $*"" >> '" & journal & "'" & vbLf)
