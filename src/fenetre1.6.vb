@@ -715,6 +715,10 @@ Partial Public Class fenetre1
         End If
     End Sub
 
+    Private Sub FaitesUnDonToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles FaitesUnDonToolStripMenuItem.Click
+        Ouverture_lien("http://www.meteo-editions.example/support/faire_un_don.html")
+    End Sub
+
     Private Sub ÀProposDeCeLogicielToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ÀProposDeCeLogicielToolStripMenuItem.Click
         AboutBox_zenretix_sm.Show()
     End Sub

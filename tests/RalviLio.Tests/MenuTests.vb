@@ -68,7 +68,7 @@ Public Class MenuTests
     <Fact>
     Public Sub Web_items_go_to_SmartNavigator_or_to_the_system_which_has_no_opener_here()
         Dim f = Fenetre()
-        Dim web = {f.ParlerDeNousSurFacebookToolStripMenuItem, f.DepuisOfficeWebAppsToolStripMenuItem, f.DepuisHotmailInternetToolStripMenuItem, f.VisiterNotreSiteWebToolStripMenuItem}
+        Dim web = {f.ParlerDeNousSurFacebookToolStripMenuItem, f.DepuisOfficeWebAppsToolStripMenuItem, f.DepuisHotmailInternetToolStripMenuItem, f.VisiterNotreSiteWebToolStripMenuItem, f.FaitesUnDonToolStripMenuItem}
         Try
             For Each item In web
                 item.Visible = True
