@@ -633,6 +633,14 @@ Partial Public Class fenetre1
         calculs_orageux.Show()
     End Sub
 
+    Private Sub WidgetCartesMétéorologiquesToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles WidgetCartesMétéorologiquesToolStripMenuItem.Click, WidgetCartesMétéorologiquesToolStripMenuItem1.Click
+        Widget_cartes.Show()
+    End Sub
+
+    Private Sub WidgetMétéoDeVotreVilleToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles WidgetMétéoDeVotreVilleToolStripMenuItem.Click, WidgetMétéoDeVotreVilleToolStripMenuItem1.Click
+        Widget_météo_ville.Show()
+    End Sub
+
     Private Sub GuideConséquencesEtConseilsToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles GuideConséquencesEtConseilsToolStripMenuItem.Click
         Guide.Show()
     End Sub

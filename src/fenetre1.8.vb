@@ -498,6 +498,7 @@ Partial Public Class fenetre1
         Icônes_météo_cartes()
         meteoville_cartes.Text = Location_texte.Text
         meteoconditions_cartes.Text = Conditions_actuelles.Text
+        If Application.OpenForms.OfType(Of Widget_météo_ville)().Any() Then Widget_météo_ville.Lecture_météo_ville()
         ' The sound timer is started only after all refresh work above has finished.
         Son_météo.Interval = 100
         Son_météo.Start()

@@ -95,6 +95,29 @@ Public Class Fenetre1Tests
     End Sub
 
     <Fact>
+    Public Sub The_widgets_show_the_city_weather_as_refreshed_and_the_vigilance_map()
+        Dim web = StartWeb()
+        Try
+            Dim f = Ouvrir()
+            f.Changer_ville.SelectedItem = "Paris"
+            f.WidgetMétéoDeVotreVilleToolStripMenuItem.PerformClick()
+            Dim w = Forms.Widget_météo_ville
+            Assert.True(w.Visible AndAlso w.TopMost)
+            Assert.Equal({"Paris", f.Conditions_actuelles.Text, "15°C", f.Icone_météo.ImageLocation}, {w.ville.Text, w.conditions.Text, w.température.Text, w.Icone.ImageLocation})
+            f.Changer_ville.SelectedItem = "Lille"
+            Assert.Equal({"Lille", "19°C"}, {w.ville.Text, w.température.Text})
+
+            f.WidgetCartesMétéorologiquesToolStripMenuItem1.PerformClick()
+            Dim c = Forms.Widget_cartes
+            Assert.True(c.Visible AndAlso c.TopMost)
+            Assert.Equal(f.PictureBox7.ImageLocation, c.Carte.ImageLocation)
+            Assert.True(PumpUntil(Function() c.Carte.Image IsNot Nothing AndAlso c.Carte.Image.Width = 1, 5000))
+        Finally
+            web.Stop()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub A_city_change_computes_that_citys_weather_and_the_icons_follow_the_2D_or_3D_choice()
         Dim web = StartWeb()
         Try
