@@ -57,6 +57,9 @@ Partial Public Class fenetre1
         heure.Visible = My.Settings.ZENRETIX_SM_heure_Visible
         heure_picture.Visible = My.Settings.ZENRETIX_SM_heure_picture_Visible
         HorlogeToolStripMenuItem1.Checked = heure.Visible
+        ToolStrip1.Visible = My.Settings.ToolStrip1_Visible
+        BarreDoutilsToolStripMenuItem1.Checked = My.Settings.ToolStrip1_Visible
+        InformationsDaffichageTemporaireToolStripMenuItem.Checked = My.Settings.ZENRETIX_SM_Autorisation_affichage_infosbulles
         If My.Settings.ZENRETIX_Total_Care_Inscription = True Then LinkLabel2.Text = "Modifier inscription à ZENRETIX Total Care..."
         DésinscriptionAuProgrammeZENRETIXTotalCareToolStripMenuItem.Enabled = My.Settings.ZENRETIX_Total_Care_Inscription
         If My.Settings.ZENRETIX_SM_Commentaire_effectué = True Then LinkLabel3.Text = "Consulter l'aide..."
@@ -71,10 +74,15 @@ Partial Public Class fenetre1
         NotifyIcon1.ContextMenuStrip = ContextMenu1
 
         'Ce que le chargement (Form2) laisse à la fenêtre: la direction du vent, l'icône des cartes et,
-        'sans connexion, le mode hors-ligne
+        'sans connexion, le mode hors-ligne; en ligne, les actualités, le "saviez-vous" et le dernier
+        'avis d'alerte de l'accueil sont téléchargés comme au retour en ligne
         Exécuter_module_météo_direction_vent()
         Icônes_météo_cartes()
-        If My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True Then Mode_HL()
+        If My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True Then
+            Mode_HL()
+        Else
+            Téléchargement_textes_accueil()
+        End If
 
         Vérification_licence_produit.Start()
         Ramasse_miettes.Start()

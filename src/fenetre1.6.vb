@@ -600,6 +600,14 @@ Partial Public Class fenetre1
     'Affichage
     Private Sub BarreDoutilsToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles BarreDoutilsToolStripMenuItem1.Click
         ToolStrip1.Visible = BarreDoutilsToolStripMenuItem1.Checked
+        My.Settings.ToolStrip1_Visible = BarreDoutilsToolStripMenuItem1.Checked
+        My.Settings.Save()
+    End Sub
+
+    'Les infos-bulles affichées ou non, comme la case d'Options
+    Private Sub InformationsDaffichageTemporaireToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles InformationsDaffichageTemporaireToolStripMenuItem.Click
+        My.Settings.ZENRETIX_SM_Autorisation_affichage_infosbulles = InformationsDaffichageTemporaireToolStripMenuItem.Checked
+        My.Settings.Save()
     End Sub
 
     Private Sub PersonnalisationToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles PersonnalisationToolStripMenuItem.Click
@@ -623,6 +631,14 @@ Partial Public Class fenetre1
 
     Private Sub ZENRETIXStormCalcToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ZENRETIXStormCalcToolStripMenuItem.Click
         calculs_orageux.Show()
+    End Sub
+
+    Private Sub WidgetCartesMétéorologiquesToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles WidgetCartesMétéorologiquesToolStripMenuItem.Click, WidgetCartesMétéorologiquesToolStripMenuItem1.Click
+        Widget_cartes.Show()
+    End Sub
+
+    Private Sub WidgetMétéoDeVotreVilleToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles WidgetMétéoDeVotreVilleToolStripMenuItem.Click, WidgetMétéoDeVotreVilleToolStripMenuItem1.Click
+        Widget_météo_ville.Show()
     End Sub
 
     Private Sub GuideConséquencesEtConseilsToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles GuideConséquencesEtConseilsToolStripMenuItem.Click
@@ -705,6 +721,10 @@ Partial Public Class fenetre1
         Else
             Lancement_programme("http://www.facebook.com/home.php?#!/pages/ZENRETIX-Surveillance-m%C3%A9t%C3%A9orologique/100000000000000?sk=wall", "")
         End If
+    End Sub
+
+    Private Sub FaitesUnDonToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles FaitesUnDonToolStripMenuItem.Click
+        Ouverture_lien("http://www.meteo-editions.example/support/faire_un_don.html")
     End Sub
 
     Private Sub ÀProposDeCeLogicielToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ÀProposDeCeLogicielToolStripMenuItem.Click

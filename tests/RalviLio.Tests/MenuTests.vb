@@ -26,7 +26,7 @@ Public Class MenuTests
     ''' Stands in for the programs that the menu names (found through PATH, as Mono looks for them):
     ''' each writes its name and arguments to the journal.
     ''' </summary>
-    Private Shared Function Programmes(journal As String, ParamArray noms As String()) As String
+    Friend Shared Function Programmes(journal As String, ParamArray noms As String()) As String
         Dim dossier = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
         For Each nom In noms
             File.WriteAllText(Path.Combine(dossier, nom), "#!/bin/sh" & vbLf & "echo ""${0##*/} $*"" >> '" & journal & "'" & vbLf)
@@ -68,7 +68,7 @@ Public Class MenuTests
     <Fact>
     Public Sub Web_items_go_to_SmartNavigator_or_to_the_system_which_has_no_opener_here()
         Dim f = Fenetre()
-        Dim web = {f.ParlerDeNousSurFacebookToolStripMenuItem, f.DepuisOfficeWebAppsToolStripMenuItem, f.DepuisHotmailInternetToolStripMenuItem, f.VisiterNotreSiteWebToolStripMenuItem}
+        Dim web = {f.ParlerDeNousSurFacebookToolStripMenuItem, f.DepuisOfficeWebAppsToolStripMenuItem, f.DepuisHotmailInternetToolStripMenuItem, f.VisiterNotreSiteWebToolStripMenuItem, f.FaitesUnDonToolStripMenuItem}
         Try
             For Each item In web
                 item.Visible = True
@@ -148,7 +148,7 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub Toolbar_item_hides_and_shows_the_toolbar_and_home_item_goes_home()
+    Public Sub Toolbar_and_info_bubble_items_are_kept_for_the_next_start_and_home_item_goes_home()
         Dim f = Fenetre()
         Dim web = StartWeb()
         Try
@@ -157,6 +157,14 @@ Public Class MenuTests
             Assert.False(f.ToolStrip1.Visible)
             f.BarreDoutilsToolStripMenuItem1.PerformClick()
             Assert.True(f.ToolStrip1.Visible)
+            ' Hidden toolbar and info-bubbles turned off are kept for the next start.
+            f.BarreDoutilsToolStripMenuItem1.PerformClick()
+            f.InformationsDaffichageTemporaireToolStripMenuItem.PerformClick()
+            Assert.False(Settings.ZENRETIX_SM_Autorisation_affichage_infosbulles)
+            f.Dispose()
+            f = Forms.fenetre1
+            f.Show()
+            Assert.False(f.ToolStrip1.Visible OrElse f.BarreDoutilsToolStripMenuItem1.Checked OrElse f.InformationsDaffichageTemporaireToolStripMenuItem.Checked)
             f.TC_Home.SelectedIndex = 1
             f.AccueilZENRETIXToolStripMenuItem.PerformClick()
             Assert.Equal(0, f.TC_Home.SelectedIndex)
