@@ -23,6 +23,7 @@ Partial Class Dialog1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.Label1 = New System.Windows.Forms.Label()
+        Me.contenu = New System.Windows.Forms.TextBox()
         Me.OK_Button = New System.Windows.Forms.Button()
         Me.Cancel_Button = New System.Windows.Forms.Button()
         Me.SuspendLayout()
@@ -30,25 +31,35 @@ Partial Class Dialog1
         'Label1
         '
         Me.Label1.Location = New System.Drawing.Point(12, 12)
-        Me.Label1.Size = New System.Drawing.Size(411, 90)
-        Me.Label1.TabIndex = 2
+        Me.Label1.Size = New System.Drawing.Size(411, 17)
+        Me.Label1.TabIndex = 3
         Me.Label1.Text = "Décrivez le bug rencontré à l'équipe ZENRETIX Total Care."
         Me.Label1.Name = "Label1"
         '
+        'contenu
+        '
+        Me.contenu.AcceptsReturn = True
+        Me.contenu.Location = New System.Drawing.Point(12, 32)
+        Me.contenu.Multiline = True
+        Me.contenu.Name = "contenu"
+        Me.contenu.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.contenu.Size = New System.Drawing.Size(411, 120)
+        Me.contenu.TabIndex = 0
+        '
         'OK_Button
         '
-        Me.OK_Button.Location = New System.Drawing.Point(267, 120)
+        Me.OK_Button.Location = New System.Drawing.Point(267, 162)
         Me.OK_Button.Size = New System.Drawing.Size(75, 23)
-        Me.OK_Button.TabIndex = 0
+        Me.OK_Button.TabIndex = 1
         Me.OK_Button.Text = "OK"
         Me.OK_Button.Name = "OK_Button"
         '
         'Cancel_Button
         '
         Me.Cancel_Button.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.Cancel_Button.Location = New System.Drawing.Point(348, 120)
+        Me.Cancel_Button.Location = New System.Drawing.Point(348, 162)
         Me.Cancel_Button.Size = New System.Drawing.Size(75, 23)
-        Me.Cancel_Button.TabIndex = 1
+        Me.Cancel_Button.TabIndex = 2
         Me.Cancel_Button.Text = "Annuler"
         Me.Cancel_Button.Name = "Cancel_Button"
         '
@@ -56,10 +67,11 @@ Partial Class Dialog1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(435, 160)
+        Me.ClientSize = New System.Drawing.Size(435, 197)
         Me.Controls.Add(Me.Cancel_Button)
         Me.Controls.Add(Me.OK_Button)
         Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.contenu)
         Me.AcceptButton = Me.OK_Button
         Me.CancelButton = Me.Cancel_Button
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
@@ -74,6 +86,7 @@ Partial Class Dialog1
 
     End Sub
     Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents contenu As System.Windows.Forms.TextBox
     Friend WithEvents OK_Button As System.Windows.Forms.Button
     Friend WithEvents Cancel_Button As System.Windows.Forms.Button
 End Class
