@@ -110,4 +110,123 @@ Public Class SmallFormsTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Total_Care_asks_for_each_field_registers_only_after_the_send_and_fills_a_registered_users_fields()
+        FreshProfile()
+        MessageBoxes.Start()
+        Dim rouge = Drawing.Color.FromArgb(255, 102, 102)
+        Dim tc = Forms.ZENRETIX_Total_Care
+        tc.Show()
+        tc.TextBox_nom.Text = "Durand"
+        tc.TextBox_prenom.Text = "Léa"
+        tc.OK_Button.PerformClick()
+        Assert.Contains("Veuillez entrer une adresse e-mail.", MessageBoxes.Seen.Last())
+        Assert.Equal(rouge, tc.TextBox_mail.BackColor)
+        tc.TextBox_mail.Text = "lea@exemple.example"
+        tc.TextBox_vousnous_plus.Text = "Un forum"
+        tc.ComboBox_version_windows.Text = "Windows 7"
+        tc.OK_Button.PerformClick()
+        Assert.Contains("Nordwind Logiciels", MessageBoxes.Seen.Last())
+        Assert.Equal(rouge, tc.ComboBox_Vousetnous.BackColor)
+        Assert.NotEqual(rouge, tc.TextBox_mail.BackColor)
+        tc.ComboBox_Vousetnous.Text = "Internet"
+        tc.OK_Button.PerformClick()
+        Assert.Contains("Nous vous invitons à réessayez ultérieurement.", MessageBoxes.Seen.Last())
+        Assert.False(Settings.ZENRETIX_Total_Care_Inscription)
+        Assert.Equal("", Settings.ZENRETIX_Total_Care_Enregistrement_nom)
+        tc.Close()
+
+        Settings.ZENRETIX_Total_Care_Inscription = True
+        Settings.ZENRETIX_Total_Care_Enregistrement_nom = "Durand"
+        Settings.ZENRETIX_Total_Care_Enregistrement_mail = "lea@exemple.example"
+        Settings.ZENRETIX_Total_Care_Connu_de = "Un ami"
+        Settings.ZENRETIX_Total_Care_Autorisation_e_mailling = "False"
+        Settings.ZENRETIX_Total_Care_Optique_utilisation = "Scolaire"
+        Dim inscrit = Forms.ZENRETIX_Total_Care
+        inscrit.Show()
+        Assert.Equal("Durand", inscrit.TextBox_nom.Text)
+        Assert.Equal("lea@exemple.example", inscrit.TextBox_mail.Text)
+        Assert.Equal("Un ami", inscrit.ComboBox_Vousetnous.Text)
+        Assert.True(inscrit.RadioButton2.Checked)
+        Assert.True(inscrit.RadioButton5.Checked)
+        inscrit.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Storm_report_takes_the_registered_address_asks_for_the_place_and_reports_a_failed_send()
+        FreshProfile()
+        MessageBoxes.Start()
+        Settings.ZENRETIX_Total_Care_Inscription = True
+        Settings.ZENRETIX_Total_Care_Enregistrement_mail = "lea@exemple.example"
+        Dim orage = Forms.Orage_mail
+        orage.Show()
+        Assert.Equal("lea@exemple.example", orage.TextBox_mail.Text)
+        orage.contenu.Text = "Cumulonimbus en formation, grêle."
+        orage.OK_Button.PerformClick()
+        Assert.Contains("Veuillez indiquer le lieu du phénomène.", MessageBoxes.Seen.Last())
+        Assert.Equal(Drawing.Color.FromArgb(255, 102, 102), orage.TextBox_lieu.BackColor)
+        orage.TextBox_lieu.Text = "Arcachon"
+        orage.OK_Button.PerformClick()
+        Assert.Contains("Impossible d'envoyer votre signalement.", MessageBoxes.Seen.Last())
+        Assert.False(orage.IsDisposed)
+        orage.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Bug_report_asks_for_a_description_and_reports_a_failed_send()
+        FreshProfile()
+        MessageBoxes.Start()
+        Settings.ZENRETIX_Total_Care_Enregistrement_mail = "lea@exemple.example"
+        Dim bug = Forms.Dialog1
+        bug.Show()
+        bug.OK_Button.PerformClick()
+        Assert.Contains("Veuillez décrire le bug rencontré.", MessageBoxes.Seen.Last())
+        bug.contenu.Text = "La carte radar reste blanche."
+        bug.OK_Button.PerformClick()
+        Assert.Contains("Impossible d'envoyer votre rapport de bug.", MessageBoxes.Seen.Last())
+        Assert.False(bug.IsDisposed)
+        bug.Cancel_Button.PerformClick()
+        Assert.True(bug.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub Maps_goes_to_the_road_map_of_the_place_typed()
+        FreshProfile()
+        MessageBoxes.Start()
+        Dim cartes = Forms.Cartes
+        cartes.Show()
+        Dim vues = Addresses(cartes.WebBrowser1)
+        cartes.Button_rechercher.PerformClick()
+        Assert.Contains("Veuillez entrer le nom d'une ville", MessageBoxes.Seen.Last())
+        cartes.TextBox_lieu.Text = "La Teste-de-Buch"
+        cartes.Button_rechercher.PerformClick()
+        Assert.Equal({"http://maps.google.fr/maps?t=m&q=La%20Teste-de-Buch"}, vues)
+        cartes.Close()
+    End Sub
+
+    <Fact>
+    Public Sub StormCalc_gives_the_storm_distance_from_the_seconds_counted()
+        FreshProfile()
+        MessageBoxes.Start()
+        Dim calcul = Forms.calculs_orageux
+        calcul.Show()
+        calcul.TextBox_secondes.Text = "3"
+        calcul.Button_calculer.PerformClick()
+        Assert.Equal("L'orage se trouve à environ " & Format(1.0, "0.0") & " km de vous.", calcul.Label_résultat.Text)
+        calcul.TextBox_secondes.Text = "trois"
+        calcul.Button_calculer.PerformClick()
+        Assert.Contains("Veuillez entrer le nombre de secondes", MessageBoxes.Seen.Last())
+        calcul.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SmartNavigator_opened_bare_shows_the_publishers_home_page()
+        FreshProfile()
+        Dim navigateur = Forms.Navigateur
+        Dim vues = Addresses(navigateur.WebBrowser1)
+        navigateur.Show()
+        Assert.Equal({"http://www.meteo-editions.example/"}, vues)
+        navigateur.Close()
+    End Sub
+
 End Class

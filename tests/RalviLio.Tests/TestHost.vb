@@ -92,6 +92,41 @@ Friend Module TestHost
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The addresses a web browser is sent to. Under Mono its engine is a null browser that drops
+    ''' them: a recorder goes between the browser and that engine and keeps each one.
+    ''' </summary>
+    Friend Function Addresses(browser As WebBrowser) As List(Of String)
+        Dim host = GetType(WebBrowserBase).GetField("webHost", BindingFlags.Instance Or BindingFlags.NonPublic)
+        Dim seen As New List(Of String)
+        host.SetValue(browser, New Recorder(host.FieldType, host.GetValue(browser), seen).GetTransparentProxy())
+        Return seen
+    End Function
+
+    Private Class Recorder
+        Inherits Runtime.Remoting.Proxies.RealProxy
+        Private ReadOnly Target As Object, Seen As List(Of String)
+
+        Sub New(type As Type, target As Object, seen As List(Of String))
+            MyBase.New(type)
+            Me.Target = target
+            Me.Seen = seen
+        End Sub
+
+        Public Overrides Function Invoke(msg As Runtime.Remoting.Messaging.IMessage) As Runtime.Remoting.Messaging.IMessage
+            Dim m = CType(msg, Runtime.Remoting.Messaging.IMethodCallMessage)
+            Dim result As Object
+            If m.MethodName = "get_Navigation" Then
+                Dim navigation = CType(m.MethodBase, MethodInfo)
+                result = New Recorder(navigation.ReturnType, navigation.Invoke(Target, Nothing), Seen).GetTransparentProxy()
+            Else
+                If m.MethodName = "Go" Then Seen.Add(CStr(m.Args(0)))
+                result = If(Target Is Nothing, Nothing, m.MethodBase.Invoke(Target, m.Args))
+            End If
+            Return New Runtime.Remoting.Messaging.ReturnMessage(result, Nothing, 0, m.LogicalCallContext, m)
+        End Function
+    End Class
+
 End Module
 
 ''' <summary>
