@@ -11,7 +11,12 @@ Public Class ZENRETIX_ReportReader_confirmation
     Private Sub Enregistrer_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Enregistrer_Button.Click
         If ZENRETIX_ReportReader.modification_fichier_météo = "1" Then ZENRETIX_ReportReader.enregistrement_direct()
         If ZENRETIX_ReportReader.modification_fichier_chasse = "1" Then ZENRETIX_ReportReader.Enregistrement_chasse()
-        autorisation_fermeture = 1
+        ' Un enregistrement fait remet son indicateur à "0" : annulé, il laisse l'éditeur ouvert.
+        If ZENRETIX_ReportReader.modification_fichier_météo = "1" OrElse ZENRETIX_ReportReader.modification_fichier_chasse = "1" Then
+            autorisation_fermeture = 0
+        Else
+            autorisation_fermeture = 1
+        End If
         Me.Close()
     End Sub
 
