@@ -238,7 +238,12 @@ Partial Public Class ZENRETIX_ReportReader
             fichier.XmlResolver = Nothing
             fichier.Load(location_fichier_météo)
             ' Seules les notes se modifient ici : les informations du bulletin restent celles du fichier.
-            fichier.DocumentElement("Commentaires")("Texte").InnerText = RichTextBox1.Text
+            ' Le texte d'invite n'est pas une note : il s'enregistre vide.
+            If RichTextBox1.Text = "Ajouter des notes sur le rapport ici" Then
+                fichier.DocumentElement("Commentaires")("Texte").InnerText = ""
+            Else
+                fichier.DocumentElement("Commentaires")("Texte").InnerText = RichTextBox1.Text
+            End If
             fichier.Save(location_fichier_météo)
             taille_fichier_météo = RichTextBox1.TextLength
             modification_fichier_météo = "0"
