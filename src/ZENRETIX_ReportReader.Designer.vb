@@ -711,6 +711,7 @@ Partial Class ZENRETIX_ReportReader
         Me.NouveauToolStripButton1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.NouveauToolStripButton1.Name = "NouveauToolStripButton1"
         Me.NouveauToolStripButton1.Text = "Nouveau"
+        Me.NouveauToolStripButton1.Visible = False
         '
         'OuvrirToolStripButton1
         '
