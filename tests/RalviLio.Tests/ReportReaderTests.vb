@@ -90,6 +90,38 @@ Public Class ReportReaderTests
     End Sub
 
     <Fact>
+    Public Sub Enregistrer_sans_notes_écrit_des_notes_vides()
+        Dim rapport = RapportMétéo(Préparer())
+        Dim rr = Ouvrir(rapport)
+        rr.RichTextBox1.Text = Invite
+        rr.ToolStripButton32.PerformClick()
+        Assert.Equal("", Texte(rapport, "Commentaires", "Texte"))
+        rr.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Un_nouveau_rapport_reste_ouvert_quand_l_enregistrement_demandé_à_la_fermeture_est_annulé()
+        Dim chasse = Path.Combine(Préparer(), "Chasse du 2 juin.smcr")
+        Dim rr = Forms.ZENRETIX_ReportReader
+        rr.Show()
+        rr.TabControl2.SelectedIndex = 1
+        rr.TextBox2.Text = "Léa"
+        ' La boîte d'enregistrement s'ouvre depuis le bouton : il est cliqué hors de la veille.
+        Dim enregistrer As Action(Of Form) = Sub(f) f.BeginInvoke(New Action(AddressOf CType(f, RalviLio.ZENRETIX_ReportReader_confirmation).Enregistrer_Button.PerformClick))
+        Dialogues.Réponses.Enqueue(enregistrer)
+        Dialogues.Réponses.Enqueue(Sub(f) f.DialogResult = DialogResult.Cancel)
+        rr.Close()
+        Assert.False(rr.IsDisposed)
+        Assert.Equal("1", rr.modification_fichier_chasse)
+
+        Dialogues.Réponses.Enqueue(enregistrer)
+        Dialogues.Réponses.Enqueue(Dialogues.Fichier(chasse))
+        rr.Close()
+        Assert.True(rr.IsDisposed)
+        Assert.Equal("Léa", Texte(chasse, "Fiche_signalitique", "Prénom"))
+    End Sub
+
+    <Fact>
     Public Sub Le_rapport_de_chasse_est_enregistré_effacé_puis_rouvert()
         Dim chasse = Path.Combine(Préparer(), "Chasse du 1er juin.smcr")
         Settings.ZENRETIX_API_Vers_ZENRETIX_ReportReader_Titre = "ZENRETIX ReportReader 2.1"
@@ -225,7 +257,8 @@ End Class
 
 ''' <summary>
 ''' Répond, depuis la boucle de messages, aux boîtes modales du rapport (choix de fichier,
-''' confirmation de fermeture) : chaque réponse s'applique à la prochaine boîte affichée.
+''' confirmation de fermeture) : chaque réponse s'applique à la prochaine boîte affichée, la
+''' dernière ouverte quand l'une s'ouvre depuis l'autre.
 ''' </summary>
 Friend Module Dialogues
     Friend ReadOnly Réponses As New Queue(Of Action(Of Form))
@@ -243,7 +276,7 @@ Friend Module Dialogues
     End Sub
 
     Private Sub Veille_Tick(sender As Object, e As EventArgs) Handles Veille.Tick
-        Dim boîte = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.Modal AndAlso f.GetType().Name <> "MessageBoxForm")
+        Dim boîte = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso f.Modal AndAlso f.GetType().Name <> "MessageBoxForm")
         If boîte IsNot Nothing AndAlso Réponses.Count > 0 Then Réponses.Dequeue()(boîte)
     End Sub
 
