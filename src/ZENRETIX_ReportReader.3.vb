@@ -299,8 +299,9 @@ Partial Public Class ZENRETIX_ReportReader
             Else
                 If RichTextBox_chasse.Text = "Ajouter des notes sur le rapport ici" Then
                     texte_temporaire = ""
+                Else
+                    texte_temporaire = RichTextBox_chasse.Text
                 End If
-                texte_temporaire = RichTextBox_chasse.Text
                 Dim d As Date = Date.Today
                 ' The name holds today's long date, so there is one auto-save file per report per
                 ' day. Each tick rewrites it from the template.
@@ -349,6 +350,8 @@ Partial Public Class ZENRETIX_ReportReader
 
                 If RichTextBox1.Text = "Ajouter des notes sur le rapport ici" Then
                     t13 = ""
+                Else
+                    t13 = RichTextBox1.Text
                 End If
 
                 Try
@@ -415,9 +418,7 @@ Partial Public Class ZENRETIX_ReportReader
                     For Each node As XmlElement In fichier_commentaires_xml.DocumentElement("Commentaires").ChildNodes
 
                         If node.Name = "Texte" Then
-                            ' The text is written as it stands, so the prompt text is saved when
-                            ' no notes were entered.
-                            node.InnerText = RichTextBox1.Text
+                            node.InnerText = t13
                         End If
 
                     Next
@@ -457,6 +458,8 @@ Partial Public Class ZENRETIX_ReportReader
 
             If RichTextBox1.Text = "Ajouter des notes sur le rapport ici" Then
                 t13 = ""
+            Else
+                t13 = RichTextBox1.Text
             End If
             Dim _AppPath As String
             _AppPath = myDialog.FileName
@@ -492,7 +495,7 @@ Partial Public Class ZENRETIX_ReportReader
             _write.WriteLine(t22)
 
             ' The notes come last and can span several lines.
-            _write.WriteLine(RichTextBox1.Text)
+            _write.WriteLine(t13)
             _write.Close()
 
             ' This is the baseline the closing check compares against. It is updated only after a

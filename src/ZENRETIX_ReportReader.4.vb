@@ -299,6 +299,8 @@ Partial Public Class ZENRETIX_ReportReader
             If nom_fichier.ShowDialog = Windows.Forms.DialogResult.OK Then
                 If RichTextBox1.Text = "Ajouter des notes sur le rapport ici" Then
                     t13 = ""
+                Else
+                    t13 = RichTextBox1.Text
                 End If
                 chemin = nom_fichier.FileName
                 ' File.Copy is called without overwrite and would throw if the chosen file already
@@ -372,7 +374,7 @@ Partial Public Class ZENRETIX_ReportReader
                     Next
                     For Each enfant As XmlElement In fichier.DocumentElement("Commentaires").ChildNodes
                         If enfant.Name = "Texte" Then
-                            enfant.InnerText = RichTextBox1.Text
+                            enfant.InnerText = t13
                         End If
                     Next
 
@@ -409,6 +411,8 @@ Partial Public Class ZENRETIX_ReportReader
         If nom_fichier.ShowDialog = Windows.Forms.DialogResult.OK Then
             If RichTextBox1.Text = "Ajouter des notes sur le rapport ici" Then
                 t13 = ""
+            Else
+                t13 = RichTextBox1.Text
             End If
             chemin = nom_fichier.FileName
             Dim fichier As FileStream = File.Create(chemin)
@@ -436,7 +440,7 @@ Partial Public Class ZENRETIX_ReportReader
             crire.WriteLine(Me.t20)
             crire.WriteLine(Me.t21)
             crire.WriteLine(Me.t22)
-            crire.WriteLine(Me.RichTextBox1.Text)
+            crire.WriteLine(Me.t13)
             crire.Close()
             taille_fichier_météo = RichTextBox1.TextLength
         End If

@@ -96,6 +96,11 @@ Public Class ReportReaderTests
         rr.RichTextBox1.Text = Invite
         rr.ToolStripButton32.PerformClick()
         Assert.Equal("", Texte(rapport, "Commentaires", "Texte"))
+        ' Enregistrer sous aussi.
+        Dim copie = Path.Combine(Path.GetDirectoryName(rapport), "copie.smmr")
+        Dialogues.Réponses.Enqueue(Dialogues.Fichier(copie))
+        rr.ToolStripButton33.PerformClick()
+        Assert.Equal("", Texte(copie, "Commentaires", "Texte"))
         rr.Close()
     End Sub
 
