@@ -457,6 +457,10 @@ Partial Public Class fenetre1
     ''' fires.
     ''' </summary>
     Private Sub fenetre1_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        'Mono dessine devant le dernier contrôle ajouté: la barre d'outils, l'horloge et l'aide passent devant, comme sous Windows
+        For Each Contrôle As Control In New Control() {ToolStrip1, heure, heure_picture, Aide_Show}
+            Contrôle.BringToFront()
+        Next
         If TaskbarManager.IsPlatformSupported Then
 
             ' Initialize thumbnail buttons
