@@ -213,21 +213,23 @@ Partial Public Class Bienvenue
 
                     ' Port 587 with EnableSsl makes SmtpClient upgrade the connection with
                     ' STARTTLS after connecting.
-                    Dim SmtpMail As New SmtpClient("smtp.live.com", 587)
-                    SmtpMail.EnableSsl = True
+                    Using SmtpMail As New SmtpClient("smtp.live.com", 587)
+                        SmtpMail.EnableSsl = True
 
-                    SmtpMail.Credentials = New System.Net.NetworkCredential("rapports@nordwind.example", "<SMTP_PASSWORD>")
+                        SmtpMail.Credentials = New System.Net.NetworkCredential("rapports@nordwind.example", "<SMTP_PASSWORD>")
 
-                    ' Send is synchronous, so the UI thread waits for the server or for
-                    ' SmtpClient's timeout (100 seconds by default). The wait cursor set above
-                    ' covers that time.
-                    SmtpMail.Send(Mail_RapportInstallation)
+                        ' Send is synchronous, so the UI thread waits for the server or for
+                        ' SmtpClient's timeout (100 seconds by default). The wait cursor set above
+                        ' covers that time.
+                        SmtpMail.Send(Mail_RapportInstallation)
+                    End Using
 
                 Catch ex As Exception
                     ' Any failure to build or send the report is swallowed. The wizard still shows
                     ' the main window, clears the first-run flags and closes.
                     Me.Cursor = Cursors.Arrow
                 End Try
+                Mail_RapportInstallation.Dispose()
 
             Else
                 Dim DATE_d_Inscription As Date = Date.Today
@@ -348,16 +350,18 @@ Partial Public Class Bienvenue
 
                     Mail_RapportInstallation.To.Add(New MailAddress("support@nordwind.example", "Rapport d'installation (Installation)"))
 
-                    Dim SmtpMail As New SmtpClient("smtp.live.com", 587)
-                    SmtpMail.EnableSsl = True
+                    Using SmtpMail As New SmtpClient("smtp.live.com", 587)
+                        SmtpMail.EnableSsl = True
 
-                    SmtpMail.Credentials = New System.Net.NetworkCredential("rapports@nordwind.example", "<SMTP_PASSWORD>")
+                        SmtpMail.Credentials = New System.Net.NetworkCredential("rapports@nordwind.example", "<SMTP_PASSWORD>")
 
-                    SmtpMail.Send(Mail_RapportInstallation)
+                        SmtpMail.Send(Mail_RapportInstallation)
+                    End Using
 
                 Catch ex As Exception
                     Me.Cursor = Cursors.Arrow
                 End Try
+                Mail_RapportInstallation.Dispose()
             End If
 
             ' This runs whether or not the report was sent.
@@ -543,12 +547,13 @@ Partial Public Class Bienvenue
 
                             Mail_Inscription.To.Add(New MailAddress("totalcare@nordwind.example", "Inscription ZENRETIX Total Care"))
 
-                            Dim SmtpMail As New SmtpClient("smtp.live.com", 587)
-                            SmtpMail.EnableSsl = True
+                            Using SmtpMail As New SmtpClient("smtp.live.com", 587)
+                                SmtpMail.EnableSsl = True
 
-                            SmtpMail.Credentials = New System.Net.NetworkCredential("rapports@nordwind.example", "<SMTP_PASSWORD>")
+                                SmtpMail.Credentials = New System.Net.NetworkCredential("rapports@nordwind.example", "<SMTP_PASSWORD>")
 
-                            SmtpMail.Send(Mail_Inscription)
+                                SmtpMail.Send(Mail_Inscription)
+                            End Using
 
                             ' Settings are written only after Send has returned, so a failed send
                             ' leaves the stored registration unchanged.
@@ -608,6 +613,7 @@ Partial Public Class Bienvenue
                             My.Settings.ZENRETIX_SM_Assistant_Inscription_Avertissement = True
                             Me.Cursor = Cursors.Arrow
                         End Try
+                        Mail_Inscription.Dispose()
                         Me.Cursor = Cursors.Arrow
                     End If
                 Else
@@ -671,12 +677,13 @@ Partial Public Class Bienvenue
 
                             Mail_Inscription.To.Add(New MailAddress("totalcare@nordwind.example", "MAJ Inscription ZENRETIX Total Care"))
 
-                            Dim SmtpMail As New SmtpClient("smtp.live.com", 587)
-                            SmtpMail.EnableSsl = True
+                            Using SmtpMail As New SmtpClient("smtp.live.com", 587)
+                                SmtpMail.EnableSsl = True
 
-                            SmtpMail.Credentials = New System.Net.NetworkCredential("rapports@nordwind.example", "<SMTP_PASSWORD>")
+                                SmtpMail.Credentials = New System.Net.NetworkCredential("rapports@nordwind.example", "<SMTP_PASSWORD>")
 
-                            SmtpMail.Send(Mail_Inscription)
+                                SmtpMail.Send(Mail_Inscription)
+                            End Using
 
                             My.Settings.ZENRETIX_Total_Care_Enregistrement_mail = TextBox_mail.Text
                             My.Settings.ZENRETIX_Total_Care_Enregistrement_nom = TextBox_nom.Text
@@ -724,6 +731,7 @@ Partial Public Class Bienvenue
                             My.Settings.ZENRETIX_SM_Assistant_Inscription_Avertissement = True
                             Me.Cursor = Cursors.Arrow
                         End Try
+                        Mail_Inscription.Dispose()
                         Me.Cursor = Cursors.Arrow
                     End If
                 End If
@@ -737,11 +745,10 @@ Partial Public Class Bienvenue
             ' Page 4 is the last page. Renaming the button to "Fermer" makes the next click take
             ' the closing path at the top.
             TabControl1.SelectedIndex = 4
+            ProgressBar1.Value = 100
             If TaskbarManager.IsPlatformSupported Then
-                ' ProgressBar1 is moved only when the taskbar is supported, so the window bar and
-                ' the taskbar always show the same value. Pages 1 to 4 map to 10, 45, 80 and 100
-                ' out of 100.
-                ProgressBar1.Value = 100
+                ' The taskbar, when supported, shows the same value as ProgressBar1. Pages 1 to 4
+                ' map to 10, 45, 80 and 100 out of 100.
                 TaskbarManager.Instance.SetProgressValue(ProgressBar1.Value, 100, Me.Handle)
             End If
 
@@ -756,8 +763,8 @@ Partial Public Class Bienvenue
             If My.Settings.ZENRETIX_SM_Assistant_Inscription_Erreur = False Then
                 TabControl1.SelectedIndex = 3
                 ' Affichage -> Configuration en cours
+                ProgressBar1.Value = 80
                 If TaskbarManager.IsPlatformSupported Then
-                    ProgressBar1.Value = 80
                     TaskbarManager.Instance.SetProgressValue(ProgressBar1.Value, 100, Me.Handle)
                 End If
                 ' The ignore button belongs to page 2 only. It is shown on arrival there and
@@ -768,8 +775,8 @@ Partial Public Class Bienvenue
         ElseIf TabControl1.SelectedIndex = 1 Then
             TabControl1.SelectedIndex = 2
             ' Affichage -> Inscription en cours
+            ProgressBar1.Value = 45
             If TaskbarManager.IsPlatformSupported Then
-                ProgressBar1.Value = 45
                 TaskbarManager.Instance.SetProgressValue(ProgressBar1.Value, 100, Me.Handle)
             End If
             Button_ignorer.Visible = True
@@ -813,8 +820,8 @@ Partial Public Class Bienvenue
         ElseIf TabControl1.SelectedIndex = 0 Then
             TabControl1.SelectedIndex = 1
             ' Affichage -> Configuration en cours
+            ProgressBar1.Value = 10
             If TaskbarManager.IsPlatformSupported Then
-                ProgressBar1.Value = 10
                 TaskbarManager.Instance.SetProgressValue(ProgressBar1.Value, 100, Me.Handle)
             End If
             precedent_button.Visible = True
