@@ -26,8 +26,8 @@ Partial Public Class Bienvenue
 
     Private Sub precedent_button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles precedent_button.Click
         If TabControl1.SelectedIndex = 1 Then
+            ProgressBar1.Value = 0
             If TaskbarManager.IsPlatformSupported Then
-                ProgressBar1.Value = 0
                 TaskbarManager.Instance.SetProgressValue(ProgressBar1.Value, 100, Me.Handle)
             End If
 
@@ -36,23 +36,23 @@ Partial Public Class Bienvenue
             precedent_button.Visible = False
         ElseIf TabControl1.SelectedIndex = 2 Then
             TabControl1.SelectedIndex = 1
+            ProgressBar1.Value = 10
             If TaskbarManager.IsPlatformSupported Then
-                ProgressBar1.Value = 10
                 TaskbarManager.Instance.SetProgressValue(ProgressBar1.Value, 100, Me.Handle)
             End If
             Button_ignorer.Visible = False
         ElseIf TabControl1.SelectedIndex = 3 Then
             TabControl1.SelectedIndex = 2
+            ProgressBar1.Value = 45
             If TaskbarManager.IsPlatformSupported Then
-                ProgressBar1.Value = 45
                 TaskbarManager.Instance.SetProgressValue(ProgressBar1.Value, 100, Me.Handle)
             End If
             Button_ignorer.Visible = True
         ElseIf TabControl1.SelectedIndex = 4 Then
             verif = "0"
 
+            ProgressBar1.Value = 80
             If TaskbarManager.IsPlatformSupported Then
-                ProgressBar1.Value = 80
                 TaskbarManager.Instance.SetProgressValue(ProgressBar1.Value, 100, Me.Handle)
             End If
 
@@ -310,7 +310,7 @@ Partial Public Class Bienvenue
 
             If My.Settings.ZENRETIX_Total_Care_Inscription = False Then
                 result2 = MsgBox("Cette inscription vous permettra une assistance client personnalisé, l'envoi de rapport de bug, d'avis de phénomènes dangeureux et bien plus..." & vbNewLine & vbNewLine & _
-                                 "Souhaitez-vous réellement ignorer votre inscription au programme ZENRETIX Total Care?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question, _
+                                 "Souhaitez-vous réellement ignorer votre inscription au programme ZENRETIX Total Care?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, _
                                  "Inscription au programme ZENRETIX Total Care")
 
                 If result2 = MsgBoxResult.No Then
@@ -321,8 +321,8 @@ Partial Public Class Bienvenue
                 Else
                     TabControl1.SelectedIndex = 3
 
+                    ProgressBar1.Value = 80
                     If TaskbarManager.IsPlatformSupported Then
-                        ProgressBar1.Value = 80
                         TaskbarManager.Instance.SetProgressValue(ProgressBar1.Value, 100, Me.Handle)
                     End If
 
@@ -335,7 +335,7 @@ Partial Public Class Bienvenue
             Else
 
                 result3 = MsgBox("La réactualisation de votre inscription à ZENRETIX Total Care nous permettra d'adapter notre suivi client et notre assistance en fonction de l'évolution de l'utilisation que vous faites de notre application." & vbNewLine & vbNewLine & _
-                                 "Souhaitez-vous réellement ignorer la réactualisation de votre inscription au programme ZENRETIX Total Care?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question, _
+                                 "Souhaitez-vous réellement ignorer la réactualisation de votre inscription au programme ZENRETIX Total Care?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, _
                                 "Mise à jour d'inscription au programme ZENRETIX Total Care")
 
                 If result3 = MsgBoxResult.No Then
@@ -346,8 +346,8 @@ Partial Public Class Bienvenue
                 Else
                     TabControl1.SelectedIndex = 3
 
+                    ProgressBar1.Value = 80
                     If TaskbarManager.IsPlatformSupported Then
-                        ProgressBar1.Value = 80
                         TaskbarManager.Instance.SetProgressValue(ProgressBar1.Value, 100, Me.Handle)
                     End If
 
@@ -365,8 +365,8 @@ Partial Public Class Bienvenue
         Else
             TabControl1.SelectedIndex = 3
 
+            ProgressBar1.Value = 80
             If TaskbarManager.IsPlatformSupported Then
-                ProgressBar1.Value = 80
                 TaskbarManager.Instance.SetProgressValue(ProgressBar1.Value, 100, Me.Handle)
             End If
 
