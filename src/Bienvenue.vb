@@ -41,8 +41,8 @@ Partial Public Class Bienvenue
                     Case 0
                         windowsVersion = "Windows 95"
                     Case 10
-                        Select Case osInfo.Version.Revision.ToString()
-                            Case "2222A"
+                        Select Case osInfo.Version.Build And &HFFFF
+                            Case 2222
                                 windowsVersion = "Windows 98 Second Edition"
                             Case Else
                                 windowsVersion = "Windows 98"
@@ -50,9 +50,8 @@ Partial Public Class Bienvenue
                     Case 90
                         windowsVersion = "Windows Me"
                 End Select
-            ' Only NT majors 3 to 6 get a name; major 5 with minor above 2, major 6 with minor
-            ' above 1, and any platform other than these two return Nothing, and the tooltip then
-            ' shows only its prefix.
+            ' Only NT majors 3 to 6 get a name; major 5 with minor above 2 and any platform other
+            ' than these two return Nothing, and the tooltip then shows only its prefix.
             Case PlatformID.Win32NT
                 Select Case osInfo.Version.Major
                     Case 3
@@ -74,6 +73,8 @@ Partial Public Class Bienvenue
                                 windowsVersion = "Windows Vista"
                             Case 1
                                 windowsVersion = "Windows 7"
+                            Case Else
+                                windowsVersion = "Version de Windows non reconnue. Une mise à jour est peut-être nécessaire."
                         End Select
                     Case Else
                         windowsVersion = "Version de Windows non reconnue. Une mise à jour est peut-être nécessaire."
