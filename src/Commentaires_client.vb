@@ -91,12 +91,13 @@ Public Class Commentaires_client
                     Next
 
                     'Serveur SMTP et méthode d'identification.
-                    Dim smtp As New System.Net.Mail.SmtpClient("smtp.live.com", 587)
-                    ' Port 587 with EnableSsl upgrades the connection through STARTTLS.
-                    smtp.EnableSsl = True
-                    smtp.Credentials = New System.Net.NetworkCredential("<smtp-user>", "<smtp-password>")
-                    'Envoie le mail.
-                    smtp.Send(zenretix_rep)
+                    Using smtp As New System.Net.Mail.SmtpClient("smtp.live.com", 587)
+                        ' Port 587 with EnableSsl upgrades the connection through STARTTLS.
+                        smtp.EnableSsl = True
+                        smtp.Credentials = New System.Net.NetworkCredential("<smtp-user>", "<smtp-password>")
+                        'Envoie le mail.
+                        smtp.Send(zenretix_rep)
+                    End Using
 
                     Me.Cursor = Cursors.Arrow
                     ' The "feedback done" setting is only touched for this program name, and only
@@ -139,6 +140,7 @@ Public Class Commentaires_client
                     TextBox_mail.BackColor = Color.FromArgb(255, 102, 102)
 
                 End Try
+                zenretix_rep.Dispose()
                 Me.DialogResult = DialogResult.OK
 
             End If
