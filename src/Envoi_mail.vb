@@ -36,13 +36,14 @@ Public Class Envoi_mail
                 ZENRETIX_ReportReader.Enregistrement_chasse()
             End If
 
+            Dim objmail As System.Net.Mail.MailMessage = Nothing
             Try
                 ' MailAddress throws on a badly formed address, and Attachment throws if the file
                 ' cannot be opened. Both land in the Catch below, which shows the same generic
                 ' message.
                 Dim objfrom As New System.Net.Mail.MailAddress(TextBox_mail.Text)
                 Dim objto As New System.Net.Mail.MailAddress(TextBox_correspondant.Text)
-                Dim objmail As New System.Net.Mail.MailMessage(objfrom, objto)
+                objmail = New System.Net.Mail.MailMessage(objfrom, objto)
                 ' The default subject is written back into the box, so it also shows on a retry.
                 If TextBox_objet.Text = "" Then
                     TextBox_objet.Text = "Pas d'objet"
@@ -80,6 +81,10 @@ Public Class Envoi_mail
                        "- Vérifiez que votre anti-virus ou votre pare-feu ne bloque pas l'application." & vbNewLine & _
                        "- Assurez-vous que le rapport à été correctement enregistré sur l'ordinateur." & vbNewLine & vbNewLine & _
                        "Pour plus d'informations sur les procédures à suivre, consulter l'aide interactive.", MsgBoxStyle.Critical, "Erreur lors de l'envoi")
+            Finally
+                If objmail IsNot Nothing Then
+                    objmail.Dispose()
+                End If
             End Try
         End If
     End Sub
