@@ -11,7 +11,7 @@ Module Module1
 
     ''' <summary>
     ''' Returns Nothing when no case matches: an unlisted platform, an unlisted minor version,
-    ''' or a 5.x or 6.x minor not handled below.
+    ''' or a 5.x minor not handled below.
     ''' </summary>
     Function getVersion() As String
         Dim version As String = Nothing
@@ -29,7 +29,7 @@ Module Module1
                         Case 0
                             version = "Windows 95"
                         Case 10
-                            If .Version.Revision.ToString = "2222A" Then
+                            If (.Version.Build And &HFFFF) = 2222 Then
                                 version = "Windows 98 Second Edition"
                             Else
                                 version = "Windows 98"
@@ -57,13 +57,15 @@ Module Module1
                                     version = "Windows Server 2003"
                             End Select
                         Case 6
-                            ' Only 6.0 and 6.1 are named. Other 6.x minors leave the result as
-                            ' Nothing, not the unrecognised-version text.
+                            ' Only 6.0 and 6.1 are named. Other 6.x minors get the
+                            ' unrecognised-version text.
                             Select Case .Version.Minor
                                 Case 0
                                     version = "Windows Vista"
                                 Case 1
                                     version = "Windows 7"
+                                Case Else
+                                    version = "Version de Windows non reconnue. Une mise à jour est peut-être nécessaire."
                             End Select
                         ' Reached only for NT major versions other than 3 to 6.
                         Case Else
