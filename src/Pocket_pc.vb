@@ -45,6 +45,7 @@ Public Class Pocket_pc
     End Sub
 
     Private WithEvents Client As New WebClient
+    Private fermerApresAnnulation As Boolean = False
 
     Private Sub Client_DownloadFileCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles Client.DownloadFileCompleted
         'Affichage dans la label perso du résultat du téléchargement (terminé/annulé/erreure) 
@@ -67,6 +68,10 @@ Public Class Pocket_pc
             'Le fichier téléchargée, avec erreure, est annulé
             If My.Computer.FileSystem.FileExists(enregistrer.Text) Then
                 My.Computer.FileSystem.DeleteFile(enregistrer.Text)
+            End If
+            If fermerApresAnnulation Then
+                DialogResult = System.Windows.Forms.DialogResult.Cancel
+                Me.Close()
             End If
 
         End If
@@ -110,6 +115,12 @@ Public Class Pocket_pc
     End Function
 
     Private Sub Annuler_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Annuler.Click
+        If Client.IsBusy Then
+            fermerApresAnnulation = True
+            Label3.Text = "Annulation en cours..."
+            Client.CancelAsync()
+            Return
+        End If
         DialogResult = System.Windows.Forms.DialogResult.Cancel 'Bouton "annuler" considéré comme "terminée" en cas de fermeture par mégarde
         Me.Close()
     End Sub
