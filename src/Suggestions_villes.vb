@@ -97,10 +97,11 @@ Public Class Suggestions_villes
 
                     ' Port 587 with EnableSsl uses STARTTLS. SmtpClient does not support implicit
                     ' SSL on port 465.
-                    Dim smtp As New System.Net.Mail.SmtpClient("smtp.live.com", 587) 'Déclaration d'une nouvelle instance MailClient (fournisseur: live | port: 587)
-                    smtp.EnableSsl = True 'Activation du cryptage
-                    smtp.Credentials = New System.Net.NetworkCredential("<SMTP_USER>", "<SMTP_PASSWORD>") 'Ajout des identifiants relatifs au compte
-                    smtp.Send(comment) 'Envoi du message
+                    Using smtp As New System.Net.Mail.SmtpClient("smtp.live.com", 587) 'Déclaration d'une nouvelle instance MailClient (fournisseur: live | port: 587)
+                        smtp.EnableSsl = True 'Activation du cryptage
+                        smtp.Credentials = New System.Net.NetworkCredential("<SMTP_USER>", "<SMTP_PASSWORD>") 'Ajout des identifiants relatifs au compte
+                        smtp.Send(comment) 'Envoi du message
+                    End Using
 
                     Me.Cursor = Cursors.Arrow 'gestion du curseur
 
@@ -109,6 +110,7 @@ Public Class Suggestions_villes
                     comment.Attachments.Clear() 'Nettoyage des pièces jointes
                     Me.TextBox_mail.BackColor = Color.FromArgb(255, 255, 255)
 
+                    Me.DialogResult = Windows.Forms.DialogResult.OK
                     Me.Close()
 
                 Catch ex As Exception
@@ -120,11 +122,11 @@ Public Class Suggestions_villes
                     comment.Attachments.Clear() 'Nettoyage des pièces jointes
                     Me.TextBox_mail.BackColor = Color.FromArgb(255, 102, 102)
 
-                End Try
+                Finally
 
-                ' This is reached after both the success path and the failure path of the Try
-                ' above.
-                Me.DialogResult = Windows.Forms.DialogResult.OK
+                    comment.Dispose()
+
+                End Try
 
             End If
         End If
