@@ -317,8 +317,8 @@ Partial Public Class ZENRETIX_ReportReader
 
                     fichier.Load(chemin)
                     ' The template's root must hold an "Informations" and a "Commentaires"
-                    ' element, whose children are all elements. Otherwise the exception is
-                    ' swallowed and the saved file stays an unfilled copy of the template.
+                    ' element, whose children are all elements. Otherwise the error is
+                    ' reported and the saved file stays an unfilled copy of the template.
                     For Each enfant1 As XmlElement In fichier.DocumentElement("Informations").ChildNodes
                         ' Only elements whose names match exactly get a value; any other element
                         ' keeps its template text. t3, t4, t6, t11, t13 and t21 have no element
@@ -379,11 +379,11 @@ Partial Public Class ZENRETIX_ReportReader
                     Next
 
                     fichier.Save(chemin)
+                    ' Records the notes length as it was when saved.
+                    taille_fichier_météo = RichTextBox1.TextLength
                 Catch ex As Exception
-
+                    MsgBox("Le rapport n'a pas pu être enregistré." & vbNewLine & ex.Message, MsgBoxStyle.Exclamation, "ZENRETIX ReportReader")
                 End Try
-                ' Records the notes length as it was when saved.
-                taille_fichier_météo = RichTextBox1.TextLength
             End If
         Else
             ' The second tab is saved through Enregistrement_chasse, with aucun_enregistrement set
