@@ -85,8 +85,8 @@ Partial Public Class ZENRETIX_ReportReader
 
                 ' The test is a substring match on the second line only. When it matches, nothing
                 ' has been written yet and the file is left as it was. A file of fewer than two
-                ' lines leaves t2 Nothing, and Contains then throws.
-                If t2.Contains("2.0") Then
+                ' lines leaves t2 Nothing and is left as it was in the same way.
+                If t2 Is Nothing OrElse t2.Contains("2.0") Then
                     MsgBox("Ce rapport est déjà enregistré sous le dernier format ZENRETIX ReportReader." & vbCrLf & "Le processus de conversion va s'interrompre pour protéger votre rapport.", MsgBoxStyle.Exclamation, "Conversion impossible")
                 Else
 
@@ -99,30 +99,33 @@ Partial Public Class ZENRETIX_ReportReader
                     ' the new data.
                     PictureBox1.Image = PictureBox1.InitialImage
 
-                    ' File.Copy without an overwrite flag throws if the target exists, so the
-                    ' original must be deleted first. From this point the old report exists only
-                    ' in t1 to t13.
-                    File.Delete(location_fichier_météo)
+                    ' The original bytes are kept to be written back if the conversion fails.
+                    Dim contenu_original As Byte() = File.ReadAllBytes(location_fichier_météo)
+                    Dim conversion_échouée As Boolean = False
 
-                    ' The template is looked up under the executable's folder and is the only
-                    ' source of the new structure. If it is missing, Copy throws after the
-                    ' original has already been deleted.
-                    File.Copy(Application.StartupPath & "\Ressources\Modéles\document.smmr", location_fichier_météo)
-
-                    If File.Exists(5 & "\Studio Nuage") Then
-
-                    Else
-                        Dim Répertoire As String
-                        ' CreateDirectory does nothing when the folder already exists, so reaching
-                        ' it again is not an error.
-                        Répertoire = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Studio Nuage"
-                        Directory.CreateDirectory(Répertoire)
-                    End If
-
-                    ' Any failure while loading, filling or saving ends in this empty Catch, and
-                    ' the success box below still appears. If Load or a fill step throws, the file
-                    ' on disk stays the unfilled template copy.
+                    ' Any failure while copying the template, loading, filling or saving ends in
+                    ' the Catch, which writes the original bytes back and reports the error
+                    ' instead of the success box.
                     Try
+                        ' File.Copy without an overwrite flag throws if the target exists, so the
+                        ' original must be deleted first. From this point the old report exists
+                        ' only in memory.
+                        File.Delete(location_fichier_météo)
+
+                        ' The template is looked up under the executable's folder and is the only
+                        ' source of the new structure.
+                        File.Copy(Application.StartupPath & "\Ressources\Modéles\document.smmr", location_fichier_météo)
+
+                        If File.Exists(5 & "\Studio Nuage") Then
+
+                        Else
+                            Dim Répertoire As String
+                            ' CreateDirectory does nothing when the folder already exists, so
+                            ' reaching it again is not an error.
+                            Répertoire = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Studio Nuage"
+                            Directory.CreateDirectory(Répertoire)
+                        End If
+
                         Dim xmlDoc As New XmlDocument
                         xmlDoc.Load(location_fichier_météo)
 
@@ -133,8 +136,7 @@ Partial Public Class ZENRETIX_ReportReader
                         For Each i As XmlElement In xmlDoc.DocumentElement.Item("Informations").ChildNodes
                             If i.Name = "VilleetDate" Then
                                 ' Mapping from old-format lines to elements: t1 and t2 get a label
-                                ' prefix, and t3, t4, t5, t6, t7, t9, t10, t11 and t12 are copied
-                                ' as read. t8 is not written to any element.
+                                ' prefix, and t3 to t12 are copied as read.
                                 i.InnerText = "Ville: " & t1
                             End If
                             If i.Name = "Heure_observation" Then
@@ -148,10 +150,10 @@ Partial Public Class ZENRETIX_ReportReader
                                 i.InnerText = t4
                             End If
                             If i.Name = "Température_haute" Then
-                                ' Fields the old format has no line for get the fixed text "N/A".
-                                i.InnerText = "N/A"
+                                i.InnerText = t8
                             End If
                             If i.Name = "Température_basse" Then
+                                ' Fields the old format has no line for get the fixed text "N/A".
                                 i.InnerText = "N/A"
                             End If
                             If i.Name = "Température_ressentie" Then
@@ -198,12 +200,15 @@ Partial Public Class ZENRETIX_ReportReader
                         ' with the filled document.
                         xmlDoc.Save(location_fichier_météo)
                     Catch ex As Exception
-
+                        conversion_échouée = True
+                        File.WriteAllBytes(location_fichier_météo, contenu_original)
+                        MsgBox("La conversion du rapport a échoué." & vbCrLf & ex.Message, MsgBoxStyle.Critical, "Conversion impossible")
                     End Try
                     taille_fichier_météo = RichTextBox1.TextLength
                     ' Only Yes loads the report into the view; No leaves the converted file on
                     ' disk and the view without it.
-                    Dim reponse As MsgBoxResult = MsgBox("Conversion de compatibilité réussie avec succès." & vbCrLf & "Le rapport converti est automatiquement enregistré." & vbCrLf & vbCrLf & "Voulez-vous ouvrir le rapport converti?", MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Conversion de compatibilité réussie")
+                    Dim reponse As MsgBoxResult = MsgBoxResult.No
+                    If Not conversion_échouée Then reponse = MsgBox("Conversion de compatibilité réussie avec succès." & vbCrLf & "Le rapport converti est automatiquement enregistré." & vbCrLf & vbCrLf & "Voulez-vous ouvrir le rapport converti?", MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Conversion de compatibilité réussie")
                     If reponse = MsgBoxResult.Yes Then
 
                         RichTextBox1.Enabled = True
@@ -374,7 +379,7 @@ Partial Public Class ZENRETIX_ReportReader
 
                     ' Same format check as the first-open branch; a match leaves the picked file
                     ' untouched.
-                    If t2.Contains("2.0") Then
+                    If t2 Is Nothing OrElse t2.Contains("2.0") Then
                         MsgBox("Ce rapport est déjà enregistré sous le dernier format ZENRETIX ReportReader." & vbCrLf & "Le processus de conversion va s'interrompre pour protéger votre rapport.", MsgBoxStyle.Exclamation, "Conversion impossible")
                     Else
                         RichTextBox1.Enabled = True
@@ -388,18 +393,21 @@ Partial Public Class ZENRETIX_ReportReader
                         ' under the same name.
                         Dim dest_file As String
                         dest_file = location_fichier_météo
-                        File.Delete(dest_file)
-                        File.Copy(Application.StartupPath & "\Ressources\Modéles\document.smmr", dest_file)
-
-                        If File.Exists(5 & "\Studio Nuage") Then
-
-                        Else
-                            Dim Répertoire As String
-                            Répertoire = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Studio Nuage"
-                            Directory.CreateDirectory(Répertoire)
-                        End If
-
+                        ' As in the first-open branch, a failed conversion writes the original back.
+                        Dim contenu_original As Byte() = File.ReadAllBytes(dest_file)
+                        Dim conversion_échouée As Boolean = False
                         Try
+                            File.Delete(dest_file)
+                            File.Copy(Application.StartupPath & "\Ressources\Modéles\document.smmr", dest_file)
+
+                            If File.Exists(5 & "\Studio Nuage") Then
+
+                            Else
+                                Dim Répertoire As String
+                                Répertoire = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Studio Nuage"
+                                Directory.CreateDirectory(Répertoire)
+                            End If
+
                             Dim xmlDoc As New XmlDocument
                             xmlDoc.Load(dest_file)
 
@@ -418,7 +426,7 @@ Partial Public Class ZENRETIX_ReportReader
                                     i.InnerText = t4
                                 End If
                                 If i.Name = "Température_haute" Then
-                                    i.InnerText = "N/A"
+                                    i.InnerText = t8
                                 End If
                                 If i.Name = "Température_basse" Then
                                     i.InnerText = "N/A"
@@ -463,10 +471,13 @@ Partial Public Class ZENRETIX_ReportReader
 
                             xmlDoc.Save(dest_file)
                         Catch ex As Exception
-
+                            conversion_échouée = True
+                            File.WriteAllBytes(dest_file, contenu_original)
+                            MsgBox("La conversion du rapport a échoué." & vbCrLf & ex.Message, MsgBoxStyle.Critical, "Conversion impossible")
                         End Try
                         taille_fichier_météo = RichTextBox1.TextLength
-                        Dim reponse As MsgBoxResult = MsgBox("Conversion de compatibilité réussie avec succès." & vbCrLf & "Le rapport converti est automatiquement enregistré." & vbCrLf & vbCrLf & "Voulez-vous ouvrir le rapport converti?", MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Conversion de compatibilité réussie")
+                        Dim reponse As MsgBoxResult = MsgBoxResult.No
+                        If Not conversion_échouée Then reponse = MsgBox("Conversion de compatibilité réussie avec succès." & vbCrLf & "Le rapport converti est automatiquement enregistré." & vbCrLf & vbCrLf & "Voulez-vous ouvrir le rapport converti?", MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Conversion de compatibilité réussie")
                         If reponse = MsgBoxResult.Yes Then
 
                             RichTextBox1.Enabled = True
@@ -594,7 +605,7 @@ Partial Public Class ZENRETIX_ReportReader
 
                         ' Same format check as the first-open branch; a match leaves the picked
                         ' file untouched.
-                        If t2.Contains("2.0") Then
+                        If t2 Is Nothing OrElse t2.Contains("2.0") Then
                             MsgBox("Ce rapport est déjà enregistré sous le dernier format ZENRETIX ReportReader." & vbCrLf & "Le processus de conversion va s'interrompre pour protéger votre rapport.", MsgBoxStyle.Exclamation, "Conversion impossible")
                         Else
 
@@ -605,18 +616,21 @@ Partial Public Class ZENRETIX_ReportReader
 
                             Dim dest_file As String
                             dest_file = location_fichier_météo
-                            File.Delete(dest_file)
-                            File.Copy(Application.StartupPath & "\Ressources\Modéles\document.smmr", dest_file)
-
-                            If File.Exists(5 & "\Studio Nuage") Then
-
-                            Else
-                                Dim Répertoire As String
-                                Répertoire = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Studio Nuage"
-                                Directory.CreateDirectory(Répertoire)
-                            End If
-
+                            ' As in the first-open branch, a failed conversion writes the original back.
+                            Dim contenu_original As Byte() = File.ReadAllBytes(dest_file)
+                            Dim conversion_échouée As Boolean = False
                             Try
+                                File.Delete(dest_file)
+                                File.Copy(Application.StartupPath & "\Ressources\Modéles\document.smmr", dest_file)
+
+                                If File.Exists(5 & "\Studio Nuage") Then
+
+                                Else
+                                    Dim Répertoire As String
+                                    Répertoire = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Studio Nuage"
+                                    Directory.CreateDirectory(Répertoire)
+                                End If
+
                                 Dim xmlDoc As New XmlDocument
                                 xmlDoc.Load(dest_file)
 
@@ -635,7 +649,7 @@ Partial Public Class ZENRETIX_ReportReader
                                         i.InnerText = t4
                                     End If
                                     If i.Name = "Température_haute" Then
-                                        i.InnerText = "N/A"
+                                        i.InnerText = t8
                                     End If
                                     If i.Name = "Température_basse" Then
                                         i.InnerText = "N/A"
@@ -681,12 +695,15 @@ Partial Public Class ZENRETIX_ReportReader
                                 xmlDoc.Save(dest_file)
 
                             Catch ex As Exception
-
+                                conversion_échouée = True
+                                File.WriteAllBytes(dest_file, contenu_original)
+                                MsgBox("La conversion du rapport a échoué." & vbCrLf & ex.Message, MsgBoxStyle.Critical, "Conversion impossible")
                             End Try
                             taille_fichier_météo = RichTextBox1.TextLength
                             ' This box offers Yes, No and Cancel, but only Yes loads the converted
                             ' report; No and Cancel both skip the display.
-                            Dim a_OKCancel As MsgBoxResult = MsgBox("Conversion de compatibilité réussie avec succès." & vbCrLf & "Le rapport converti est automatiquement enregistré." & vbCrLf & vbCrLf & "Voulez-vous ouvrir le rapport converti?", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Information, "Conversion de compatibilité réussie")
+                            Dim a_OKCancel As MsgBoxResult = MsgBoxResult.No
+                            If Not conversion_échouée Then a_OKCancel = MsgBox("Conversion de compatibilité réussie avec succès." & vbCrLf & "Le rapport converti est automatiquement enregistré." & vbCrLf & vbCrLf & "Voulez-vous ouvrir le rapport converti?", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Information, "Conversion de compatibilité réussie")
                             If a_OKCancel = MsgBoxResult.Yes Then
 
                                 Try
@@ -805,7 +822,7 @@ Partial Public Class ZENRETIX_ReportReader
 
                         ' Same format check as the first-open branch; a match leaves the picked
                         ' file untouched.
-                        If t2.Contains("2.0") Then
+                        If t2 Is Nothing OrElse t2.Contains("2.0") Then
                             MsgBox("Ce rapport est déjà enregistré sous le dernier format ZENRETIX ReportReader." & vbCrLf & "Le processus de conversion va s'interrompre pour protéger votre rapport.", MsgBoxStyle.Exclamation, "Conversion impossible")
                         Else
 
@@ -816,18 +833,21 @@ Partial Public Class ZENRETIX_ReportReader
 
                             Dim dest_file As String
                             dest_file = location_fichier_météo
-                            File.Delete(dest_file)
-                            File.Copy(Application.StartupPath & "\Ressources\Modéles\document.smmr", dest_file)
-
-                            If File.Exists(5 & "\Studio Nuage") Then
-
-                            Else
-                                Dim Répertoire As String
-                                Répertoire = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Studio Nuage"
-                                Directory.CreateDirectory(Répertoire)
-                            End If
-
+                            ' As in the first-open branch, a failed conversion writes the original back.
+                            Dim contenu_original As Byte() = File.ReadAllBytes(dest_file)
+                            Dim conversion_échouée As Boolean = False
                             Try
+                                File.Delete(dest_file)
+                                File.Copy(Application.StartupPath & "\Ressources\Modéles\document.smmr", dest_file)
+
+                                If File.Exists(5 & "\Studio Nuage") Then
+
+                                Else
+                                    Dim Répertoire As String
+                                    Répertoire = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Studio Nuage"
+                                    Directory.CreateDirectory(Répertoire)
+                                End If
+
                                 Dim xmlDoc As New XmlDocument
                                 xmlDoc.Load(dest_file)
 
@@ -846,7 +866,7 @@ Partial Public Class ZENRETIX_ReportReader
                                         i.InnerText = t4
                                     End If
                                     If i.Name = "Température_haute" Then
-                                        i.InnerText = "N/A"
+                                        i.InnerText = t8
                                     End If
                                     If i.Name = "Température_basse" Then
                                         i.InnerText = "N/A"
@@ -892,10 +912,13 @@ Partial Public Class ZENRETIX_ReportReader
                                 xmlDoc.Save(dest_file)
 
                             Catch ex As Exception
-
+                                conversion_échouée = True
+                                File.WriteAllBytes(dest_file, contenu_original)
+                                MsgBox("La conversion du rapport a échoué." & vbCrLf & ex.Message, MsgBoxStyle.Critical, "Conversion impossible")
                             End Try
                             taille_fichier_météo = RichTextBox1.TextLength
-                            Dim a_OKCancel As MsgBoxResult = MsgBox("Conversion de compatibilité réussie avec succès." & vbCrLf & "Le rapport converti est automatiquement enregistré." & vbCrLf & vbCrLf & "Voulez-vous ouvrir le rapport converti?", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Information, "Conversion de compatibilité réussie")
+                            Dim a_OKCancel As MsgBoxResult = MsgBoxResult.No
+                            If Not conversion_échouée Then a_OKCancel = MsgBox("Conversion de compatibilité réussie avec succès." & vbCrLf & "Le rapport converti est automatiquement enregistré." & vbCrLf & vbCrLf & "Voulez-vous ouvrir le rapport converti?", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Information, "Conversion de compatibilité réussie")
                             If a_OKCancel = MsgBoxResult.Yes Then
 
                                 Try
