@@ -133,6 +133,9 @@ Partial Public Class fenetre1
         ' change it, so a cleared alert does not leave alert wording behind.
         AfficherLesDerniéresInformationsDisponiblesToolStripMenuItem.Text = "Afficher le message en cours..."
         ToolStripMenuItem_messages.Text = "Afficher le message en cours..."
+        AfficherLesDerniéresInformationsDisponiblesToolStripMenuItem.Enabled = True
+        ToolStripMenuItem_messages.Enabled = True
+        AfficherLeDernierAvisDalertePubliéToolStripMenuItem.Enabled = True
 
         ' If any of the four fetches failed, the labels may still hold text from an earlier check,
         ' so none of them is compared and only the connection-error state is shown.
@@ -340,6 +343,9 @@ Partial Public Class fenetre1
 
         AfficherLesDerniéresInformationsDisponiblesToolStripMenuItem.Text = "Afficher le message en cours..."
         ToolStripMenuItem_messages.Text = "Afficher le message en cours..."
+        AfficherLesDerniéresInformationsDisponiblesToolStripMenuItem.Enabled = True
+        ToolStripMenuItem_messages.Enabled = True
+        AfficherLeDernierAvisDalertePubliéToolStripMenuItem.Enabled = True
 
         If My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = False Then
             If resultat_verification_maj.Text = My.Settings.ZENRETIX_Update_Autorisation_de_mise_à_jour Then 'pas d'update
