@@ -240,12 +240,14 @@ Partial Public Class informations
                 Else
 
                 End If
+                initialisation3.Image = My.Resources.Resources.résultat_bon
+                résultat_suppression.Text = "Fichiers nettoyés avec succès."
+                Button3.Enabled = False
             Catch ex As Exception
+                initialisation3.Image = My.Resources.Resources.résultat_err
+                résultat_suppression.Text = "Fichiers non nettoyés"
                 MsgBox("ZENRETIX FilesCleaner ne peut effacer correctement les fichiers demandés. Leur accès à été refusé par l'application." & vbNewLine & vbNewLine & "Raisons possibles:" & vbNewLine & "- Fichiers en cours d'utilisation par l'application. Veuillez fermer tous les programmes annexes." & vbNewLine & "- Droits administrateurs restreints sur votre ordinateur." & vbNewLine & "- Mise à jour en cours de téléchargement. Veuillez fermer tous les programmes annexes." & vbNewLine & vbNewLine & "ZENRETIX FilesCleaner va se fermer. Tous les fichiers n'aurons pas été supprimé correctement.", MsgBoxStyle.Critical, "ZENRETIX FilesCleaner Erreur: Fichiers en cours d'exécutions...")
             End Try
-            initialisation3.Image = My.Resources.Resources.résultat_bon
-            résultat_suppression.Text = "Fichiers nettoyés avec succès."
-            Button3.Enabled = False
         Else
             initialisation3.Visible = False
             résultat_suppression.Visible = False
@@ -286,15 +288,13 @@ Partial Public Class informations
             Dim résultat As MsgBoxResult = MsgBox("ZENRETIX FilesRestore à détecté qu'aucun fichier nécessaire à ZENRETIX Surveillance météorologique n'a besoin d'être restauré." & vbNewLine & "Cependant, si vous désirez continuer, les fichiers seront supprimés puis restaurer à état d'origine." & vbNewLine & vbNewLine & "Souhaitez-vous réellement exécuter l'outil ZENRETIX FilesRestore?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "Avertissement avant l'exécution de ZENRETIX FilesRestore")
             If résultat = vbYes Then
                 ' Both templates exist here. File.Copy without overwrite throws when the
-                ' destination exists, so each file is deleted before copying. File.Delete does
-                ' not throw for a missing file.
+                ' destination exists, so each copy overwrites its destination. A template is
+                ' only replaced once its backup has been read.
                 Try
-                    System.IO.File.Delete(Application.StartupPath & "\Outils\Rapport_type.docx")
-                    System.IO.File.Delete(Application.StartupPath & "\Outils\Legendes.doc")
                     ' If the second copy fails, the first file has already been replaced. The
                     ' Catch reports the failure without undoing it.
-                    System.IO.File.Copy(Application.StartupPath & "\Ressources\Sauvegarde\Rapport_type.docx", Application.StartupPath & "\Outils\Rapport_type.docx")
-                    System.IO.File.Copy(Application.StartupPath & "\Ressources\Sauvegarde\Legendes.doc", Application.StartupPath & "\Outils\Legendes.doc")
+                    System.IO.File.Copy(Application.StartupPath & "\Ressources\Sauvegarde\Rapport_type.docx", Application.StartupPath & "\Outils\Rapport_type.docx", True)
+                    System.IO.File.Copy(Application.StartupPath & "\Ressources\Sauvegarde\Legendes.doc", Application.StartupPath & "\Outils\Legendes.doc", True)
                     My.Settings.ZENRETIX_FR_FilesExists = True
                     initialisation4.Image = My.Resources.Resources.résultat_bon
                     résultat_restor.Text = "Fichiers restaurés avec succès."
