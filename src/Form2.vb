@@ -44,7 +44,7 @@ ByRef lpdwFlags As Long, ByVal dwReserved As Long) As Boolean
                         Case 0
                             ver = "Windows 95"
                         Case 10
-                            If .Version.Revision.ToString() = "2222A" Then
+                            If (.Version.Build And &HFFFF) = 2222 Then
                                 ver = "Windows 98 Second Edition"
                             Else
                                 ver = "Windows 98"
@@ -73,6 +73,8 @@ ByRef lpdwFlags As Long, ByVal dwReserved As Long) As Boolean
                                     ver = "Windows Vista"
                                 Case 1
                                     ver = "Windows 7"
+                                Case Else
+                                    ver = "Version de Windows non reconnue. Une mise à jour est peut-être nécessaire."
                             End Select
                         Case Else
                             ver = "Version de Windows non reconnue. Une mise à jour est peut-être nécessaire."
@@ -631,10 +633,11 @@ ByRef lpdwFlags As Long, ByVal dwReserved As Long) As Boolean
                 Mail.Body = "RAPPORT D'INSTALLATION DE ZENRETIX SURVEILLANCE METEOROLOGIQUE:" + vbNewLine + vbNewLine + "ID utilisateur: " + UserID + vbNewLine + "Type d'installation: Correctif" + vbNewLine + "Fichier 'settings.sms' détecté: " + My.Settings.ZENRETIX_SM_Présence_fichier_settings + vbNewLine + "Assistant de Bienvenue: Non" + vbNewLine + "Nom du correctif: KB" + My.Settings.ZENRETIX_Update_Autorisation_Update + "0" + My.Settings.ZENRETIX_Update_Autorisation_de_mise_à_jour + vbNewLine + "Date et heure d'installation: " + Date_time + vbNewLine + "Version de l'application installée: " + String.Format("{0}", My.Application.Info.Version.ToString()) + vbNewLine + "Version de Windows utilisée: " + getVersion() + vbNewLine + vbNewLine + vbNewLine + "INFORMATIONS CLE PRODUIT:" + vbNewLine + vbNewLine + "Clé produit: " + My.Settings.ZENRETIX_SM_Licence_utilisation + vbNewLine + "Activation clé produit: " + My.Settings.ZENRETIX_SM_Activation_effectuée_installation + vbNewLine + "Clé entreprise: " + My.Settings.ZENRETIX_SM_Clé_entreprise + vbNewLine + vbNewLine + vbNewLine + "INFORMATIONS ZENRETIX TOTALCARE:" + vbNewLine + vbNewLine + "Type d'inscription: Aucune" + vbNewLine + "Nom: ND (Aucune inscription)" + vbNewLine + "Prénom: ND (Aucune inscription)" + vbNewLine + "Adresse e-mail: ND (Aucune inscription à ZENRETIX TotalCare)" + vbNewLine + "Version de Windows utilisée: ND (Aucune inscription)" + vbNewLine + "Optique d'utilisation: ND (Aucune inscription)" + vbNewLine + "Autorisation e-mailing: ND (Aucune inscription)" + vbNewLine + "A connu(e) Studio Nordvent depuis: ND (Aucune inscription) >Plus précisément: ND (Aucune inscription)" + vbNewLine + vbNewLine + vbNewLine + "INFORMATIONS CLIENT COMPLEMENTAIRES:" + vbNewLine + vbNewLine + "Version de l'application: " + String.Format("{0}", My.Application.Info.Version.ToString()) + vbNewLine + vbNewLine + "Envoyé par: [ ND (Aucune inscription) ]" + vbNewLine + "Clé produit enregistrée: [ " + My.Settings.ZENRETIX_SM_Licence_utilisation + " ]" + vbNewLine + "Adresse IP: [ " + SourceIP + " ]"
             End If
             Mail.To.Add(New MailAddress("support@meteo.example", "Rapport d'installation (Correctif)"))
-            Dim smtpClient As SmtpClient = New SmtpClient("smtp.live.com", 587)
-            smtpClient.EnableSsl = True
-            smtpClient.Credentials = New System.Net.NetworkCredential("rapports@meteo.example", "MOT_DE_PASSE_SMTP")
-            smtpClient.Send(Mail)
+            Using smtpClient As SmtpClient = New SmtpClient("smtp.live.com", 587)
+                smtpClient.EnableSsl = True
+                smtpClient.Credentials = New System.Net.NetworkCredential("rapports@meteo.example", "MOT_DE_PASSE_SMTP")
+                smtpClient.Send(Mail)
+            End Using
             Mail.To.Clear()
         Catch ex As Exception
 
@@ -642,6 +645,7 @@ ByRef lpdwFlags As Long, ByVal dwReserved As Long) As Boolean
             Me.Cursor = Cursors.Arrow
 
         End Try
+        Mail.Dispose()
     End Sub
 
     Private Sub Quitter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
