@@ -120,10 +120,11 @@ Public Class ZENRETIX_Total_Care
 
                 Mail_Inscription.To.Add(New System.Net.Mail.MailAddress("totalcare@nordwind.example", "Inscription ZENRETIX Total Care"))
 
-                Dim SmtpMail As New System.Net.Mail.SmtpClient("smtp.live.com", 587)
-                SmtpMail.EnableSsl = True
-                SmtpMail.Credentials = New System.Net.NetworkCredential("rapports@nordwind.example", "<SMTP_PASSWORD>")
-                SmtpMail.Send(Mail_Inscription)
+                Using SmtpMail As New System.Net.Mail.SmtpClient("smtp.live.com", 587)
+                    SmtpMail.EnableSsl = True
+                    SmtpMail.Credentials = New System.Net.NetworkCredential("rapports@nordwind.example", "<SMTP_PASSWORD>")
+                    SmtpMail.Send(Mail_Inscription)
+                End Using
 
                 ' Rien n'est enregistré avant que l'envoi ait abouti.
                 My.Settings.ZENRETIX_Total_Care_Enregistrement_mail = TextBox_mail.Text
@@ -153,6 +154,7 @@ Public Class ZENRETIX_Total_Care
                 Mail_Inscription.To.Clear()
                 TextBox_mail.BackColor = Color.FromArgb(255, 102, 102)
             End Try
+            Mail_Inscription.Dispose()
             Me.Cursor = Cursors.Arrow
         End If
     End Sub
