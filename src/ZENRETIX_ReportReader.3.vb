@@ -363,8 +363,8 @@ Partial Public Class ZENRETIX_ReportReader
 
                     ' Only direct children of Informations are edited, and elements with other
                     ' names keep the template text. If that element is missing, or a child is not
-                    ' an element, an exception is thrown and swallowed below. The file then stays
-                    ' as the bare template.
+                    ' an element, an exception is thrown and shown below. The file then stays as the
+                    ' bare template.
                     For Each node As XmlElement In fichier_commentaires_xml.DocumentElement("Informations").ChildNodes
                         If node.Name = "VilleetDate" Then
                             node.InnerText = t1
@@ -427,7 +427,7 @@ Partial Public Class ZENRETIX_ReportReader
                     fichier_commentaires_xml.Save(location_fichier_météo)
 
                 Catch ex As Exception
-
+                    MsgBox(ex.Message)
                 End Try
             End If
 
