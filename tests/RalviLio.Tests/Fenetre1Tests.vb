@@ -195,6 +195,13 @@ Public Class Fenetre1Tests
             Assert.True(PumpUntil(Function() f.ToolStripButton_alerte.Text = "Dernière alerte météorologique", 5000))
             Assert.False(f.Timer1_alerte.Enabled OrElse f.Timer3_alerte_global.Enabled)
             Assert.Equal(Color.Black, f.ToolStripButton_alerte.ForeColor)
+            Assert.False(f.ToolStripMenuItem_messages.Enabled)
+
+            ' The alert comes back: its menu items open it again.
+            web.Routes.RemoveAt(0)
+            f.temps_maj_infobulle_statut_maj.Start()
+            Assert.True(PumpUntil(Function() f.ToolStripButton_alerte.Text = "Alerte en cours...", 5000))
+            Assert.True(f.ToolStripMenuItem_messages.Enabled AndAlso f.AfficherLesDerniéresInformationsDisponiblesToolStripMenuItem.Enabled)
         Finally
             web.Stop()
         End Try

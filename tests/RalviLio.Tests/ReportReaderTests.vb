@@ -200,6 +200,7 @@ Public Class ReportReaderTests
         rr.ToolStripButton37.PerformClick()
         Assert.Equal("Ville: Châlons", Texte(ancien, "Informations", "VilleetDate"))
         Assert.Equal("1015 hPa", Texte(ancien, "Informations", "Pression"))
+        Assert.Equal("22 °C", Texte(ancien, "Informations", "Température_haute"))
         Assert.Contains("Heure d'observation: 14:00", rr.RichTextBox2.Text)
         Assert.Equal("Notes d'avant.", rr.RichTextBox1.Text.Trim())
 
@@ -209,6 +210,32 @@ Public Class ReportReaderTests
         Assert.Contains(MessageBoxes.Seen, Function(m) m.StartsWith("Conversion impossible: Ce rapport est déjà enregistré"))
         Assert.Equal("Ville: Châlons", Texte(ancien, "Informations", "VilleetDate"))
         rr.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Un_modèle_illisible_est_signalé_et_l_ancien_rapport_reste_entier()
+        Dim dossier = Préparer()
+        Dim ancien = Path.Combine(dossier, "ancien.smmr")
+        File.WriteAllLines(ancien, {"Châlons", "14:00", "Nuageux", "18 °C"})
+        Dim avant = File.ReadAllBytes(ancien)
+        Dim modèle = Path.Combine(Application.StartupPath, "Ressources", "Modéles", "document.smmr")
+        File.WriteAllText(modèle, "<ZENRETIX_ReportReader version=""2.0"" />")
+        Try
+            Dim rr = Forms.ZENRETIX_ReportReader
+            rr.Show()
+            Dialogues.Réponses.Enqueue(Dialogues.Fichier(ancien))
+            rr.ToolStripButton37.PerformClick()
+            Assert.Contains(MessageBoxes.Seen, Function(m) m.StartsWith("Conversion impossible: La conversion du rapport a échoué"))
+            Assert.DoesNotContain(MessageBoxes.Seen, Function(m) m.StartsWith("Conversion de compatibilité réussie"))
+            Assert.Equal(avant, File.ReadAllBytes(ancien))
+
+            Dialogues.Réponses.Enqueue(Dialogues.Fichier(Path.Combine(dossier, "copie.smmr")))
+            rr.ToolStripButton33.PerformClick()
+            Assert.Contains(MessageBoxes.Seen, Function(m) m.StartsWith("ZENRETIX ReportReader: Le rapport n'a pas pu être enregistré."))
+            rr.Close()
+        Finally
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Ressources", "Modéles", "document.smmr"), modèle, True)
+        End Try
     End Sub
 
     <Fact>

@@ -35,6 +35,17 @@ Public Class SmallFormsTests
             Assert.Equal("Fichiers restaurés avec succès.", info.résultat_restor.Text)
             Assert.Equal(File.ReadAllBytes(Path.Combine(sauvegarde, "Legendes.doc")), File.ReadAllBytes(Path.Combine(outils, "Legendes.doc")))
             Assert.True(File.Exists(Path.Combine(outils, "Rapport_type.docx")))
+
+            ' Both tools there and no backup: the restore fails and leaves them in place.
+            Directory.Delete(sauvegarde, True)
+            info.Close()
+            info = Forms.informations
+            info.Show()
+            info.TabControl1.SelectedIndex = 3
+            MessageBoxes.Answers.Enqueue(DialogResult.Yes)
+            info.Button4.PerformClick()
+            Assert.True(PumpUntil(Function() info.résultat_restor.Text = "Fichiers non restaurés", 10000))
+            Assert.True(File.Exists(Path.Combine(outils, "Legendes.doc")) AndAlso File.Exists(Path.Combine(outils, "Rapport_type.docx")))
         Finally
             Directory.Delete(Path.Combine(Application.StartupPath, "Ressources"), True)
             If Directory.Exists(outils) Then Directory.Delete(outils, True)
