@@ -102,7 +102,7 @@ Public Class SmallFormsTests
         FreshProfile()
         MessageBoxes.Start()
         Dim web = StartWeb()
-        Dim cible = Path.Combine(Path.GetTempPath(), "issue10_pocket_pc.cab")
+        Dim cible = Path.Combine(Path.GetTempPath(), "pocket_pc.cab")
         File.Delete(cible)
         Try
             Dim pocket = Forms.Pocket_pc
