@@ -219,7 +219,7 @@ Partial Public Class fenetre1
         ' before the dialog is shown.
         fenetre_enregistrer.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\EvroZa\"
         'Vérification de la présence du dossier "EvroZa"
-        If System.IO.File.Exists(5 & "\EvroZa") Then
+        If System.IO.File.Exists(Environment.SpecialFolder.MyDocuments & "\EvroZa") Then
         Else
             Dim chemin As String
             chemin = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\EvroZa"

@@ -283,7 +283,7 @@ Partial Public Class ZENRETIX_ReportReader
         'Sauvegarde des documents en cours (Chasse et rapport météo)
 
         'Verification de l'existence du dossier de documents + Création de ce dernier si inexistant
-        If System.IO.File.Exists(5 & "\Atelier Météo") Then
+        If System.IO.File.Exists(Environment.SpecialFolder.MyDocuments & "\Atelier Météo") Then
         Else
             Dim folderName As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Atelier Météo"
             System.IO.Directory.CreateDirectory(folderName)
@@ -447,7 +447,7 @@ Partial Public Class ZENRETIX_ReportReader
         myDialog.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Atelier Météo\"
 
         'Verification de l'existence du dossier de documents + Création de ce dernier si inexistant
-        If System.IO.File.Exists(5 & "\Atelier Météo") Then
+        If System.IO.File.Exists(Environment.SpecialFolder.MyDocuments & "\Atelier Météo") Then
         Else
             Dim folderName As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Atelier Météo"
             System.IO.Directory.CreateDirectory(folderName)

@@ -116,7 +116,7 @@ Partial Public Class ZENRETIX_ReportReader
                         ' source of the new structure.
                         File.Copy(Application.StartupPath & "\Ressources\Modéles\document.smmr", location_fichier_météo)
 
-                        If File.Exists(5 & "\Studio Nuage") Then
+                        If File.Exists(Environment.SpecialFolder.MyDocuments & "\Studio Nuage") Then
 
                         Else
                             Dim Répertoire As String
@@ -400,7 +400,7 @@ Partial Public Class ZENRETIX_ReportReader
                             File.Delete(dest_file)
                             File.Copy(Application.StartupPath & "\Ressources\Modéles\document.smmr", dest_file)
 
-                            If File.Exists(5 & "\Studio Nuage") Then
+                            If File.Exists(Environment.SpecialFolder.MyDocuments & "\Studio Nuage") Then
 
                             Else
                                 Dim Répertoire As String
@@ -623,7 +623,7 @@ Partial Public Class ZENRETIX_ReportReader
                                 File.Delete(dest_file)
                                 File.Copy(Application.StartupPath & "\Ressources\Modéles\document.smmr", dest_file)
 
-                                If File.Exists(5 & "\Studio Nuage") Then
+                                If File.Exists(Environment.SpecialFolder.MyDocuments & "\Studio Nuage") Then
 
                                 Else
                                     Dim Répertoire As String
@@ -840,7 +840,7 @@ Partial Public Class ZENRETIX_ReportReader
                                 File.Delete(dest_file)
                                 File.Copy(Application.StartupPath & "\Ressources\Modéles\document.smmr", dest_file)
 
-                                If File.Exists(5 & "\Studio Nuage") Then
+                                If File.Exists(Environment.SpecialFolder.MyDocuments & "\Studio Nuage") Then
 
                                 Else
                                     Dim Répertoire As String
