@@ -103,6 +103,7 @@ Public Class SmallFormsTests
         MessageBoxes.Start()
         Dim web = StartWeb()
         Dim cible = Path.Combine(Path.GetTempPath(), "pocket_pc.cab")
+        Dim libre As New Threading.ManualResetEvent(False)
         File.Delete(cible)
         Try
             Dim pocket = Forms.Pocket_pc
@@ -115,7 +116,25 @@ Public Class SmallFormsTests
             Assert.Contains("Téléchargement terminé!", MessageBoxes.Seen.Last())
             Assert.Equal(File.ReadAllBytes(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "www", "downloads.example", "telechargements", "Pocket_pc.cab")),
                          File.ReadAllBytes(cible))
+
+            ' Annuler during a download cancels it first: the window closes once it has stopped.
+            web.Routes.Insert(0, Function(u, ip)
+                                     If u.AbsolutePath.EndsWith("/Pocket_pc.cab") Then libre.WaitOne()
+                                     Return Nothing
+                                 End Function)
+            MessageBoxes.Seen.Clear()
+            pocket = Forms.Pocket_pc
+            pocket.Show()
+            pocket.enregistrer.Text = cible
+            pocket.Button1.PerformClick()
+            Pump(300)
+            pocket.Annuler.PerformClick()
+            Assert.False(pocket.IsDisposed)
+            Assert.True(PumpUntil(Function() pocket.IsDisposed, 10000))
+            Assert.DoesNotContain(MessageBoxes.Seen, Function(m) m.Contains("Téléchargement terminé!"))
+            Assert.False(File.Exists(cible))
         Finally
+            libre.Set()
             web.Stop()
             File.Delete(cible)
         End Try
