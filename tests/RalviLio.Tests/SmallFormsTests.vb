@@ -35,6 +35,17 @@ Public Class SmallFormsTests
             Assert.Equal("Fichiers restaurés avec succès.", info.résultat_restor.Text)
             Assert.Equal(File.ReadAllBytes(Path.Combine(sauvegarde, "Legendes.doc")), File.ReadAllBytes(Path.Combine(outils, "Legendes.doc")))
             Assert.True(File.Exists(Path.Combine(outils, "Rapport_type.docx")))
+
+            ' Both tools there and no backup: the restore fails and leaves them in place.
+            Directory.Delete(sauvegarde, True)
+            info.Close()
+            info = Forms.informations
+            info.Show()
+            info.TabControl1.SelectedIndex = 3
+            MessageBoxes.Answers.Enqueue(DialogResult.Yes)
+            info.Button4.PerformClick()
+            Assert.True(PumpUntil(Function() info.résultat_restor.Text = "Fichiers non restaurés", 10000))
+            Assert.True(File.Exists(Path.Combine(outils, "Legendes.doc")) AndAlso File.Exists(Path.Combine(outils, "Rapport_type.docx")))
         Finally
             Directory.Delete(Path.Combine(Application.StartupPath, "Ressources"), True)
             If Directory.Exists(outils) Then Directory.Delete(outils, True)
@@ -91,7 +102,8 @@ Public Class SmallFormsTests
         FreshProfile()
         MessageBoxes.Start()
         Dim web = StartWeb()
-        Dim cible = Path.Combine(Path.GetTempPath(), "issue10_pocket_pc.cab")
+        Dim cible = Path.Combine(Path.GetTempPath(), "pocket_pc.cab")
+        Dim libre As New Threading.ManualResetEvent(False)
         File.Delete(cible)
         Try
             Dim pocket = Forms.Pocket_pc
@@ -104,7 +116,25 @@ Public Class SmallFormsTests
             Assert.Contains("Téléchargement terminé!", MessageBoxes.Seen.Last())
             Assert.Equal(File.ReadAllBytes(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "www", "downloads.example", "telechargements", "Pocket_pc.cab")),
                          File.ReadAllBytes(cible))
+
+            ' Annuler during a download cancels it first: the window closes once it has stopped.
+            web.Routes.Insert(0, Function(u, ip)
+                                     If u.AbsolutePath.EndsWith("/Pocket_pc.cab") Then libre.WaitOne()
+                                     Return Nothing
+                                 End Function)
+            MessageBoxes.Seen.Clear()
+            pocket = Forms.Pocket_pc
+            pocket.Show()
+            pocket.enregistrer.Text = cible
+            pocket.Button1.PerformClick()
+            Pump(300)
+            pocket.Annuler.PerformClick()
+            Assert.False(pocket.IsDisposed)
+            Assert.True(PumpUntil(Function() pocket.IsDisposed, 10000))
+            Assert.DoesNotContain(MessageBoxes.Seen, Function(m) m.Contains("Téléchargement terminé!"))
+            Assert.False(File.Exists(cible))
         Finally
+            libre.Set()
             web.Stop()
             File.Delete(cible)
         End Try

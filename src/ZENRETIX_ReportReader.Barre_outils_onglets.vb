@@ -317,8 +317,8 @@ Partial Public Class ZENRETIX_ReportReader
 
                     fichier.Load(chemin)
                     ' The template's root must hold an "Informations" and a "Commentaires"
-                    ' element, whose children are all elements. Otherwise the exception is
-                    ' swallowed and the saved file stays an unfilled copy of the template.
+                    ' element, whose children are all elements. Otherwise the error is
+                    ' reported and the saved file stays an unfilled copy of the template.
                     For Each enfant1 As XmlElement In fichier.DocumentElement("Informations").ChildNodes
                         ' Only elements whose names match exactly get a value; any other element
                         ' keeps its template text. t3, t4, t6, t11, t13 and t21 have no element
@@ -379,11 +379,11 @@ Partial Public Class ZENRETIX_ReportReader
                     Next
 
                     fichier.Save(chemin)
+                    ' Records the notes length as it was when saved.
+                    taille_fichier_météo = RichTextBox1.TextLength
                 Catch ex As Exception
-
+                    MsgBox("Le rapport n'a pas pu être enregistré." & vbNewLine & ex.Message, MsgBoxStyle.Exclamation, "ZENRETIX ReportReader")
                 End Try
-                ' Records the notes length as it was when saved.
-                taille_fichier_météo = RichTextBox1.TextLength
             End If
         Else
             ' The second tab is saved through Enregistrement_chasse, with aucun_enregistrement set
@@ -418,30 +418,30 @@ Partial Public Class ZENRETIX_ReportReader
             Dim fichier As FileStream = File.Create(chemin)
             fichier.Close()
             ' The content is plain text lines whatever extension is picked in the dialog.
-            Dim crire As StreamWriter = New StreamWriter(chemin)
-            crire.WriteLine(Me.t1)
-            crire.WriteLine(Me.t2)
-            crire.WriteLine(Me.t3)
-            crire.WriteLine(Me.t4)
-            crire.WriteLine(Me.t5)
-            crire.WriteLine(Me.t6)
-            crire.WriteLine(Me.t7)
-            crire.WriteLine(Me.t8)
-            crire.WriteLine(Me.t9)
-            crire.WriteLine(Me.t10)
-            crire.WriteLine(Me.t11)
-            crire.WriteLine(Me.t12)
-            crire.WriteLine(Me.t14)
-            crire.WriteLine(Me.t15)
-            crire.WriteLine(Me.t16)
-            crire.WriteLine(Me.t17)
-            crire.WriteLine(Me.t18)
-            crire.WriteLine(Me.t19)
-            crire.WriteLine(Me.t20)
-            crire.WriteLine(Me.t21)
-            crire.WriteLine(Me.t22)
-            crire.WriteLine(Me.t13)
-            crire.Close()
+            Dim écrire As StreamWriter = New StreamWriter(chemin)
+            écrire.WriteLine(Me.t1)
+            écrire.WriteLine(Me.t2)
+            écrire.WriteLine(Me.t3)
+            écrire.WriteLine(Me.t4)
+            écrire.WriteLine(Me.t5)
+            écrire.WriteLine(Me.t6)
+            écrire.WriteLine(Me.t7)
+            écrire.WriteLine(Me.t8)
+            écrire.WriteLine(Me.t9)
+            écrire.WriteLine(Me.t10)
+            écrire.WriteLine(Me.t11)
+            écrire.WriteLine(Me.t12)
+            écrire.WriteLine(Me.t14)
+            écrire.WriteLine(Me.t15)
+            écrire.WriteLine(Me.t16)
+            écrire.WriteLine(Me.t17)
+            écrire.WriteLine(Me.t18)
+            écrire.WriteLine(Me.t19)
+            écrire.WriteLine(Me.t20)
+            écrire.WriteLine(Me.t21)
+            écrire.WriteLine(Me.t22)
+            écrire.WriteLine(Me.t13)
+            écrire.Close()
             taille_fichier_météo = RichTextBox1.TextLength
         End If
         Sauvegarde_automatique.Start()
