@@ -511,9 +511,9 @@ Partial Public Class fenetre1
         Try
             Dim Reponse As Net.HttpWebResponse = Nothing
             Dim Lecture As IO.StreamReader = Nothing
-            ' Request, response and read errors all end in this empty Catch. weather_data then
-            ' keeps whatever it held before, and the connection flag below is not updated for
-            ' them.
+            ' Request, response and read errors all end in this Catch. weather_data is emptied,
+            ' so the parse that follows shows the fields as unavailable and sets the connection
+            ' flag, instead of showing the page read before.
             Try
                 Dim Requete As Net.HttpWebRequest = Net.HttpWebRequest.Create(My.Settings.ZENRETIX_SM_Lien_Ville)
                 Reponse = Requete.GetResponse()
@@ -521,6 +521,7 @@ Partial Public Class fenetre1
                 weather_data = Lecture.ReadToEnd
 
             Catch Exp As Exception
+                weather_data = Nothing
             Finally
                 ' Each is checked on its own because a step can fail after the response exists but
                 ' before the reader does.

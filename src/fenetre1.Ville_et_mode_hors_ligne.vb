@@ -565,8 +565,10 @@ Partial Public Class fenetre1
             dernier_avis_alerte.Text = "Les informations n'ont pas pu être téléchargées. Vérifiez votre connexion internet."
             ' Only a failed alerts download sets the offline flag back to True, and the
             ' controls stay enabled; the next city refresh then stops at the offline-flag
-            ' message until Retour_en_ligne runs again.
+            ' message until Retour_en_ligne runs again, so its menu item and button come back.
             My.Settings.ZENRETIX_SM_Connexion_internet_défaillante = True
+            PasserEnModeEnLigneToolStripMenuItem.Enabled = True
+            bouton_passage_en_ligne.Visible = True
             dernier_avis_alerte.Font = New Font(saviez_vous.Font, FontStyle.Bold)
             dernier_avis_alerte.ForeColor = Color.DarkRed
         Finally

@@ -55,6 +55,17 @@ Public Class Fenetre1Tests
             Raise(f, "NotifyIcon1_MouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))
             Assert.False(f.AfficherLeDernierAvisDalertePubliéToolStripMenuItem.Enabled)
 
+            ' Only the alerts history fails on the way online: the way online stays open.
+            Dim historique = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "www", "www.meteo-editeur.example", "commons_allversions", "infos_bulles", "historique_alertes_meteo.htm")
+            File.Move(historique, historique & ".absent")
+            Try
+                f.bouton_passage_en_ligne.PerformClick()
+            Finally
+                File.Move(historique & ".absent", historique)
+            End Try
+            Assert.StartsWith("Les informations n'ont pas pu être téléchargées", f.dernier_avis_alerte.Text)
+            Assert.True(f.bouton_passage_en_ligne.Visible AndAlso f.PasserEnModeEnLigneToolStripMenuItem.Enabled)
+
             f.bouton_passage_en_ligne.PerformClick()
             Assert.Equal("RalviLio", f.Text)
             Assert.False(f.bouton_passage_en_ligne.Visible)
@@ -259,6 +270,9 @@ Public Class Fenetre1Tests
             Assert.Equal("ND", f.Temperature_texte.Text)
             Assert.Equal("Indisponible", f.Conditions_actuelles.Text)
 
+            ' A city read, then the server stops: its page is not shown again as the next city's weather.
+            f.Changer_ville.SelectedItem = "Lille"
+            Assert.Equal("19°C", f.Temperature_texte.Text)
             web.Stop()
             f.Changer_ville.SelectedItem = "Paris"
             Assert.Equal("ND", f.pression_resultat.Text)
