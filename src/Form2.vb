@@ -1000,7 +1000,9 @@ ignorer:
                 Catch ex As Exception
                 End Try
 
-                If versionsmj_xml.Contains("1.0") Then
+                If versionsmj_xml Is Nothing Then
+                    'Fichier illisible ou sans deuxième ligne: les paramètres restent ceux en place
+                ElseIf versionsmj_xml.Contains("1.0") Then
                     Lecture_préférence()
                 ElseIf versionsmj_xml.Contains("1.2") Then
                     Lecture_préférence_1()
@@ -1582,7 +1584,7 @@ ignorer:
 
             Return TvWeather
         Catch ex As Exception
-            Throw ex
+            Return Nothing
         End Try
     End Function
 

@@ -152,6 +152,13 @@ Public Class Form2Tests
             Raise(f, "Lancement_musique_Tick")
             f.Chargement_application.Enabled = False
             Assert.Equal({"Indisponible", "ND", "ND"}, {w.Conditions_actuelles.Text, w.Temperature_texte.Text, w.température_basse.Text})
+
+            ' The server does not answer: the start goes on, the weather unavailable.
+            web.Stop()
+            w.Conditions_actuelles.Text = ""
+            Raise(f, "Lancement_musique_Tick")
+            Assert.Equal("Indisponible", w.Conditions_actuelles.Text)
+            Assert.True(f.Chargement_application.Enabled)
         Finally
             f.Close()
             web.Stop()
@@ -176,6 +183,14 @@ Public Class Form2Tests
             Assert.Equal("Lille", Settings.ZENRETIX_SM_Nom_Ville)
             Assert.EndsWith("wc:FRXX0052", Settings.ZENRETIX_SM_Lien_Ville_Xml)
             Assert.Empty(MessageBoxes.Seen)
+
+            ' A settings.sms of one line holds no preferences: those in place stay, and the start goes on.
+            File.WriteAllLines(Path.Combine(AppDataBase(), "settings.sms"), {"2"})
+            Assert.True(PumpUntil(Function() Not f.BackgroundWorker_installation.IsBusy, 5000))
+            Raise(f, "Chargement_paramètres_utilisateur_Tick")
+            Assert.Equal({"Lille", "0"}, {Settings.ZENRETIX_SM_Nom_Ville, CStr(Settings.TabControl1_SelectedIndex)})
+            Assert.True(f.Lancement_musique.Enabled)
+            f.Lancement_musique.Enabled = False
         Finally
             f.Close()
             web.Stop()
