@@ -21,12 +21,8 @@ Partial Public Class ZENRETIX_ReportReader
             ' The interval is in milliseconds, and a Windows Forms timer rejects values below 1.
             Sauvegarde_automatique.Interval = My.Settings.ZENRETIX_RR_Delai_sauvegarde_auto
         End If
-        If My.Settings.ZENRETIX_RR_lancement_bd_ouvrir = True Then
-            ouverture_document()
-        End If
-
-        ' These lines run after the optional open at launch. Whatever ouverture_document enabled
-        ' is disabled again here.
+        ' These lines run before the optional open at launch, so what ouverture_document enables
+        ' stays enabled.
         EnregistrerToolStripMenuItem.Enabled = False
         EnregistrerSousToolStripMenuItem1.Enabled = False
         AperçuAvantImpressionToolStripMenuItem.Enabled = False
@@ -46,6 +42,9 @@ Partial Public Class ZENRETIX_ReportReader
         ToolStripButton41.Enabled = False
 
         ExporterEnFormatMicrosoftWordToolStripMenuItem.Enabled = False
+        If My.Settings.ZENRETIX_RR_lancement_bd_ouvrir = True Then
+            ouverture_document()
+        End If
 
         ' Themes are matched by exact name. An unknown name leaves the designer's images and
         ' colours.

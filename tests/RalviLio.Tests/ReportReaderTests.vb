@@ -71,6 +71,15 @@ Public Class ReportReaderTests
         Assert.Equal(relevé, rr.RichTextBox2.Text)
         Assert.Equal("Cumulonimbus à l'ouest.", rr.RichTextBox1.Text)
         rr.Close()
+
+        ' Ouvert au lancement (réglage des options) : il s'enregistre et s'imprime aussi.
+        Settings.ZENRETIX_RR_lancement_bd_ouvrir = True
+        Dialogues.Réponses.Enqueue(Dialogues.Fichier(rapport))
+        rr = Forms.ZENRETIX_ReportReader
+        rr.Show()
+        Assert.Equal("Cumulonimbus à l'ouest.", rr.RichTextBox1.Text)
+        Assert.True(rr.EnregistrerToolStripMenuItem.Enabled AndAlso rr.ImprimerLeRapportÉcritToolStripMenuItem.Enabled)
+        rr.Close()
     End Sub
 
     <Fact>
