@@ -187,7 +187,7 @@ Partial Public Class fenetre1
     ''' ShowWindow's return value tells whether the window was visible before the call (nonzero) or
     ''' hidden (zero). It is not a success flag. nCmdShow picks hide, show, minimise and the like.
     ''' </summary>
-    Private Declare Ansi Function ShowWindow Lib "user32" (ByVal hwnd As Long, ByVal nCmdShow As Long) As Long
+    Private Declare Ansi Function ShowWindow Lib "user32" (ByVal hwnd As IntPtr, ByVal nCmdShow As Integer) As Integer
 #End Region
 
 End Class
