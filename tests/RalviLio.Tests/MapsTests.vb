@@ -55,7 +55,9 @@ Public Class MapsTests
             Assert.True(PumpUntil(Function() Not Chargement(f.Webbrowser_image_2) AndAlso Not Chargement(f.Webbrowser_image_3), 10000))
             While asked.TryDequeue(Nothing) : End While
             f.actualisation33.PerformClick()
-            Assert.Equal({"http://www.keraunos.org/prevision-tornade-risque-france-keraunos.png", "http://www.keraunos.org/prevision-grele-risque-france-keraunos.png"}, asked.ToArray())
+            ' The two downloads run apart: both must reach the server, in either order.
+            Assert.True(PumpUntil(Function() asked.Count >= 2, 10000))
+            Assert.Equal({"http://www.keraunos.org/prevision-grele-risque-france-keraunos.png", "http://www.keraunos.org/prevision-tornade-risque-france-keraunos.png"}, asked.OrderBy(Function(a) a).ToArray())
         Finally
             web.Stop()
         End Try
